@@ -1,0 +1,71 @@
+Partial Class dialog_fbo1100
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents gb_Amtskennziffer As System.Windows.Forms.GroupBox
+    Friend WithEvents gb_AmtskennzifferVorDerWahlziffer As System.Windows.Forms.GroupBox
+    Friend WithEvents rb_WahlspeicherAKZ3 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_WahlspeicherAKZ2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_WahlspeicherAKZ1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton29 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_WahlspeicherAKZ6 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_WahlspeicherAKZ5 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_WahlspeicherAKZ4 As System.Windows.Forms.RadioButton
+    Friend WithEvents l_WahlspeicherAKZ As System.Windows.Forms.Label
+    Friend WithEvents l_Rufzeit As System.Windows.Forms.Label
+    Friend WithEvents l_WahlspeicherNachtbetrieb As System.Windows.Forms.Label
+    Friend WithEvents l_NachfolgenderWahlspeicher As System.Windows.Forms.Label
+    Friend WithEvents l_Telefonnummer As System.Windows.Forms.Label
+    Friend WithEvents l_SNzumWahlspeicher As System.Windows.Forms.Label
+    Friend WithEvents l_Wahlspeichernummer As System.Windows.Forms.Label
+    Friend WithEvents l_Bezeichnung As System.Windows.Forms.Label
+    Friend WithEvents l_AktorSchaltzeit As System.Windows.Forms.Label
+    Friend WithEvents l_TOEAutomatik As System.Windows.Forms.Label
+
+    Friend WithEvents comb_BlkNummer As System.Windows.Forms.ComboBox
+    Friend WithEvents l_Blocknummer As System.Windows.Forms.Label
+    Friend WithEvents gb_Sensorfunktion As System.Windows.Forms.GroupBox
+    Friend WithEvents rb_SensorModeCTRL4 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_SensorModeCTRL3 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_SensorModeCTRL2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_SensorModeCTRL1 As System.Windows.Forms.RadioButton
+    Friend WithEvents cbox_EPort_WMEM_Nummer As System.Windows.Forms.ComboBox
+    Friend WithEvents l_EPort_WMEM_Nummer As System.Windows.Forms.Label
+    Friend WithEvents cbox_EPort_AS_Adresse As CymeLin.as_combobox
+    Friend WithEvents l_EPort_AS_Adresse As System.Windows.Forms.Label
+    Friend WithEvents gb_WahlspeicherSensor As System.Windows.Forms.GroupBox
+    Friend WithEvents gb_InternrufeZumTKI As System.Windows.Forms.GroupBox
+    Friend WithEvents rb_StatusInternrufe1 As System.Windows.Forms.RadioButton
+    Friend WithEvents gb_InternrufeVomTKI As System.Windows.Forms.GroupBox
+    Friend WithEvents tb_InternSN2 As CymeLin.seriennummer
+    Friend WithEvents l_Taste5 As System.Windows.Forms.Label
+    Friend WithEvents tb_BezeichnungInternSN2 As System.Windows.Forms.TextBox
+    Friend WithEvents cb_InternSN2 As System.Windows.Forms.CheckBox
+    Friend WithEvents tb_InternSN3 As CymeLin.seriennummer
+    Friend WithEvents l_Taste4 As System.Windows.Forms.Label
+    Friend WithEvents l_Bezeichnung_Internrufe As System.Windows.Forms.Label
+    Friend WithEvents tb_BezeichnungInternSN1 As System.Windows.Forms.TextBox
+    Friend WithEvents cb_InternSN1 As System.Windows.Forms.CheckBox
+    Friend WithEvents rb_StatusInternrufe3 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_StatusInternrufe2 As System.Windows.Forms.RadioButton
+    Friend WithEvents l_aktiv As System.Windows.Forms.Label
+    Friend WithEvents l_Taste6 As System.Windows.Forms.Label
+    Friend WithEvents tb_InternSN1 As CymeLin.seriennummer
+    Friend WithEvents l_SN As System.Windows.Forms.Label
+    Friend WithEvents tb_BezeichnungInternSN3 As System.Windows.Forms.TextBox
+    Friend WithEvents cb_InternSN3 As System.Windows.Forms.CheckBox
+    Friend WithEvents rb_WahlspeicherAKZ7 As System.Windows.Forms.RadioButton
+    Friend WithEvents tb_TKI_PinCode As CymeLin.seriennummer
+    Friend WithEvents gb_Amtstyp As System.Windows.Forms.GroupBox
+    Friend WithEvents rb_ModeCTRL6 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_ModeCTRL5 As System.Windows.Forms.RadioButton
+    Friend WithEvents cbox_WahlspeicherAKZ As System.Windows.Forms.ComboBox
+    Friend WithEvents l_AktorSchaltzeit_Sensor As System.Windows.Forms.Label
+    Friend WithEvents l_TOEAutomatik_Sensor As System.Windows.Forms.Label
+    Friend WithEvents l_Rufzeit_Sensor As System.Windows.Forms.Label
+    Friend WithEvents l_WahlspeicherNachtbetrieb_Sensor As System.Windows.Forms.Label
+    Friend WithEvents l_NachfolgenderWahlspeicher_Sensor As System.Windows.Forms.Label
+    Friend WithEvents l_Telefonnummer_Sensor As System.Windows.Forms.Label
+    Friend WithEvents l_bezeichnung_Sensor As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+
+End Class

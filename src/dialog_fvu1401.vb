@@ -1,0 +1,122 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class dialog_fvu1401
+    Inherits System.Windows.Forms.Form
+
+    'Form überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            ' Components are disposed only when disposing is True. On the finalizer path other
+            ' managed objects may already be gone and must not be touched. The container stays
+            ' Nothing when no component needed one, hence the check.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            ' Base disposal sits in Finally so the form's own handle and child controls are still
+            ' released even when disposing the container throws.
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Wird vom Windows Form-Designer benötigt.
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox3 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents tp_globalstep As System.Windows.Forms.TabPage
+    Friend WithEvents gb_version As System.Windows.Forms.GroupBox
+    Friend WithEvents l_hardware As System.Windows.Forms.Label
+    Friend WithEvents l_software As System.Windows.Forms.Label
+    Friend WithEvents tb_bemerkung As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents tb_bezeichnung As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents tp_parameter As System.Windows.Forms.TabPage
+    ''' <summary>
+    ''' The sixteen steps are spread over four pages of four each, matching the page names.
+    ''' </summary>
+    Friend WithEvents tp_step_1_4 As System.Windows.Forms.TabPage
+    Friend WithEvents tp_step_5_8 As System.Windows.Forms.TabPage
+    Friend WithEvents tp_step_9_12 As System.Windows.Forms.TabPage
+    Friend WithEvents tp_step_13_16 As System.Windows.Forms.TabPage
+    Friend WithEvents tp_erweitert As System.Windows.Forms.TabPage
+    Friend WithEvents cb_switching As System.Windows.Forms.CheckBox
+    Friend WithEvents cb_automaticstepping As System.Windows.Forms.CheckBox
+    Friend WithEvents cb_stepping As System.Windows.Forms.CheckBox
+    Friend WithEvents cb_steporder As System.Windows.Forms.CheckBox
+    Friend WithEvents l_stfkt_stepping As System.Windows.Forms.Label
+    Friend WithEvents stfkt_stepping As CymeLin.steuerfunktion
+    Friend WithEvents cb_qinfo As System.Windows.Forms.CheckBox
+    Friend WithEvents cb_stepping_tuerbereitschaft As System.Windows.Forms.CheckBox
+    Friend WithEvents l_aktuelleAS As System.Windows.Forms.Label
+    Friend WithEvents _currentStationFunction As CymeLin.steuerfunktion
+    Friend WithEvents stfkt_stepping_reverse As CymeLin.steuerfunktion
+    Friend WithEvents l_stepping_reverse As System.Windows.Forms.Label
+    Friend WithEvents cbox_zeitintervall As CymeLin.as_combobox
+    Friend WithEvents l_zeitintervall As System.Windows.Forms.Label
+    Friend WithEvents l_kamera_nr As System.Windows.Forms.Label
+    Friend WithEvents l_protokoll As System.Windows.Forms.Label
+    Friend WithEvents As_Kameradirekt4 As CymeLin.as_combobox
+    Friend WithEvents As_Kameradirekt3 As CymeLin.as_combobox
+    Friend WithEvents As_Kameradirekt2 As CymeLin.as_combobox
+    Friend WithEvents As_Kameradirekt1 As CymeLin.as_combobox
+    Friend WithEvents tb_direktprotokoll4 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_direktprotokoll3 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_direktprotokoll2 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_direktprotokoll1 As System.Windows.Forms.TextBox
+    ''' <summary>
+    ''' This is a plain ComboBox, unlike the as_combobox fields around it, so behaviour that belongs
+    ''' to as_combobox does not apply here.
+    ''' </summary>
+    Friend WithEvents cbox_anzahlslave As System.Windows.Forms.ComboBox
+    Friend WithEvents l_AnzahlSlave As System.Windows.Forms.Label
+    Friend WithEvents cb_steppingsprechen As System.Windows.Forms.CheckBox
+    Friend WithEvents l_xvarable As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents L_Kname1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel6 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents L_Kname3 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents L_Kname2 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel7 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents L_Kname4 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+
+    ''' <summary>
+    ''' This Public field is Nothing until something assigns it, so every path that uses it must
+    ''' cope with an unset owner.
+    ''' </summary>
+    Public myowner As ControllerForm
+    ''' <summary>
+    ''' Dim at class level makes this field Private. It stays Nothing until assigned, so reading its
+    ''' Length or an element before then throws.
+    ''' </summary>
+    Dim oldprotokoll() As String
+
+    ''' <summary>
+    ''' Declared without bounds, this two-dimensional array is Nothing until ReDim gives it a size,
+    ''' and indexing it earlier throws a NullReferenceException. ReDim without Preserve discards the
+    ''' entries already held.
+    ''' </summary>
+    Dim ControlsKameraAS(,) As Control
+    ''' <summary>
+    ''' Like the array above, this one is Nothing until ReDim sizes it, and ReDim without Preserve
+    ''' clears its earlier contents.
+    ''' </summary>
+    Dim mydevices() As Control
+
+    ''' <summary>
+    ''' This is a Microsoft.VisualBasic.Collection, whose indices start at 1, not 0, so loops over
+    ''' it must run from 1 to Count. It is Nothing until assigned and must be created before
+    ''' anything is added to it.
+    ''' </summary>
+    Public stepcontrols As Collection
+End Class
