@@ -10,7 +10,7 @@
             o_stoarage.set_byte(0, 112, value, True)
             ' Only when no dialog is open is the address also written into the bits of cell 0.
             If Not myfenster Is Nothing Then
-                Dim dd As dialog_ami1090x = myfenster
+                Dim dd As dialog_ami11603 = myfenster
                 ' Throws if value is not a valid index of the combo box.
                 dd.cbox_as.SelectedIndex = value
             Else

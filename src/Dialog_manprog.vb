@@ -62,7 +62,7 @@ Public Class Dialog_manprog
         Timer1.Enabled = True
         Dim str = Label1.Text
         Label1.Text = "Bitte warten!"
-        My.Application.DoEvents()
+        Application.DoEvents()
         ' The sleep blocks the UI thread, so no tick runs until the wait message has shown for two
         ' seconds.
         Threading.Thread.Sleep(2000)

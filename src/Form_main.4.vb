@@ -231,7 +231,7 @@ Partial Public Class form_main
                     Form_Fortschritt.ProgressBar1.Maximum = anzeige_dauer - aktime
                     Form_Fortschritt.ProgressBar1.Step = 1
                     Form_Fortschritt.Show()
-                    My.Application.DoEvents()
+                    Application.DoEvents()
                 End If
                 While aktime < anzeige_dauer
                     Thread.Sleep(1000)

@@ -51,7 +51,7 @@ Public Class ami10410
 
 
             If Not myfenster Is Nothing Then
-                Dim diag As dialog_ami1090x
+                Dim diag As dialog_ami10410
 
 
                 diag = myfenster

@@ -17,7 +17,7 @@
     Overrides Function show_me() As Boolean
 
 
-        Dim newdialog As New dialog_cpakl
+        Dim newdialog As New dialog_ipakl
         newdialog.myowner = Me
         set_mdi_client(newdialog)
         If o_stoarage.selected = False Then
@@ -40,8 +40,8 @@
         'gibt den freien Platz mit der niedrigsten Adresse zurück
         Dim c_platz As Integer = 1
 
-        For b_byte = 0 To 7
-            For c_bit = 0 To 248 Step 8
+        For b_byte = 0 To o_stoarage.sides
+            For c_bit = 0 To o_stoarage.lenght1 - 8 Step 8
                 ' Byte 0 starts at offset 32, so it holds slots 1 to 28, and byte 1 at offset 8 is
                 ' slot 30.
                 If b_byte = 0 And c_bit = 0 Then c_bit = 32

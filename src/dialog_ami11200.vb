@@ -85,4 +85,61 @@ Partial Public Class dialog_ami11200
     ''' </summary>
     Private sortbyname As Boolean
 
+    Private Sub dialog_ami11200_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Label1.Text = set_string(162, "AS Adresse:")
+        Label6.Text = set_string(111, "Bezeichnung:")
+        Label8.Text = set_string(110, "Bemerkung:")
+        gb_einbauposition.Text = set_string(1344, "Einbauposition")
+        l_zeile.Text = set_string(1346, "Zeile")
+        l_spalte.Text = set_string(1345, "Spalte")
+
+        ' Filling the controls must not leave the storage marked as changed.
+        Dim puffer As Char = myowner.o_stoarage.Status
+        myowner.o_stoarage.resistent = True
+        ' Byte 1 holds the AS address; AmiDevice.as_address sets this box while the dialog is open.
+        cbox_as.InitializeItems(0, 63, "", -1, False)
+        cbox_as.load_my_address(0, 1, myowner.o_stoarage)
+        ' Positions 1..16 select list index 0..15; other values leave the box empty.
+        If myowner.x_position > 0 And myowner.x_position < 17 Then
+            comb_spalte.SelectedIndex = myowner.x_position - 1
+        End If
+        If myowner.y_position > 0 And myowner.y_position < 17 Then
+            comb_zeile.SelectedIndex = myowner.y_position - 1
+        End If
+        myowner.o_stoarage.Status = puffer
+        myowner.o_stoarage.resistent = False
+
+        tb_bezeichnung.Text = myowner.bezeichung
+        tb_bemerkung.Text = myowner.bemerkung
+        gb_version.Text = set_string(4, "Version")
+        If String.IsNullOrEmpty(myowner.sw_version) Then
+            l_software.Text = set_string(1298, "nicht ausgelesen")
+            l_hardware.Text = ""
+        Else
+            l_software.Text = "Software: " & myowner.sw_version
+            l_hardware.Text = "Hardware: " & myowner.hw_version
+        End If
+    End Sub
+
+    Private Sub dialog_ami11200_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        myowner.is_visible = False
+    End Sub
+
+    Private Sub tb_bezeichnung_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bezeichnung.Leave
+        myowner.bezeichung = tb_bezeichnung.Text
+        form_main.UpdateTree(False)
+    End Sub
+
+    Private Sub tb_bemerkung_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bemerkung.TextChanged
+        myowner.bemerkung = tb_bemerkung.Text
+    End Sub
+
+    Private Sub comb_spalte_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comb_spalte.SelectedIndexChanged
+        myowner.x_position = CByte(comb_spalte.SelectedIndex + 1)
+    End Sub
+
+    Private Sub comb_zeile_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comb_zeile.SelectedIndexChanged
+        myowner.y_position = CByte(comb_zeile.SelectedIndex + 1)
+    End Sub
+
 End Class

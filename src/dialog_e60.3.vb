@@ -57,14 +57,14 @@ Partial Public Class dialog_e60
         cbox_subrufton2.init()
         cbox_subrufton3.init()
         cbox_subrufton4.init()
-        cbox_grenzas.init(0, 63)
+        cbox_grenzas.InitializeItems(0, 63)
         ' This is an 8 bit field (0..255), but the list holds only 0..63. Larger values leave the
         ' selection empty rather than setting an index out of range.
         sz = Bin2Dec(myowner.o_stoarage.get_bits(0, 22, 7, 8))
         If sz < 64 Then
             cbox_grenzas.SelectedIndex = sz
         End If
-        cbox_grenz_vas.init(0, 63)
+        cbox_grenz_vas.InitializeItems(0, 63)
         sz2 = Bin2Dec(myowner.o_stoarage.get_bits(0, 2, 7, 8))
         If sz2 < 64 Then
             cbox_grenz_vas.SelectedIndex = sz2
@@ -379,7 +379,7 @@ Partial Public Class dialog_e60
         myowner.o_stoarage.set_byte(0, 20, CByte(TrackBar_rufton.Value), True)
     End Sub
 
-    Private Sub cb_grenzvas_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cb_grenzvas_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_grenz_vas.SelectedIndexChanged
         myowner.o_stoarage.set_bits(0, 2, 7, Dec2Bin(CLng(cbox_grenz_vas.Text)), 8)
     End Sub
 

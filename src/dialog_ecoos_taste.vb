@@ -5,7 +5,7 @@ Option Strict Off
 ''' </summary>
 Public Class dialog_ecoos_taste
     Public myowner As ecoos
-    Dim myecoosbutton As dialog_ecoos.ecoostaste
+    Dim myecoosbutton As dialog_sky.skystaste
     Dim myskybutton As dialog_sky.skystaste
     Dim myskylinebutton As dialog_skyline.skylinetaste
     Dim mycai2000button As dialog_cai2000.cai2000taste

@@ -18,7 +18,7 @@ Public Class dialog_fbc2000
         Dim orig_status As Char
         ' Setting SelectedIndex below raises SelectedIndexChanged, which writes the byte back
         ' through set_byte, so the status is saved here and restored once filling is done.
-        orig_status = myowner.o_stoarage.Status()
+        orig_status = myowner.o_stoarage.Status
         myowner.o_stoarage.resistent = True
         Dim x As Int16
 

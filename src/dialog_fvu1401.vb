@@ -54,7 +54,7 @@ Partial Public Class dialog_fvu1401
     Friend WithEvents cb_qinfo As System.Windows.Forms.CheckBox
     Friend WithEvents cb_stepping_tuerbereitschaft As System.Windows.Forms.CheckBox
     Friend WithEvents l_aktuelleAS As System.Windows.Forms.Label
-    Friend WithEvents _currentStationFunction As CymeLin.steuerfunktion
+    Friend WithEvents stfkt_akt_AS As CymeLin.steuerfunktion
     Friend WithEvents stfkt_stepping_reverse As CymeLin.steuerfunktion
     Friend WithEvents l_stepping_reverse As System.Windows.Forms.Label
     Friend WithEvents cbox_zeitintervall As CymeLin.as_combobox
@@ -119,4 +119,66 @@ Partial Public Class dialog_fvu1401
     ''' anything is added to it.
     ''' </summary>
     Public stepcontrols As Collection
+
+    Private Sub dialog_fvu1401_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Label1.Text = set_string(704, "Bezeichnung:")
+        Label3.Text = set_string(695, "Bemerkung:")
+        tb_bezeichnung.Text = myowner.bezeichung
+        tb_bemerkung.Text = myowner.bemerkung
+        gb_version.Text = set_string(4, "Version")
+        If String.IsNullOrEmpty(myowner.sw_version) Then
+            l_software.Text = set_string(1298, "nicht ausgelesen")
+            l_hardware.Text = ""
+        Else
+            l_software.Text = "Software: " & myowner.sw_version
+            l_hardware.Text = "Hardware: " & myowner.hw_version
+        End If
+
+        ' One panel per unit (master and three slaves), three panels per row below the general
+        ' fields. Filling them must not leave the storage marked as changed.
+        Dim puffer As Char = myowner.o_stoarage.Status
+        myowner.o_stoarage.resistent = True
+        ReDim mydevices(3)
+        For i As Short = 0 To 3
+            Dim dev As New FVU_dev
+            dev.myowner = myowner
+            dev.Location = New Point(10 + (i Mod 3) * 465, 120 + (i \ 3) * 225)
+            tp_allgemein.Controls.Add(dev)
+            dev.init(i, Me)
+            mydevices(i) = dev
+        Next
+        myowner.o_stoarage.Status = puffer
+        myowner.o_stoarage.resistent = False
+
+        cbox_anzahlslave.Items.Clear()
+        For i As Integer = 0 To 3
+            cbox_anzahlslave.Items.Add(CStr(i))
+        Next
+        cbox_anzahlslave.SelectedIndex = myowner.anzahl_slave
+    End Sub
+
+    Private Sub cbox_anzahlslave_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_anzahlslave.SelectedIndexChanged
+        ' Only the master and the chosen number of slaves can be edited.
+        myowner.anzahl_slave = CByte(cbox_anzahlslave.SelectedIndex)
+        For i As Integer = 1 To 3
+            If i <= cbox_anzahlslave.SelectedIndex Then
+                CType(mydevices(i), FVU_dev).enable()
+            Else
+                CType(mydevices(i), FVU_dev).disable()
+            End If
+        Next
+    End Sub
+
+    Private Sub tb_bezeichnung_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bezeichnung.Leave
+        myowner.bezeichung = tb_bezeichnung.Text
+        form_main.UpdateTree(False)
+    End Sub
+
+    Private Sub tb_bemerkung_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bemerkung.TextChanged
+        myowner.bemerkung = tb_bemerkung.Text
+    End Sub
+
+    Private Sub dialog_fvu1401_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        myowner.is_visible = False
+    End Sub
 End Class

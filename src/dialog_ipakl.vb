@@ -1,5 +1,5 @@
 Public Class dialog_ipakl
-    Public myowner As ipakl
+    Public myowner As obdavio_device
     ''' <summary>
     ''' Lets the owner know the dialog is no longer shown.
     ''' </summary>
@@ -59,10 +59,10 @@ Public Class dialog_ipakl
         Me.cb_rdauer.SelectedIndex = myint_x
        
         Dim sideone As Integer = 1
-        For myint_y = 0 To 7
+        For myint_y = 0 To Me.myowner.o_stoarage.sides
             ' Each page holds 32 slots of 8 bytes. On page 0 the start jumps to offset 32, so
             ' bytes 0 to 31 of that page, where the reader settings live, are never read as keys.
-            For myint_x = 0 To 248 Step 8
+            For myint_x = 0 To Me.myowner.o_stoarage.lenght1 - 8 Step 8
                 If myint_x = 0 And myint_y = 0 Then
                     myint_x = 32
                 End If
@@ -170,10 +170,10 @@ Public Class dialog_ipakl
         Dim mykey As KeyRecord
         Dim a_platz As Short
         For Each mykey In Me.lb_n_key.SelectedItems
-            a_platz = Me.myowner.freierplatz
+            a_platz = CObj(Me.myowner).freierplatz
             ' -1 means the reader has no free slot. Keys registered earlier in this loop stay
             ' registered.
-            If a_platz = -1 Then
+            If a_platz < 1 Then
                 MessageBox.Show(Module_MultiLanguage.set_string(1014, "Der Leser kann maximal 250 Schlüssel speichern!"), Module_MultiLanguage.set_string(1015, "Warnung"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit For
             End If

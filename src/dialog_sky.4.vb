@@ -71,13 +71,13 @@ Partial Public Class dialog_sky
         Me.cbox_subrufton4.initsky()
 
 
-        Me.cbox_grenzas.init(0, 63, "", -1, False)
+        Me.cbox_grenzas.InitializeItems(0, 63, "", -1, False)
         Dim grenzas As Short = Bin2Dec(Me.myowner.o_stoarage.get_bits(0, &H16, 7, 8))
         ' The field is 8 bits wide, but the list only holds 0..63. A stored value of 64..255
         ' leaves no selection and is not written back.
         If grenzas < 64 Then Me.cbox_grenzas.SelectedIndex = grenzas
 
-        Me.cbox_grenz_vas.init(0, 63, "", -1, False)
+        Me.cbox_grenz_vas.InitializeItems(0, 63, "", -1, False)
         Dim grenz_vas As Short = Bin2Dec(Me.myowner.o_stoarage.get_bits(0, &H2, 7, 8))
         If grenz_vas < 64 Then Me.cbox_grenz_vas.SelectedIndex = grenz_vas
 
@@ -121,7 +121,7 @@ Partial Public Class dialog_sky
 
         ' The Sky model has neither intercom call nor control function entries, so ir_controls and
         ' stfkt_controls stay empty for it.
-        If Me.myowner.s_name = "IVW2220 (Sky):" Then
+        If Me.myowner.s_name = "IVW2220 (Sky):" Or Me.myowner.s_name.Contains("(Ecoos)") Then
             Me.cb_betriebsled.Visible = False
             myowner.o_stoarage.resistent = False
             form_main.UpdateTree(False)
@@ -219,7 +219,7 @@ Partial Public Class dialog_sky
         End If
 
         ' Model names are compared exactly, including the trailing colon.
-        If Me.myowner.s_name = "IVW2220 (Sky):" Or Me.myowner.s_name = "IVW3011 (Skyline plus):" Then
+        If Me.myowner.s_name = "IVW2220 (Sky):" Or Me.myowner.s_name = "IVW3011 (Skyline plus):" Or Me.myowner.s_name.Contains("(Ecoos)") Then
             Me.cb_etagenvideof_aktivieren.Visible = False
             Me.Fvm1000Button.Visible = False
             Me.b_sms.Visible = False

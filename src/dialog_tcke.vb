@@ -23,7 +23,7 @@ Public Class dialog_tcke
             Me.Top = mywindow.Scale * l_y
             Me.Width = mywindow.Scale * 4
             Me.Height = mywindow.Scale * 3
-            draw_from = l_i_byte
+            i_byte = l_i_byte
             ' Drawing through CreateGraphics does not persist; drawme repaints the key on every
             ' Paint.
             Canvas = Me.CreateGraphics

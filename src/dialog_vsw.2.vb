@@ -109,4 +109,56 @@ Partial Public Class dialog_vsw
 
     End Sub
 
+    Private Sub dialog_vsw_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        myowner.is_visible = False
+    End Sub
+
+    ''' <summary>
+    ''' One EEPROM byte per camera (address = Tag): bits 7..6 hold the input use (cb_belegung),
+    ''' bits 5..0 the AS address (as_combobox). loaded stays False while the boxes are filled.
+    ''' </summary>
+    Private Sub dialog_vsw_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Label39.Text = set_string(111, "Bezeichnung:")
+        Label38.Text = set_string(110, "Bemerkung:")
+        tb_bezeichnung.Text = myowner.bezeichung
+        tb_bemerkung.Text = myowner.bemerkung
+        gb_version.Text = set_string(4, "Version")
+        If String.IsNullOrEmpty(myowner.sw_version) Then
+            l_software.Text = set_string(1298, "nicht ausgelesen")
+            l_hardware.Text = ""
+        Else
+            l_software.Text = "Software: " & myowner.sw_version
+            l_hardware.Text = "Hardware: " & myowner.hw_version
+        End If
+        TypeComboBox.SelectedIndex = myowner.[Variant] - 1
+        contcoll = New List(Of Control)
+        For Each p As Control In New Control() {Vsw1Layout, Vsw2Layout, Slave1, Slave2, Slave3, Slave4}
+            contcoll.AddRange(p.Controls.OfType(Of ComboBox)())
+        Next
+        For Each c As ComboBox In contcoll
+            If TypeOf c Is as_combobox Then CType(c, as_combobox).InitializeItems(0, 63)
+            c.SelectedIndex = Bin2Dec(myowner.o_stoarage.get_bits(0, c.Tag, If(TypeOf c Is as_combobox, 5, 7), If(TypeOf c Is as_combobox, 6, 2)))
+            AddHandler c.SelectedIndexChanged, AddressOf kamera_SelectedIndexChanged
+        Next
+        loaded = True
+        anpassen()
+    End Sub
+
+    Private Sub kamera_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If TypeOf sender Is as_combobox Then
+            myowner.o_stoarage.set_bits(0, sender.Tag, 5, Dec2Bin(sender.SelectedIndex), 6)
+        Else
+            myowner.o_stoarage.set_bits(0, sender.Tag, 7, Dec2Bin(sender.SelectedIndex), 2)
+        End If
+    End Sub
+
+    Private Sub tb_bemerkung_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_bemerkung.TextChanged
+        myowner.bemerkung = tb_bemerkung.Text
+    End Sub
+
+    Private Sub tb_bezeichnung_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_bezeichnung.Leave
+        myowner.bezeichung = tb_bezeichnung.Text
+        form_main.UpdateTree(False)
+    End Sub
+
 End Class

@@ -36,7 +36,7 @@ Option Explicit On
         icon = 9
     End Sub
     Public Overrides Function show_me() As Boolean
-        Dim fenster As New dialog_ecoos
+        Dim fenster As New dialog_sky
         fenster.myowner = Me
         Me.set_mdi_client(fenster)
         ' A failed device load returns False before the window is shown.

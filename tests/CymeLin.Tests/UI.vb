@@ -1,0 +1,65 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs test code on one user-interface thread with its own message loop, as the program does, so
+''' that the program's default form instances are the same in every test.
+''' </summary>
+Public Module UI
+    Private schleife As Form
+
+    Public Sub Run(ByVal aktion As Action)
+        If schleife Is Nothing Then
+            Dim bereit As New ManualResetEvent(False)
+            Dim t As New Thread(Sub()
+                                    schleife = New Form()
+                                    Dim h = schleife.Handle
+                                    bereit.Set()
+                                    Application.Run()
+                                End Sub)
+            t.IsBackground = True
+            t.SetApartmentState(ApartmentState.STA)
+            t.Start()
+            bereit.WaitOne()
+        End If
+        Dim fehler As Exception = Nothing
+        schleife.Invoke(New MethodInvoker(Sub()
+                                              Try
+                                                  aktion()
+                                              Catch ex As Exception
+                                                  fehler = ex
+                                              End Try
+                                          End Sub))
+        If fehler IsNot Nothing Then Throw New Exception(fehler.Message, fehler)
+    End Sub
+
+    ''' <summary>
+    ''' Calls schritt on the user-interface thread every 100 ms until it returns True, also while
+    ''' a modal dialog of the program waits.
+    ''' </summary>
+    Public Sub Wenn(ByVal schritt As Func(Of Boolean))
+        Dim takt As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler takt.Tick, Sub()
+                                  If schritt() Then takt.Stop()
+                              End Sub
+        takt.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Writes an EEPROM default file in the program's line format from the given bytes.
+    ''' </summary>
+    Public Function EepDatei(ByVal ParamArray bytes() As Byte) As String
+        Dim datei As String = IO.Path.GetTempFileName()
+        Dim zeilen As New Text.StringBuilder
+        For i As Integer = 0 To bytes.Length - 1 Step 8
+            zeilen.Append(Hex(i).PadLeft(4, "0"c) & ":")
+            For j As Integer = i To i + 7
+                zeilen.Append(Hex(bytes(j)).PadLeft(2, "0"c) & If(j < i + 7, " ", ""))
+            Next
+            zeilen.AppendLine()
+        Next
+        IO.File.WriteAllText(datei, zeilen.ToString())
+        Return datei
+    End Function
+End Module
