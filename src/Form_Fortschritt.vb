@@ -119,11 +119,12 @@ Public Class Form_Fortschritt
             skip_side = False
 
             side = x
-            ' A virtual page is requested from the bus as 10 * virtualside + x, but its cells are
-            ' stored in collection 0 at offset x * 256. For example, virtualside 3 with x = 1 asks
-            ' for page 31 and fills keys 256 to 511.
+            ' A virtual page is requested from the bus as 16 * virtualside + x (hex digits
+            ' virtualside and x, as selective_load and restore_v_eeprom_2bus address it), but its
+            ' cells are stored in collection 0 at offset x * 256. For example, virtualside 3 with
+            ' x = 1 asks for page &H31 and fills keys 256 to 511.
             If myeeprom.virtualside > 0 Then
-                side = 10 * myeeprom.virtualside + x
+                side = 16 * myeeprom.virtualside + x
             Else
                 If Not myeeprom.sides_are_continual And x <> 0 Then 'user_graphic
                     If myeeprom.sides.ToString.Contains(CStr(x)) = False Then

@@ -50,6 +50,7 @@ Public Class dialog_FunksensorPruefmode
     End Sub
 
     Private Sub dialog_tastenpruefmodus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        SerialEmpfang.Pollen(SP_Testing, AddressOf SP_Testing_DataReceived)
         cancel_button.Text = set_string(8, "Abbrechen")
         ProgressBar1.Value = 0
         ' Hex serial number, left-padded to 5 digits, e.g. 300 → "0012C". Larger numbers keep only

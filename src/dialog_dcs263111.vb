@@ -519,6 +519,7 @@ Public Class dialog_dcs263111
             Me.cb_modul4.SelectedIndex = 0
             SP_modulsuche.PortName = form_main.SP_Bus.PortName
             Call SP_modulsuche.Open()
+            SerialEmpfang.Pollen(SP_modulsuche, AddressOf SP_modulsuche_DataReceived)
             ' Pauses of 100 ms separate opening the port and the two frames. They block the UI
             ' thread.
             Call Thread.Sleep(100)

@@ -74,6 +74,7 @@ Public Class dialog_key_add
             ' localized strings. Index 0 gives "COM1".
             key_reader_port.PortName = "COM" & cb_com.SelectedIndex + 1
             key_reader_port.Open()
+            SerialEmpfang.Pollen(key_reader_port, AddressOf key_reader_port_DataReceived)
         Catch
             MessageBox.Show(set_string(796, "COM Port belegt oder nicht vorhanden"))
             ' This re-enters the handler, which closes the port and stops at the -1 check.
@@ -118,6 +119,7 @@ Public Class dialog_key_add
             Try
                 key_reader_port.PortName = "COM" & cb_com.SelectedIndex + 1
                 key_reader_port.Open()
+                SerialEmpfang.Pollen(key_reader_port, AddressOf key_reader_port_DataReceived)
             Catch
                 MessageBox.Show(set_string(796, "COM Port belegt oder nicht vorhanden"))
                 cb_com.SelectedIndex = -1

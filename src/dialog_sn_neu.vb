@@ -16,8 +16,8 @@ Public Class dialog_sn_neu
                 MessageBox.Show(set_string(282, "Seriennummer bereits vorhanden"))
                 Exit Sub
             End If
-            ' OK is returned even for an empty entry, which leaves the serial unchanged.
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            ' OK is returned even for an empty entry, which leaves the serial unchanged. It is set
+            ' after the change: under Mono it raises FormClosed at once, which clears the field.
             If Seriennummer1.Text <> "" Then
                 'die neue SN setzen:
                 aproject.geraeteliste.Remove(Me.adevice.serialnumber)
@@ -28,8 +28,8 @@ Public Class dialog_sn_neu
                 End If
                 form_main.UpdateTree(False)
             End If
-        Else
             Me.DialogResult = Windows.Forms.DialogResult.OK
+        Else
             If Seriennummer1.Text <> "" Then
                 'die neue SN setzen:
 
@@ -37,7 +37,7 @@ Public Class dialog_sn_neu
 
                 form_main.UpdateTree(False)
             End If
-
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         End If
 
         Me.Close()

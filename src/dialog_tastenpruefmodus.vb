@@ -47,6 +47,7 @@ Public Class dialog_tastenpruefmodus
     End Sub
 
     Private Sub dialog_tastenpruefmodus_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        SerialEmpfang.Pollen(SP_Testing, AddressOf SP_Testing_DataReceived)
         Cancel_Button.Text = set_string(8, "Abbrechen")
         Text = set_string(883, "Tastenprüfmodus aktiv")
         Label1.Text = set_string(884, "Klingeltaste drücken!")

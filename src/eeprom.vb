@@ -61,7 +61,9 @@ Imports System.IO
         Form_Fortschritt.myeeprom = Me
         Form_Fortschritt.modus = 1
         Form_Fortschritt.ShowDialog(form_main)
-        Return Form_Fortschritt.loadOK
+        load_from_device = Form_Fortschritt.loadOK
+        ' Mono raises Shown only at a form's first showing, so the next read gets a fresh form.
+        Form_Fortschritt.Dispose()
     End Function
 
     Public Sub load_standard(ByVal myfile As String, Optional ByVal myfile2 As String = "leer", Optional ByVal myfile3 As String = "leer", Optional ByVal myfile4 As String = "leer", Optional ByVal myfile5 As String = "leer", Optional ByVal myfile6 As String = "leer", Optional ByVal myfile7 As String = "leer", Optional ByVal myfile8 As String = "leer", Optional ByVal myfile9 As String = "leer", Optional ByVal myfile10 As String = "leer")
@@ -952,9 +954,9 @@ Imports System.IO
                             System.Threading.Thread.Sleep(250)
                         End If
                         form_main.s_QBuf = ""
-                        ' The read-back page number is virtualside * 10 + j, so 2 * 10 + 1 = 21,
-                        ' which matches the digits of the selection frame.
-                        Do While speicher_lesen(Me.virtualside * 10 + j, Right("00" & Hex(i2), 2), Me.o_owner.s_class.Substring(0, 1), Me.o_owner.serialnumber, j2) = "weiter"
+                        ' The read-back page number is virtualside * 16 + j, so 2 * 16 + 1 = &H21,
+                        ' which matches the digits of the selection frame " 8121".
+                        Do While speicher_lesen(Me.virtualside * 16 + j, Right("00" & Hex(i2), 2), Me.o_owner.s_class.Substring(0, 1), Me.o_owner.serialnumber, j2) = "weiter"
                             j2 = j2 + 1
                             System.Threading.Thread.Sleep(250)
                         Loop

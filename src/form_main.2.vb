@@ -78,6 +78,7 @@ Partial Public Class form_main
             Try
                 SP_Bus.PortName = fixcomport
                 SP_Bus.Open()
+                SerialEmpfang.Pollen(SP_Bus, AddressOf SP_Bus_DataReceived)
                 SP_Bus.DiscardInBuffer()
                 SP_Bus.WriteTimeout = 1000
                 Modul_SP.SerialPort_senden("(01")
@@ -98,6 +99,7 @@ Partial Public Class form_main
                     SP_Bus.PortName = "COM" & CStr(portnummer)
                     Console.WriteLine("com port: " & SP_Bus.PortName)
                     SP_Bus.Open()
+                    SerialEmpfang.Pollen(SP_Bus, AddressOf SP_Bus_DataReceived)
                     SP_Bus.DiscardInBuffer()
                     SP_Bus.WriteTimeout = 1000
                     Modul_SP.SerialPort_senden("(01")

@@ -129,6 +129,8 @@ Imports System.Runtime.Serialization.Formatters.Binary
         If is_visible Then
             myfenster.Activate()
         Else
+            ' Offline, a device that was never read opens with its default state.
+            If Not o_stoarage.selected And Not form_main.SP_Bus.IsOpen Then standard()
             is_visible = show_me()
         End If
     End Sub

@@ -3,9 +3,13 @@
 set -euo pipefail
 cd "$(dirname "$0")/.."
 dotnet build tests/CymeLin.Tests/CymeLin.Tests.vbproj -nologo -v q
+source tests/bus.sh
 runner="$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
-export MONO_IOMAP=all MONO_REGISTRY_PATH="$(mktemp -d)"
+export MONO_IOMAP=all MONO_REGISTRY_PATH="$(mktemp -d)" LD_PRELOAD="$bus_preload"
 cd tests/CymeLin.Tests/bin/Debug/net48
+# The runner sits beside the program, so that Application.StartupPath is where its data files are.
+cp "$(dirname "$runner")"/* .
+runner=xunit.console.exe
 ausgabe=$(mktemp)
 status=0
 if [ -n "${DISPLAY:-}" ]; then mono "$runner" CymeLin.Tests.dll | tee "$ausgabe" || status=$?

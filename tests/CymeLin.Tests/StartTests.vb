@@ -21,18 +21,19 @@ Public Class StartTests
     Public Sub Demo_oeffnet_das_Hauptfenster_im_Demomodus()
         Dim titel As String = Nothing
         UI.Run(Sub()
+                   If MyProject.Forms.form_main.Visible Then
+                       MyProject.Forms.form_main.o_projektliste.Clear()
+                       MyProject.Forms.form_main.Close()
+                   End If
                    Dim start As New StartInfo()
                    start.Show()
                    UI.Wenn(Function()
-                               If MyProject.Forms.dialog_register_info.Visible Then
-                                   MyProject.Forms.dialog_register_info.OK_Button.PerformClick()
-                                   Return True
-                               End If
-                               Return False
+                               Return MyProject.Forms.dialog_register_info.Visible AndAlso UI.Klick(MyProject.Forms.dialog_register_info.OK_Button)
                            End Function)
                    UI.Wenn(Function()
                                If Not MyProject.Forms.form_main.Visible Then Return False
                                titel = MyProject.Forms.form_main.Text
+                               MyProject.Forms.form_main.o_projektliste.Clear()
                                MyProject.Forms.form_main.Close()
                                Return True
                            End Function)

@@ -41,10 +41,21 @@ Public Module UI
     Public Sub Wenn(ByVal schritt As Func(Of Boolean))
         Dim takt As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler takt.Tick, Sub()
-                                  If schritt() Then takt.Stop()
+                                  takt.Stop()
+                                  If Not schritt() Then takt.Start()
                               End Sub
         takt.Start()
     End Sub
+
+    ''' <summary>
+    ''' Clicks the button once it takes clicks (a dialog that just opened, or that a message box just
+    ''' gave back, may not yet); False while it doesn't.
+    ''' </summary>
+    Public Function Klick(ByVal knopf As Button) As Boolean
+        If Not knopf.CanSelect Then Return False
+        knopf.PerformClick()
+        Return True
+    End Function
 
     ''' <summary>
     ''' Writes an EEPROM default file in the program's line format from the given bytes.
@@ -62,4 +73,27 @@ Public Module UI
         IO.File.WriteAllText(datei, zeilen.ToString())
         Return datei
     End Function
+End Module
+
+Public Module Meldung
+    ''' <summary>
+    ''' The texts of the message boxes answered by Beantworten, in order.
+    ''' </summary>
+    Public Texte As New List(Of String)
+
+    ''' <summary>
+    ''' Answers the next message box of the program with antwort and keeps its text.
+    ''' </summary>
+    Public Sub Beantworten(ByVal antwort As DialogResult)
+        UI.Wenn(Function()
+                    For Each f As Form In Application.OpenForms
+                        If f.GetType.Name = "MessageBoxForm" Then
+                            Texte.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                            f.DialogResult = antwort
+                            Return True
+                        End If
+                    Next
+                    Return False
+                End Function)
+    End Sub
 End Module
