@@ -55,7 +55,7 @@ Partial Class dialog_add_device
         '
         'OK_Button
         '
-        Me.OK_Button.Location = New System.Drawing.Point(175, 152)
+        Me.OK_Button.Location = New System.Drawing.Point(167, 152)
         Me.OK_Button.Name = "OK_Button"
         Me.OK_Button.Size = New System.Drawing.Size(67, 23)
         Me.OK_Button.TabIndex = 6
@@ -64,9 +64,9 @@ Partial Class dialog_add_device
         'Cancel_Button
         '
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Cancel_Button.Location = New System.Drawing.Point(248, 152)
+        Me.Cancel_Button.Location = New System.Drawing.Point(240, 152)
         Me.Cancel_Button.Name = "Cancel_Button"
-        Me.Cancel_Button.Size = New System.Drawing.Size(67, 23)
+        Me.Cancel_Button.Size = New System.Drawing.Size(75, 23)
         Me.Cancel_Button.TabIndex = 7
         Me.Cancel_Button.Text = "Abbrechen"
         '

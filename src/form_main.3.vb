@@ -28,6 +28,9 @@ Partial Public Class form_main
 
     Public Sub New()
         InitializeComponent()
+        ' Mono lays out the client area of an auto-sized MDI container at 1 x 1 pixel, which hides
+        ' every device dialog.
+        AutoSize = False
     End Sub
 
     Private Function projekt_speichern() As DialogResult
@@ -760,9 +763,9 @@ Partial Public Class form_main
     End Sub
 
     Private Sub BeendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeendenToolStripMenuItem.Click
-        ' Application.Exit still raises FormClosing, so the save prompt runs and can stop the
-        ' exit.
-        System.Windows.Forms.Application.Exit()
+        ' Closing raises FormClosing, so the save prompt runs and can stop the exit. The hidden
+        ' StartInfo then ends too; under Mono, Application.Exit would leave its loop waiting.
+        Close()
 
     End Sub
     Public Sub TreeFarbeSetzen()

@@ -90,6 +90,9 @@ Public Class ProjectTests
                    Haupt.GrundzustandLadenToolStripMenuItem.PerformClick()
                    Assert.True(bvs.o_stoarage.selected)
                    Assert.IsType(Of dialog_bvs30)(bvs.myfenster)
+                   ' The dialog stands in form_main's MDI area, which must not be laid out at 1 x 1.
+                   Assert.Same(Haupt, bvs.myfenster.MdiParent)
+                   Assert.True(bvs.myfenster.Parent.Width > 100)
                    Assert.True(bvs.is_visible)
                End Sub)
     End Sub
@@ -208,6 +211,27 @@ Public Class ProjectTests
                    Assert.NotSame(bvs.o_stoarage, kopie.o_stoarage)
                    Assert.True(quelle.geraeteliste.Contains(bvs.serialnumber))
                    Assert.StartsWith("BVS30:", Haupt.TreeView1.Nodes(0).Nodes(1).Nodes(3).Nodes(0).Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Beenden_fragt_und_speichert_jedes_Projekt()
+        UI.Run(Sub()
+                   Hauptfenster()
+                   Projekt_anlegen("Haus")
+                   Projekt_anlegen("Hof")
+                   Dim dateien As New List(Of String)
+                   For Each p As obdavio_project In Haupt.o_projektliste
+                       p.datei = IO.Path.GetTempFileName()
+                       IO.File.Delete(p.datei)
+                       dateien.Add(p.datei)
+                   Next
+                   Dim fenster As form_main = Haupt
+                   Meldung.Beantworten(DialogResult.Yes)
+                   fenster.BeendenToolStripMenuItem.PerformClick()
+                   Assert.Equal(New String() {"Sollen die Veränderungen gespeichert werden?"}, Meldung.Texte.ToArray())
+                   Assert.True(IO.File.Exists(dateien(0)) And IO.File.Exists(dateien(1)))
+                   Assert.True(fenster.IsDisposed)
                End Sub)
     End Sub
 End Class
