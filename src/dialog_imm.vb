@@ -1,11 +1,11 @@
 ''' <summary>
 ''' Dialog eines IMM (Grundmodul auf Seite 0, Einschubmodule auf den Seiten 1 bis 5). Die Ziffern von
 ''' o_stoarage.sides nennen die belegten Steckplätze: 1 bis 3 Tastenmodul mit 10 Tasten, 4 Modul 0030,
-''' 5 Modul 0050 mit drei Tasten. myowner muss vor dem Laden gesetzt sein.
+''' 5 Modul 0050 mit drei Tasten. Ruftöne, parallele Seriennummer, Bezeichnung und Bemerkung wie
+''' dialog_ish3030, ohne Funksensor. myowner muss vor dem Laden gesetzt sein.
 ''' </summary>
 Public Class dialog_imm
-    Public myowner As ImmDevice
-    Public mypen As New Pen(Brushes.Gray, 1)
+    Inherits dialog_ish3030
     ' Zoomfaktor
     Protected f As Single = 1.5
     ' Tasten je Steckplatz: immtasten(0) für Seite 1 bis immtasten(4) für Seite 5
@@ -14,46 +14,24 @@ Public Class dialog_imm
     Private modulplaetze As New List(Of Short)
     Private modul_x As New List(Of Single)
 
-    Private Sub dialog_imm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        myowner.is_visible = False
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        ' dialog_ish3030 hat seine Maße beim Anlegen schon auf die Schrift umgerechnet; die hier
+        ' gesetzten (für Schrift 6 x 13) brauchen denselben Faktor.
+        Dim faktor As New SizeF(CurrentAutoScaleDimensions.Width / 6.0!, CurrentAutoScaleDimensions.Height / 13.0!)
+        Panel1.Scale(faktor)
+        l_tasten_anklicken.Scale(faktor)
+        ClientSize = New Size(ClientSize.Width * faktor.Width, ClientSize.Height * faktor.Height)
     End Sub
 
-    Private Sub dialog_imm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Label1.Text = set_string(111, "Bezeichnung:")
-        Label2.Text = set_string(57, "Türruf")
-        Label3.Text = set_string(166, "AS > 0")
-        Label4.Text = set_string(56, "Internruf")
-        Label5.Text = set_string(58, "Etagenruf")
-        Label7.Text = set_string(137, "Parallele Seriennummer:")
-        Label8.Text = set_string(110, "Bemerkung:")
-        Ruftonauswahl.Text = set_string(112, "Ruftonauswahl")
-        l_tasten_anklicken.Text = set_string(1096, "Klicken Sie auf die zu programmierende Taste!!")
-        ' Beim Einlesen schreiben die Change-Handler dieselben Werte zurück: Status merken und
-        ' Schreiben sperren.
-        Dim status As Char = myowner.o_stoarage.Status
-        myowner.o_stoarage.resistent = True
-        cbox_asruf.init()
-        cbox_as2ruf.init()
-        cbox_as2ruf.Items.Add(set_string(117, "wie AS=0"))
-        cbox_intruf.init()
-        cbox_ertruf.init()
-        cbox_asruf.SelectedIndex = Bin2Dec(myowner.o_stoarage.get_bits(0, 3, 7, 4))
-        cbox_intruf.SelectedIndex = Bin2Dec(myowner.o_stoarage.get_bits(0, 6, 7, 4))
-        cbox_ertruf.SelectedIndex = Bin2Dec(myowner.o_stoarage.get_bits(0, 9, 7, 4))
-        Dim tmp As Int16 = Bin2Dec(myowner.o_stoarage.get_bits(0, 12, 7, 4))
-        If tmp = 15 Then
-            cbox_as2ruf.SelectedIndex = 13
-        Else
-            cbox_as2ruf.SelectedIndex = tmp
-        End If
-        sn_parallel.Text = Bin2Dec(myowner.o_stoarage.get_bits(0, 9, 3, 20))
+    Protected Overrides Sub init_rufton(ByVal cb As rufton_cb)
+        cb.init()
+    End Sub
 
+    Protected Overrides Sub station_laden()
+        l_tasten_anklicken.Text = set_string(1096, "Klicken Sie auf die zu programmierende Taste!!")
         draw_imm()
-        myowner.o_stoarage.Status = status
-        myowner.o_stoarage.resistent = False
-        form_main.UpdateTree(False)
-        tb_bezeichnung.Text = myowner.bezeichung
-        tb_bemerkung.Text = myowner.bemerkung
     End Sub
 
     ''' <summary>
@@ -123,59 +101,8 @@ Public Class dialog_imm
         Next
     End Sub
 
-    Private Sub cbox_ertruf_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_ertruf.SelectedIndexChanged
-        myowner.o_stoarage.set_bits(0, 9, 7, Dec2Bin(cbox_ertruf.SelectedIndex), 4)
-    End Sub
-
-    Private Sub cbox_intruf_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_intruf.SelectedIndexChanged
-        myowner.o_stoarage.set_bits(0, 6, 7, Dec2Bin(cbox_intruf.SelectedIndex), 4)
-    End Sub
-
-    Private Sub cbox_as2ruf_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_as2ruf.SelectedIndexChanged
-        If cbox_as2ruf.SelectedIndex = 13 Then
-            'wie AS=0
-            myowner.o_stoarage.set_bits(0, 12, 7, "1111", 4)
-        Else
-            myowner.o_stoarage.set_bits(0, 12, 7, Dec2Bin(cbox_as2ruf.SelectedIndex), 4)
-        End If
-    End Sub
-
-    Private Sub cbox_asruf_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_asruf.SelectedIndexChanged
-        myowner.o_stoarage.set_bits(0, 3, 7, Dec2Bin(cbox_asruf.SelectedIndex), 4)
-    End Sub
-
-    Private Sub sn_parallel_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sn_parallel.Leave, sn_parallel.TextChanged
-        If sn_parallel.Text = "" Then sn_parallel.Text = "0"
-        myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(CInt(sn_parallel.Text)), 20)
-    End Sub
-
-    Private Sub lautspr1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lautspr1.Click
-        cbox_asruf.play()
-    End Sub
-
-    Private Sub lautspr2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lautspr2.Click
-        cbox_as2ruf.play()
-    End Sub
-
-    Private Sub lautspr3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lautspr3.Click
-        cbox_intruf.play()
-    End Sub
-
-    Private Sub lautspr4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lautspr4.Click
-        cbox_ertruf.play()
-    End Sub
-
-    Private Sub tb_bezeichnung_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bezeichnung.Leave
-        myowner.bezeichung = tb_bezeichnung.Text
-        form_main.UpdateTree(False)
-    End Sub
-
-    Private Sub tb_bemerkung_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bemerkung.TextChanged
-        myowner.bemerkung = tb_bemerkung.Text
-    End Sub
-
-    Public Sub New()
-        InitializeComponent()
+    ' dialog_imm_Paint ersetzt die gezeichnete Innenstation.
+    Protected Overrides Sub dialog_ish3030_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
     End Sub
 
     ''' <summary>

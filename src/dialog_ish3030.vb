@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Dialog der Innenstationen ISH3030/ISW3030 und Verwandte (Ish3030Device). Bearbeitet Ruftöne,
 ''' parallele Seriennummer, Bezeichnung und Bemerkung und lernt einen Funksensor an
-''' (dialog_FunksensorPruefmode). myowner muss vor dem Laden gesetzt sein.
+''' (dialog_FunksensorPruefmode). myowner muss vor dem Laden gesetzt sein. dialog_ivh3222 und
+''' dialog_imm bauen darauf auf.
 ''' </summary>
 Public Class dialog_ish3030
     Public myowner As obdavio_device
@@ -22,6 +23,13 @@ Public Class dialog_ish3030
     ''' </summary>
     Protected Overridable Sub init_rufton(ByVal cb As rufton_cb)
         cb.initish3030()
+    End Sub
+
+    ''' <summary>
+    ''' Zeigt, was eine abgeleitete Station zusätzlich hat; läuft beim Laden, solange das Schreiben
+    ''' noch gesperrt ist.
+    ''' </summary>
+    Protected Overridable Sub station_laden()
     End Sub
 
     Private Sub dialog_ish3030_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -53,6 +61,7 @@ Public Class dialog_ish3030
             cbox_as2ruf.SelectedIndex = tmp
         End If
         sn_parallel.Text = Bin2Dec(myowner.o_stoarage.get_bits(0, 9, 3, 20))
+        station_laden()
 
         myowner.o_stoarage.Status = status
         myowner.o_stoarage.resistent = False

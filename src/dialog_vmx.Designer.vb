@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class dialog_vmx
+Partial Class dialog_vmx_basis
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -199,7 +199,7 @@ Partial Class dialog_vmx
         Me.sn_parallel.Size = New System.Drawing.Size(100, 20)
         Me.sn_parallel.TabIndex = 47
         '
-        'dialog_vmx
+        'dialog_vmx_basis
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -217,10 +217,10 @@ Partial Class dialog_vmx
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "dialog_vmx"
+        Me.Name = "dialog_vmx_basis"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "dialog_vmx"
+        Me.Text = "dialog_vmx_basis"
         Me.Ruftonauswahl.ResumeLayout(False)
         Me.Ruftonauswahl.PerformLayout()
         Me.ResumeLayout(False)

@@ -129,8 +129,14 @@ Imports System.Runtime.Serialization.Formatters.Binary
         If is_visible Then
             myfenster.Activate()
         Else
-            ' Offline, a device that was never read opens with its default state.
-            If Not o_stoarage.selected And Not form_main.SP_Bus.IsOpen Then standard()
+            ' Offline, a device that was never read opens with its default state. A type without
+            ' its default file stays unread, and its dialog asks to go online.
+            If Not o_stoarage.selected And Not form_main.SP_Bus.IsOpen Then
+                Try
+                    standard()
+                Catch ex As IO.IOException
+                End Try
+            End If
             is_visible = show_me()
         End If
     End Sub
