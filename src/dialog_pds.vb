@@ -3,13 +3,20 @@
 ''' one bell button per chosen key on Panel1. The memory layout is the PES one (same default file).
 ''' </summary>
 Public Class dialog_pds
+    Inherits dialog_pes_basis
     Public myowner As PdsDevice
-    Public f As Single = 1.2
-    Public mypen As New Pen(Brushes.Gray, 2)
-    Private klingeltasten As New Collection
-    Private videomodul As Short = 0
-    Private h_tasten As Short = 0
-    Private speicherklingel(10) As Short
+
+    Public Sub New()
+        MyBase.New()
+        Me.Name = "dialog_pds"
+        Me.Text = "dialog_pds"
+    End Sub
+
+    Protected Overrides ReadOnly Property geraet() As obdavio_device
+        Get
+            Return myowner
+        End Get
+    End Property
 
     ''' <summary>
     ''' The PES button (klingeltaste) drawn for this window; its constructor sets what the PES
@@ -63,117 +70,19 @@ Public Class dialog_pds
         End Sub
     End Class
 
-    Private Sub dialog_pds_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        cb_as_sperre.Text = set_string(191, "AS-Sperre")
-        cb_geraetepar1.Text = set_string(173, "Lautsprecher bei Türöffnerfunktion ausschalten")
-        cb_geraetepar2.Text = set_string(168, "Poweraufschaltung bei Türöffnerfunktion")
-        cb_geraetepar3.Text = set_string(169, "Lichtschaltfunktion aktivieren")
-        cb_geraetepar4.Text = set_string(170, "Türöffnen nur während Sprechverbindung")
-        cb_geraetepar6.Text = set_string(172, "Sprechen nur bei aktiver Türbereitschaft")
-        cb_geraetepar7.Text = set_string(63, "Programmiersperre")
-        cbox_rufton.Items(0) = set_string(174, "Grundzustand")
-        cbox_rufton.Items(1) = set_string(175, "Quittungston bei Aufbau einer Sprechverbindung setzen")
-        cbox_rufton.Items(2) = set_string(176, "kurzer Quittungston bei Türrufen")
-        cbox_rufton.Items(3) = set_string(177, "kein Quittungston bei Türrufen (außer P-Mode)")
-        cbox_pds.Items(0) = set_string(215, "1 Tasten")
-        cbox_pds.Items(1) = set_string(182, "2 Tasten")
-        cbox_pds.Items(2) = set_string(183, "3 Tasten")
-        cbox_pds.Items(3) = set_string(184, "4 Tasten")
-        cbox_pds.Items(4) = set_string(185, "5 Tasten")
-        cbox_pds.Items(5) = set_string(186, "6 Tasten")
-        cbox_pds.Items(6) = set_string(187, "7 Tasten")
-        cbox_pds.Items(7) = set_string(188, "8 Tasten")
-        cbox_pds.Items(8) = set_string(216, "9 Tasten")
-        cbox_pds.Items(9) = set_string(205, "10 Tasten")
-        l_pds.Text = set_string(1096, "Klicken Sie auf die zu programmierende Taste!!")
-        Label1.Text = set_string(162, "AS Adresse:")
-        Label2.Text = set_string(190, "Türbereitschaftzeit:")
-        Label3.Text = set_string(189, "Sprechzeitbegrenzung:")
-        Label4.Text = set_string(178, "Quittungstöne:")
-        Label5.Text = set_string(179, "Tastenanzahl wählen")
-        Label6.Text = set_string(111, "Bezeichnung:")
-        Label8.Text = set_string(110, "Bemerkung:")
-
-        Dim oldstatus As Char = myowner.o_stoarage.Status
-        myowner.o_stoarage.resistent = True
-        dialog_init()
-        cbox_as.InitializeItems(0, 63, "", -1, False)
+    Protected Overrides Sub laden()
         If TypeOf myowner Is VirtualPdsDevice Then
             videomodul = 36
         End If
 
-        If Bin2Dec(myowner.o_stoarage.get_bits(0, 0, 6, 7)) < 64 Then
-            cbox_as.SelectedIndex = Bin2Dec(myowner.o_stoarage.get_bits(0, 0, 6, 7))
-        Else
-            cbox_as.SelectedIndex = 0
-        End If
-        cb_as_sperre.Checked = myowner.o_stoarage.get_bit(0, 0, 7)
-        cbox_as.Enabled = cb_as_sperre.Checked
-        cbox_tuerbereit.SelectedIndex = Bin2Dec(myowner.o_stoarage.get_bits(0, 2, 7, 4))
-        cbox_sprechzeit.SelectedIndex = Bin2Dec(myowner.o_stoarage.get_bits(0, 2, 3, 4))
-        cb_geraetepar1.Checked = myowner.o_stoarage.get_bit(0, 4, 0)
-        cb_geraetepar2.Checked = myowner.o_stoarage.get_bit(0, 4, 1)
-        cb_geraetepar3.Checked = myowner.o_stoarage.get_bit(0, 4, 2)
-        cb_geraetepar4.Checked = myowner.o_stoarage.get_bit(0, 4, 3)
-        cb_geraetepar6.Checked = myowner.o_stoarage.get_bit(0, 4, 5)
-        cb_geraetepar7.Checked = myowner.o_stoarage.get_bit(0, 4, 7)
-        Select Case myowner.o_stoarage.get_bits(0, 3, 2, 3)
-            Case "000"
-                cbox_rufton.SelectedIndex = 0
-            Case "001"
-                cbox_rufton.SelectedIndex = 1
-            Case "010"
-                cbox_rufton.SelectedIndex = 2
-            Case "100"
-                cbox_rufton.SelectedIndex = 3
-        End Select
-
         ' tasten is the index of the key count (0 = 1 key); outside the list no key is drawn.
-        If myowner.tasten >= 0 And myowner.tasten < cbox_pds.Items.Count Then
-            cbox_pds.SelectedIndex = myowner.tasten
+        If myowner.tasten >= 0 And myowner.tasten < cbox_pes.Items.Count Then
+            cbox_pes.SelectedIndex = myowner.tasten
         End If
-        draw_pds()
-
-        myowner.o_stoarage.Status = oldstatus
-        myowner.o_stoarage.resistent = False
-        form_main.UpdateTree(False)
-
-        tb_bezeichnung.Text = myowner.bezeichung
-        tb_bemerkung.Text = myowner.bemerkung
     End Sub
 
-    Private Sub dialog_pds_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        myowner.is_visible = False
-    End Sub
-
-    Private Sub dialog_init()
-        cbox_tuerbereit.Items.Add(set_string(371, "unbegrenzt"))
-        cbox_sprechzeit.Items.Add(set_string(371, "unbegrenzt"))
-        For i As Integer = 1 To 15
-            cbox_tuerbereit.Items.Add(i * 8 & set_string(372, " Sec."))
-            cbox_sprechzeit.Items.Add(i * 8 & set_string(372, " Sec."))
-        Next
-
-        'speicheradressen für die klingeltasten (wie PES)
-        speicherklingel(1) = 32
-        speicherklingel(2) = 26
-        speicherklingel(3) = 20
-        speicherklingel(4) = 14
-        speicherklingel(5) = 8
-        speicherklingel(6) = 38
-        speicherklingel(7) = 44
-        speicherklingel(8) = 50
-        speicherklingel(9) = 56
-        speicherklingel(10) = 62
-    End Sub
-
-    Private Sub cbox_pds_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_pds.SelectedIndexChanged
-        For Each o As klingeltaste_pds In klingeltasten
-            o.Dispose()
-        Next
-        klingeltasten.Clear()
-
-        Dim anzahl As Short = cbox_pds.SelectedIndex + 1
+    Protected Overrides Sub tasten_anlegen()
+        Dim anzahl As Short = cbox_pes.SelectedIndex + 1
         ' Keys sit 38 units apart below the speaker field, as on the PDT extension.
         For i As Short = 1 To anzahl
             Dim taste As New klingeltaste_pds(5, 5 + 78 + videomodul + 12 + (i - 1) * 38, speicherklingel(i), Me)
@@ -181,105 +90,18 @@ Public Class dialog_pds
             klingeltasten.Add(taste)
         Next
         h_tasten = anzahl * 38 + 4
-        myowner.tasten = cbox_pds.SelectedIndex
-        draw_pds()
+        myowner.tasten = cbox_pes.SelectedIndex
     End Sub
 
-    Private Sub draw_pds()
-        Dim i As Short = 0
-        Panel1.Height = f * (78 + h_tasten + 10 + videomodul) + 1
-        Panel1.Width = f * (2 + 130 + 1)
-        l_pds.Visible = klingeltasten.Count > 0
-        Dim g As Graphics = Panel1.CreateGraphics()
-        g.Clear(Color.White)
-
-        g.DrawRectangle(mypen, 0, 0, f * 132, f * 5)
-        i += 5
-        g.FillRectangle(Brushes.Black, f * 25, f * i, f * 82, f * videomodul)
-        g.DrawLine(mypen, 0, f * i, 0, f * (i + 78 + videomodul))
-        g.DrawLine(mypen, f * 25, f * i, f * 25, f * (i + 78 + videomodul))
-        g.DrawLine(mypen, f * 107, f * i, f * 107, f * (i + 78 + videomodul))
-        g.DrawLine(mypen, f * 132, f * i, f * 132, f * (i + 78 + videomodul))
-
-        i += (17 + videomodul)
-        For j As Short = 0 To 7
-            g.DrawLine(mypen, f * 25, f * (i + j * 7), f * 107, f * (i + j * 7))
-        Next
-        i += 61
-
-        g.DrawLine(mypen, 0, f * i, 0, f * (i + h_tasten))
-        g.DrawLine(mypen, f * 25, f * i, f * 25, f * (i + h_tasten))
-        g.DrawLine(mypen, f * 107, f * i, f * 107, f * (i + h_tasten))
-        g.DrawLine(mypen, f * 132, f * i, f * 132, f * (i + h_tasten))
+    Protected Overrides Sub trennlinien_zeichnen(ByVal g As Graphics, ByVal i As Short)
         g.DrawLine(mypen, f * 25, f * i, f * 107, f * i)
-
-        i += h_tasten
-        g.DrawRectangle(mypen, 0, f * i, f * 132, f * 5)
     End Sub
 
-    Private Sub dialog_pds_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
-        draw_pds()
-    End Sub
+    Protected Overrides Function hinweis_zeigen() As Boolean
+        Return klingeltasten.Count > 0
+    End Function
 
-    Private Sub cbox_as_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_as.SelectedIndexChanged
-        myowner.o_stoarage.set_bits(0, 0, 6, Dec2Bin(CLng(cbox_as.Text)), 7)
-    End Sub
-    Private Sub cb_as_sperre_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_as_sperre.CheckedChanged
-        myowner.o_stoarage.set_bit(0, 0, 7, cb_as_sperre.Checked)
-        If cb_as_sperre.Checked = False Then
-            cbox_as.SelectedIndex = 0
-            cbox_as.Enabled = False
-        Else
-            cbox_as.Enabled = True
-            If Bin2Dec(myowner.o_stoarage.get_bits(0, 0, 6, 7)) < 64 Then
-                cbox_as.SelectedIndex = Bin2Dec(myowner.o_stoarage.get_bits(0, 0, 6, 7))
-            Else
-                cbox_as.SelectedIndex = 0
-            End If
-        End If
-    End Sub
-    Private Sub cbox_tuerbereit_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_tuerbereit.SelectedIndexChanged
-        myowner.o_stoarage.set_bits(0, 2, 7, Dec2Bin(cbox_tuerbereit.SelectedIndex), 4)
-    End Sub
-    Private Sub cbox_sprechzeit_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_sprechzeit.SelectedIndexChanged
-        myowner.o_stoarage.set_bits(0, 2, 3, Dec2Bin(cbox_sprechzeit.SelectedIndex), 4)
-    End Sub
-    Private Sub cbox_rufton_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_rufton.SelectedIndexChanged
-        Select Case cbox_rufton.SelectedIndex
-            Case 0
-                myowner.o_stoarage.set_bits(0, 3, 2, "000", 3)
-            Case 1
-                myowner.o_stoarage.set_bits(0, 3, 2, "001", 3)
-            Case 2
-                myowner.o_stoarage.set_bits(0, 3, 2, "010", 3)
-            Case 3
-                myowner.o_stoarage.set_bits(0, 3, 2, "100", 3)
-        End Select
-    End Sub
-    Private Sub cb_geraetepar1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_geraetepar1.CheckedChanged
-        myowner.o_stoarage.set_bit(0, 4, 0, cb_geraetepar1.Checked)
-    End Sub
-    Private Sub cb_geraetepar2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_geraetepar2.CheckedChanged
-        myowner.o_stoarage.set_bit(0, 4, 1, cb_geraetepar2.Checked)
-    End Sub
-    Private Sub cb_geraetepar3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_geraetepar3.CheckedChanged
-        myowner.o_stoarage.set_bit(0, 4, 2, cb_geraetepar3.Checked)
-    End Sub
-    Private Sub cb_geraetepar4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_geraetepar4.CheckedChanged
-        myowner.o_stoarage.set_bit(0, 4, 3, cb_geraetepar4.Checked)
-    End Sub
-    Private Sub cb_geraetepar6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_geraetepar6.CheckedChanged
-        myowner.o_stoarage.set_bit(0, 4, 5, cb_geraetepar6.Checked)
-    End Sub
-    Private Sub cb_geraetepar7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_geraetepar7.CheckedChanged
-        myowner.o_stoarage.set_bit(0, 4, 7, cb_geraetepar7.Checked)
-    End Sub
-
-    Private Sub tb_bezeichnung_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_bezeichnung.Leave
-        myowner.bezeichung = tb_bezeichnung.Text
-        form_main.UpdateTree(False)
-    End Sub
-    Private Sub tb_bemerkung_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bemerkung.TextChanged
-        myowner.bemerkung = tb_bemerkung.Text
-    End Sub
+    Protected Overrides Function panelbreite() As Integer
+        Return f * (2 + 130 + 1)
+    End Function
 End Class

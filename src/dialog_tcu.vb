@@ -1,7 +1,8 @@
 Public Class dialog_tcu
     'die matrix die die speicheradressen vorhält. die erste position bleibt in der regel leer
     Private speicherklingel(4, 8) As Short
-    Public myowner As CymeLin.TcuDevice
+    ' A TcuDevice, or a TcuDevice2 in dialog_tcu3: both are reached late-bound.
+    Public myowner As Object
     Private klingeltasten As New Collection
     Public mypen As New Pen(Brushes.Gray, 1)
     Private videomodul As Short = 0
@@ -237,13 +238,19 @@ Public Class dialog_tcu
                     Dim my_x As Short = 24 + x * 5
                     Dim my_y As Short = 21 + i_y * 4
                     Dim my_i As Short = speicherklingel(i_y + 1, x + 5)
-                    Dim dummy As New klingeltaste_tcu(my_x, my_y, my_i, set_string(403, "Taste <") & i_y + 1 & ";" & x + 5 & ">", Me)
+                    Dim dummy As klingeltaste = neue_klingeltaste(my_x, my_y, i_y, x, my_i, set_string(403, "Taste <") & i_y + 1 & ";" & x + 5 & ">")
                     klingeltasten.Add(dummy)
 
                 End If
             Next
         Next
     End Sub
+    ''' <summary>
+    ''' Creates the button at row l_i, column l_j of the matrix; dialog_tcu3 makes its own kind.
+    ''' </summary>
+    Protected Overridable Function neue_klingeltaste(ByVal l_x As Short, ByVal l_y As Short, ByVal l_i As Short, ByVal l_j As Short, ByVal l_i_byte As Short, ByVal thename As String) As klingeltaste
+        Return New klingeltaste_tcu(l_x, l_y, l_i_byte, thename, Me)
+    End Function
     Private Sub dialog_tcu_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         draw_tcu()
 

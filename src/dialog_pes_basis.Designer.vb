@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class dialog_pds
+Partial Class dialog_pes_basis
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -28,7 +28,7 @@ Partial Class dialog_pds
         Me.cb_geraetepar1 = New System.Windows.Forms.CheckBox()
         Me.cbox_rufton = New System.Windows.Forms.ComboBox()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.l_pds = New System.Windows.Forms.Label()
+        Me.l_pes = New System.Windows.Forms.Label()
         Me.cbox_sprechzeit = New System.Windows.Forms.ComboBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.cbox_tuerbereit = New System.Windows.Forms.ComboBox()
@@ -41,7 +41,7 @@ Partial Class dialog_pds
         Me.Label8 = New System.Windows.Forms.Label()
         Me.cbox_as = New CymeLin.as_combobox()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.cbox_pds = New System.Windows.Forms.ComboBox()
+        Me.cbox_pes = New System.Windows.Forms.ComboBox()
         Me.SuspendLayout()
         '
         'Panel1
@@ -131,15 +131,15 @@ Partial Class dialog_pds
         Me.Label4.TabIndex = 35
         Me.Label4.Text = "Quittungstöne:"
         '
-        'l_pds
+        'l_pes
         '
-        Me.l_pds.AutoSize = True
-        Me.l_pds.Location = New System.Drawing.Point(23, 204)
-        Me.l_pds.Name = "l_pds"
-        Me.l_pds.Size = New System.Drawing.Size(264, 13)
-        Me.l_pds.TabIndex = 33
-        Me.l_pds.Text = "Klicken Sie auf die zu programmierende Taste!!"
-        Me.l_pds.Visible = False
+        Me.l_pes.AutoSize = True
+        Me.l_pes.Location = New System.Drawing.Point(23, 204)
+        Me.l_pes.Name = "l_pes"
+        Me.l_pes.Size = New System.Drawing.Size(264, 13)
+        Me.l_pes.TabIndex = 33
+        Me.l_pes.Text = "Klicken Sie auf die zu programmierende Taste!!"
+        Me.l_pes.Visible = False
         '
         'cbox_sprechzeit
         '
@@ -250,24 +250,24 @@ Partial Class dialog_pds
         Me.Label5.TabIndex = 67
         Me.Label5.Text = "Tastenanzahl wählen"
         '
-        'cbox_pds
+        'cbox_pes
         '
-        Me.cbox_pds.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cbox_pds.FormattingEnabled = True
-        Me.cbox_pds.Items.AddRange(New Object() {"1 Tasten", "2 Tasten", "3 Tasten", "4 Tasten", "5 Tasten", "6 Tasten", "7 Tasten", "8 Tasten", "9 Tasten", "10 Tasten"})
-        Me.cbox_pds.Location = New System.Drawing.Point(148, 173)
-        Me.cbox_pds.Name = "cbox_pds"
-        Me.cbox_pds.Size = New System.Drawing.Size(121, 21)
-        Me.cbox_pds.TabIndex = 66
+        Me.cbox_pes.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbox_pes.FormattingEnabled = True
+        Me.cbox_pes.Items.AddRange(New Object() {"1 Tasten", "2 Tasten", "3 Tasten", "4 Tasten", "5 Tasten", "6 Tasten", "7 Tasten", "8 Tasten", "9 Tasten", "10 Tasten"})
+        Me.cbox_pes.Location = New System.Drawing.Point(148, 173)
+        Me.cbox_pes.Name = "cbox_pes"
+        Me.cbox_pes.Size = New System.Drawing.Size(121, 21)
+        Me.cbox_pes.TabIndex = 66
         '
-        'dialog_pds
+        'dialog_pes_basis
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(601, 560)
         Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me.cbox_pds)
+        Me.Controls.Add(Me.cbox_pes)
         Me.Controls.Add(Me.tb_bemerkung)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.tb_bezeichnung)
@@ -282,7 +282,7 @@ Partial Class dialog_pds
         Me.Controls.Add(Me.cb_geraetepar1)
         Me.Controls.Add(Me.cbox_rufton)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.l_pds)
+        Me.Controls.Add(Me.l_pes)
         Me.Controls.Add(Me.cbox_sprechzeit)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.cbox_tuerbereit)
@@ -292,10 +292,10 @@ Partial Class dialog_pds
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "dialog_pds"
+        Me.Name = "dialog_pes_basis"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "dialog_pds"
+        Me.Text = "dialog_pes_basis"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -310,7 +310,7 @@ Partial Class dialog_pds
     Friend WithEvents cb_geraetepar1 As System.Windows.Forms.CheckBox
     Friend WithEvents cbox_rufton As System.Windows.Forms.ComboBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents l_pds As System.Windows.Forms.Label
+    Friend WithEvents l_pes As System.Windows.Forms.Label
     Friend WithEvents cbox_sprechzeit As System.Windows.Forms.ComboBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents cbox_tuerbereit As System.Windows.Forms.ComboBox
@@ -322,5 +322,5 @@ Partial Class dialog_pds
     Friend WithEvents tb_bemerkung As System.Windows.Forms.RichTextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents cbox_pds As System.Windows.Forms.ComboBox
+    Friend WithEvents cbox_pes As System.Windows.Forms.ComboBox
 End Class
