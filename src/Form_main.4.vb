@@ -289,6 +289,9 @@ Partial Public Class form_main
             ' load.
             My.Settings.Save()
             Application.Restart()
+            ' Under Mono, Restart closes every form but the hidden StartInfo's loop keeps waiting,
+            ' so the old process would stay; once the forms are gone it is ended here.
+            If IsDisposed Then End
         End If
     End Sub
 
@@ -298,6 +301,7 @@ Partial Public Class form_main
             My.Settings.lang = "en"
             My.Settings.Save()
             Application.Restart()
+            If IsDisposed Then End
         End If
     End Sub
 

@@ -227,6 +227,7 @@ Partial Public Class form_main
             ' Saved before the restart so the new process starts with the user language.
             My.Settings.Save()
             Application.Restart()
+            If IsDisposed Then End
         End If
     End Sub
 
