@@ -136,7 +136,7 @@ Public Class FVU_dev
     '##### As_combobox2_SelectedIndexChanged  ##############################################################
     Private Sub As_combobox2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles As_combobox2.SelectedIndexChanged
         myowner.kameranames(TextBox2.Tag, 2) = As_combobox2.SelectedIndex
-        If As_combobox2.SelectedIndex = As_combobox2.Items.Count - 2 Then
+        If As_combobox2.SelectedIndex = As_combobox2.Items.Count - 1 Then
             ASwasChaged(TextBox2.Text, 255)
         Else
             ASwasChaged(TextBox2.Text, As_combobox2.SelectedIndex)
@@ -147,7 +147,7 @@ Public Class FVU_dev
     '##### As_combobox3_SelectedIndexChanged  ##############################################################
     Private Sub As_combobox3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles As_combobox3.SelectedIndexChanged
         myowner.kameranames(TextBox3.Tag, 2) = As_combobox3.SelectedIndex
-        If As_combobox3.SelectedIndex = As_combobox3.Items.Count - 3 Then
+        If As_combobox3.SelectedIndex = As_combobox3.Items.Count - 1 Then
             ASwasChaged(TextBox3.Text, 255)
         Else
             ASwasChaged(TextBox3.Text, As_combobox3.SelectedIndex)
@@ -157,14 +157,25 @@ Public Class FVU_dev
     '##### As_combobox4_SelectedIndexChanged  ##############################################################
     Private Sub As_combobox4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles As_combobox4.SelectedIndexChanged
         myowner.kameranames(TextBox4.Tag, 2) = As_combobox4.SelectedIndex
-        If As_combobox4.SelectedIndex = As_combobox4.Items.Count - 4 Then
+        If As_combobox4.SelectedIndex = As_combobox4.Items.Count - 1 Then
             ASwasChaged(TextBox4.Text, 255)
         Else
             ASwasChaged(TextBox4.Text, As_combobox4.SelectedIndex)
         End If
     End Sub
 
+    ''' <summary>
+    ''' A camera's AS changed (255 = deactivated): the dialog's step labels that show this camera
+    ''' (stepcontrols, Tag = camera row) show its name and new AS. While init runs, the dialog is
+    ''' not yet known and fills them itself afterwards.
+    ''' </summary>
     Private Sub ASwasChaged(ByVal aktkameraname As String, ByVal newbyte As Byte)
+        If mywindow Is Nothing Then Exit Sub
+        For Each l As Label In mywindow.stepcontrols
+            If myowner.kameranames(l.Tag, 1) = aktkameraname Then
+                l.Text = aktkameraname & Environment.NewLine & If(newbyte = 255, set_string(791, "deactivated"), "AS " & newbyte)
+            End If
+        Next
     End Sub
 
 End Class

@@ -147,6 +147,41 @@ Partial Public Class dialog_fvu1401
             dev.init(i, Me)
             mydevices(i) = dev
         Next
+
+        ' The rest of the 48-byte image: units 0 to 3 hold bytes 0 to 15 (FVU_dev), this dialog
+        ' shows no unit above 3, and its own settings sit in byte 16 (one bit per check box), 17
+        ' to 19 (control functions), 20 (stepping interval), 24 to 27 (cameras switched directly)
+        ' and 32 to 47 (their protocols, 4 bytes each; an X is kept as the nibble F).
+        Dim s As eeprom = myowner.o_stoarage
+        cb_steporder.Checked = s.get_bit(0, "16", 0)
+        cb_stepping.Checked = s.get_bit(0, "16", 1)
+        cb_automaticstepping.Checked = s.get_bit(0, "16", 2)
+        cb_switching.Checked = s.get_bit(0, "16", 3)
+        cb_stepping_tuerbereitschaft.Checked = s.get_bit(0, "16", 4)
+        cb_qinfo.Checked = s.get_bit(0, "16", 5)
+        cb_steppingsprechen.Checked = s.get_bit(0, "16", 6)
+        stfkt_stepping.load_my_address(0, 17, s)
+        stfkt_akt_AS.load_my_address(0, 18, s)
+        stfkt_stepping_reverse.load_my_address(0, 19, s)
+        cbox_zeitintervall.InitializeItems(1, 60, " sec.", -1, False)
+        cbox_zeitintervall.load_my_address(0, 20, s)
+        Dim direkt() As as_combobox = {As_Kameradirekt1, As_Kameradirekt2, As_Kameradirekt3, As_Kameradirekt4}
+        Dim protokoll() As TextBox = {tb_direktprotokoll1, tb_direktprotokoll2, tb_direktprotokoll3, tb_direktprotokoll4}
+        For i As Integer = 0 To 3
+            direkt(i).InitializeItems(0, 63, "", 0, True)
+            direkt(i).load_my_address(0, 24 + i, s)
+            protokoll(i).Text = s.get_byte_hex(0, 32 + 4 * i) & s.get_byte_hex(0, 33 + 4 * i) & s.get_byte_hex(0, 34 + 4 * i) & s.get_byte_hex(0, 35 + 4 * i)
+        Next
+
+        ' The global step order shows the master's four cameras by name and AS (Tag = camera row);
+        ' FVU_dev.ASwasChaged keeps them up to date.
+        stepcontrols = New Collection
+        Dim kname() As Label = {L_Kname1, L_Kname2, L_Kname3, L_Kname4}
+        For i As Integer = 0 To 3
+            kname(i).Tag = i
+            kname(i).Text = myowner.kameranames(i, 1) & Environment.NewLine & If(CInt(myowner.kameranames(i, 2)) = 64, set_string(791, "deactivated"), "AS " & myowner.kameranames(i, 2))
+            stepcontrols.Add(kname(i))
+        Next
         myowner.o_stoarage.Status = puffer
         myowner.o_stoarage.resistent = False
 
@@ -176,6 +211,23 @@ Partial Public Class dialog_fvu1401
 
     Private Sub tb_bemerkung_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bemerkung.TextChanged
         myowner.bemerkung = tb_bemerkung.Text
+    End Sub
+
+    Private Sub cb_parameter_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_steporder.CheckedChanged, cb_stepping.CheckedChanged, cb_automaticstepping.CheckedChanged, cb_switching.CheckedChanged, cb_stepping_tuerbereitschaft.CheckedChanged, cb_qinfo.CheckedChanged, cb_steppingsprechen.CheckedChanged
+        Dim boxen() As CheckBox = {cb_steporder, cb_stepping, cb_automaticstepping, cb_switching, cb_stepping_tuerbereitschaft, cb_qinfo, cb_steppingsprechen}
+        myowner.o_stoarage.set_bit(0, "16", Array.IndexOf(boxen, sender), CType(sender, CheckBox).Checked)
+        ' The interval only applies to automatic stepping.
+        cbox_zeitintervall.Enabled = cb_automaticstepping.Checked
+        l_zeitintervall.Enabled = cb_automaticstepping.Checked
+    End Sub
+
+    Private Sub tb_direktprotokoll_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_direktprotokoll1.TextChanged, tb_direktprotokoll2.TextChanged, tb_direktprotokoll3.TextChanged, tb_direktprotokoll4.TextChanged
+        ' A protocol is stored once all 8 digits are there (Tag = row).
+        Dim t As String = CType(sender, TextBox).Text.ToUpper().Replace("X", "F")
+        If t.Length <> 8 Then Exit Sub
+        For i As Integer = 0 To 3
+            myowner.o_stoarage.set_byte(0, 32 + 4 * CInt(CType(sender, TextBox).Tag) + i, Val("&H" & t.Substring(2 * i, 2)), True)
+        Next
     End Sub
 
     Private Sub dialog_fvu1401_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

@@ -7,7 +7,7 @@ bus_ordner="$bus_wurzel/tests/CymeLin.Tests/bin/Debug/net48"
 dotnet build "$bus_wurzel/stubs/busstub/busstub.vbproj" -c Release -nologo -v q
 gcc -shared -fPIC -o "$bus_wurzel/stubs/ptyioctl.so" "$bus_wurzel/stubs/ptyioctl.c" -ldl
 bus_preload="$bus_wurzel/stubs/ptyioctl.so"
-( cd "$bus_ordner" && rm -f COM1 bus busgeraete.txt.store busstub.log
+( cd "$bus_ordner" && rm -f COM1 bus busgeraete.txt.store busstub.log COM14 leser14
   # Devices for OnlineTests.vb (format: stubs/busstub/devices.txt). 4661..4664 start from
   # bvs30_test.eep, a BVS30 page 0 whose bytes differ from the default file.
   cat > busgeraete.txt <<'EOF'
@@ -19,7 +19,13 @@ PSI 74565 21 00
 4664 4 008 1 123 0 0:bvs30_test.eep
 4665 4 008 1 123 0 0:bvs30_test.eep
 6699 1 420 1 204 0
+14001 6 880 1 105 0 0:fvu14.txt
+14002 7 400 1 105 0
+14003 B 180 1 105 0-8 0:tleser14.txt keys=12345678,00ABCDEF
 EOF
+  # ControllerTests.vb: FVU1401 image (camera AS, parameters, direct switching) and key reader page 0.
+  printf '0000:85 86 00 87 00 00 00 00\n0008:00 00 00 00 00 00 00 00\n0010:22 0C 00 00 05 00 00 00\n0018:8A 00 00 00 00 00 00 00\n0020:61 8F 00 FF 00 00 00 00\n0028:00 00 00 00 00 00 00 00\n' > fvu14.txt
+  printf '0000:00 05 03 00 00 00 00 00\n' > tleser14.txt
   printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep )
 socat pty,raw,echo=0,link="$bus_ordner/COM1" pty,raw,echo=0,link="$bus_ordner/bus" &
 bus_socat=$!

@@ -3,6 +3,8 @@
 set -euo pipefail
 cd "$(dirname "$0")/.."
 dotnet build tests/CymeLin.Tests/CymeLin.Tests.vbproj -nologo -v q
+# The camera stand-in, which ControllerTests.vb starts on 127.0.0.1:18014.
+dotnet build stubs/camstub/camstub.vbproj -c Release -nologo -v q
 source tests/bus.sh
 runner="$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 export MONO_IOMAP=all MONO_REGISTRY_PATH="$(mktemp -d)" LD_PRELOAD="$bus_preload"

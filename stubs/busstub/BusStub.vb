@@ -26,6 +26,7 @@
 '   " 88C0" -> "%" + per-position (address mod 4) XOR of all bytes written to the device since the
 '              last " 5100" or the selection of another device (all pages and retries count)
 '   " 5100" -> "%1", deselects          " 8800" -> "$8801"     " 8880" -> "$8881"
+'   " A1" + AS -> the key reader with that AS address presents its next key (see Key reader below)
 '   Anything else (SMS words, alarm test, programming mode, camera, key test) gets no answer.
 Imports System.IO
 Imports System.Text
@@ -42,6 +43,7 @@ Module BusStub
         Public Fw As String
         Public Pages As New HashSet(Of Integer)
         Public Eep As New Dictionary(Of Integer, String)
+        Public Keys As New List(Of String), KeyNext As Integer   ' key reader: keys=... in the list
     End Class
 
     Dim geraete As New List(Of Geraet)
@@ -62,6 +64,8 @@ Module BusStub
         LoadDevices(devFile)
         LoadStore()
         port = New FileStream(portName, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+        Dim leser As New Thread(AddressOf KeyReaders) With {.IsBackground = True}
+        leser.Start()
         Console.WriteLine("busstub: " & geraete.Count & " devices, listening on " & portName)
 
         Dim frame As StringBuilder = Nothing
@@ -79,7 +83,9 @@ Module BusStub
                     Case 4
                         If frame IsNot Nothing Then
                             Try
-                                Answer(frame.ToString())
+                                SyncLock geraete
+                                    Answer(frame.ToString())
+                                End SyncLock
                             Catch ex As Exception
                                 Console.WriteLine("   (ignored: " & ex.Message & ")")
                             End Try
@@ -94,6 +100,8 @@ Module BusStub
 
     Sub Answer(r As String)
         Console.WriteLine("<- " & r)
+        lastReceived = Now
+        If KeyAck(r) Then Return
         If r = "(01" Then
             Send("#")
         ElseIf r = ".3F" Then
@@ -177,8 +185,10 @@ Module BusStub
         Thread.Sleep(25)
         Console.WriteLine("-> " & payload)
         Dim b As Byte() = Encoding.ASCII.GetBytes(Chr(1) & payload & Chr(4))
-        port.Write(b, 0, b.Length)
-        port.Flush()
+        SyncLock port
+            port.Write(b, 0, b.Length)
+            port.Flush()
+        End SyncLock
     End Sub
 
     Function Hex5(n As Integer) As String
@@ -242,7 +252,9 @@ Module BusStub
                 Dim pages As String = "0-22,80-89"
                 For k As Integer = 5 To f.Count - 1
                     Dim colon As Integer = f(k).IndexOf(":"c)
-                    If colon > 0 Then
+                    If f(k).StartsWith("keys=") Then
+                        d.Keys.AddRange(f(k).Substring(5).ToUpper().Split(","c))
+                    ElseIf colon > 0 Then
                         Dim eep As String = f(k).Substring(colon + 1).Replace("\"c, "/"c)
                         d.Eep(Convert.ToInt32(f(k).Substring(0, colon), 16)) = Path.Combine(folder, eep)
                     Else
@@ -285,5 +297,52 @@ Module BusStub
         If File.Exists(storeFile) Then File.Delete(storeFile)
         File.Move(storeFile & ".tmp", storeFile)
     End Sub
+
+    ' ---- Key reader (tLeser family B; dialog_read_keym, form_main auswerten/ToKeylist) ----
+    ' A device listed with keys=K1,K2,... (8 hex digits each, as dialog_read_keym lists them) is a
+    ' reader that has those keys held to it. Only while its programming lock (page 0, byte 5, bit 0,
+    ' as dialog_tLeser_M keeps it) is set does it report them, one at a time, in two frames:
+    ' "$A0" + AS + the key's last two bytes in reverse order, then "%" + its first two bytes in
+    ' reverse order + "0000", where AS is its AS address (page 0 byte 1, two hex digits): key
+    ' 12345678 goes as "$A0AS7856" and "%34120000" (ToKeylist turns the byte order back). The
+    ' program answers " A1" + AS; then the next key follows. The first key, or one not answered,
+    ' is presented when the bus has been quiet for 2 s, at most every 5 s. After the last answered
+    ' key the reader stays quiet until the stand-in is started again.
+    Dim lastReceived As Date = Now, lastPresented As Date
+
+    Sub KeyReaders()
+        Do
+            Thread.Sleep(200)
+            SyncLock geraete
+                If (Now - lastReceived).TotalSeconds >= 2 AndAlso (Now - lastPresented).TotalSeconds >= 5 Then
+                    For Each d As Geraet In geraete
+                        If PresentKey(d) Then Exit For
+                    Next
+                End If
+            End SyncLock
+        Loop
+    End Sub
+
+    Function KeyAck(r As String) As Boolean
+        If Not (r.Length = 5 AndAlso r.StartsWith(" A1")) Then Return False
+        For Each d As Geraet In geraete
+            If d.KeyNext < d.Keys.Count AndAlso GetPage(d, 0)(1).ToString("X2") = r.Substring(3, 2) Then
+                d.KeyNext += 1
+                Thread.Sleep(300)
+                PresentKey(d)
+                Return True
+            End If
+        Next
+        Return True
+    End Function
+
+    Function PresentKey(d As Geraet) As Boolean
+        If d.KeyNext >= d.Keys.Count OrElse (GetPage(d, 0)(5) And 1) = 0 Then Return False
+        Dim k As String = d.Keys(d.KeyNext).PadLeft(8, "0"c)
+        Send("$A0" & GetPage(d, 0)(1).ToString("X2") & k.Substring(6, 2) & k.Substring(4, 2))
+        Send("%" & k.Substring(2, 2) & k.Substring(0, 2) & "0000")
+        lastPresented = Now
+        Return True
+    End Function
 
 End Module
