@@ -106,6 +106,31 @@ Partial Public Class dialog_ami11200
         If myowner.y_position > 0 And myowner.y_position < 17 Then
             comb_zeile.SelectedIndex = myowner.y_position - 1
         End If
+        ' Byte 2 is the relay time in seconds, the list index: 0 is "deaktiviert".
+        cb_rdauer.Items.Clear()
+        cb_rdauer.Items.Add(set_string(791, "deaktiviert"))
+        For i As Integer = 1 To 255
+            cb_rdauer.Items.Add(i & " Sec.")
+        Next
+        cb_rdauer.SelectedIndex = myowner.o_stoarage.get_byte(0, 2)
+        ' Flags as the reader of the same family keeps them: byte 5 bits 0 (programming lock),
+        ' 5 (door relay), 6 (programming mode), 7 (acoustic signal); byte 6 bits 0 (light
+        ' protocol), 1 (error display), 2 (keypad module), 7 (central mode).
+        cb_Programmiersperre.Checked = myowner.o_stoarage.get_bit(0, 5, 0)
+        cb_VerzoegerungTOE.Checked = myowner.o_stoarage.get_bit(0, 5, 5)
+        cb_ProgrammiermodNurSteuerg.Checked = myowner.o_stoarage.get_bit(0, 5, 6)
+        cb_akkustischesKeypressSignal.Checked = myowner.o_stoarage.get_bit(0, 5, 7)
+        cb_LichtNachKeypress.Checked = myowner.o_stoarage.get_bit(0, 6, 0)
+        cb_FehleranzeigeEin.Checked = myowner.o_stoarage.get_bit(0, 6, 1)
+        cb_TastaturmodulEin.Checked = myowner.o_stoarage.get_bit(0, 6, 2)
+        cb_zentral.Checked = myowner.o_stoarage.get_bit(0, 6, 7)
+        ' Code row n is the 8-byte record at 32 + (n - 1) * 8: the code in its first 4 bytes, the
+        ' function and relay byte after them. The records end where byte 192 begins.
+        Dim reihen() As AmiUserControl = {UC_Ami112001, UC_Ami112002, UC_Ami112003, UC_Ami112004, UC_Ami112005, UC_Ami112006, UC_Ami112007, UC_Ami112008, UC_Ami112009, UC_Ami1120010,
+            UC_Ami1120011, UC_Ami1120012, UC_Ami1120013, UC_Ami1120014, UC_Ami1120015, UC_Ami1120016, UC_Ami1120017, UC_Ami1120018, UC_Ami1120019, UC_Ami1120020}
+        For n As Integer = 1 To 20
+            reihen(n - 1).load_my_address(n, 0, 32 + (n - 1) * 8, myowner, 4)
+        Next
         myowner.o_stoarage.Status = puffer
         myowner.o_stoarage.resistent = False
 
@@ -132,6 +157,44 @@ Partial Public Class dialog_ami11200
 
     Private Sub tb_bemerkung_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bemerkung.TextChanged
         myowner.bemerkung = tb_bemerkung.Text
+    End Sub
+
+    ' cbox_as writes byte 1 itself (as_combobox.load_my_address in Load).
+
+    Private Sub cb_rdauer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_rdauer.SelectedIndexChanged
+        myowner.o_stoarage.set_byte(0, 2, cb_rdauer.SelectedIndex, True)
+    End Sub
+
+    Private Sub cb_Programmiersperre_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_Programmiersperre.CheckedChanged
+        myowner.o_stoarage.set_bit(0, 5, 0, cb_Programmiersperre.Checked)
+    End Sub
+
+    Private Sub cb_VerzoegerungTOE_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_VerzoegerungTOE.CheckedChanged
+        myowner.o_stoarage.set_bit(0, 5, 5, cb_VerzoegerungTOE.Checked)
+    End Sub
+
+    Private Sub cb_ProgrammiermodNurSteuerg_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_ProgrammiermodNurSteuerg.CheckedChanged
+        myowner.o_stoarage.set_bit(0, 5, 6, cb_ProgrammiermodNurSteuerg.Checked)
+    End Sub
+
+    Private Sub cb_akkustischesKeypressSignal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_akkustischesKeypressSignal.CheckedChanged
+        myowner.o_stoarage.set_bit(0, 5, 7, cb_akkustischesKeypressSignal.Checked)
+    End Sub
+
+    Private Sub cb_LichtNachKeypress_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_LichtNachKeypress.CheckedChanged
+        myowner.o_stoarage.set_bit(0, 6, 0, cb_LichtNachKeypress.Checked)
+    End Sub
+
+    Private Sub cb_FehleranzeigeEin_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_FehleranzeigeEin.CheckedChanged
+        myowner.o_stoarage.set_bit(0, 6, 1, cb_FehleranzeigeEin.Checked)
+    End Sub
+
+    Private Sub cb_TastaturmodulEin_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_TastaturmodulEin.CheckedChanged
+        myowner.o_stoarage.set_bit(0, 6, 2, cb_TastaturmodulEin.Checked)
+    End Sub
+
+    Private Sub cb_zentral_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_zentral.CheckedChanged
+        myowner.o_stoarage.set_bit(0, 6, 7, cb_zentral.Checked)
     End Sub
 
     Private Sub comb_spalte_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comb_spalte.SelectedIndexChanged

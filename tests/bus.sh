@@ -9,7 +9,8 @@ gcc -shared -fPIC -o "$bus_wurzel/stubs/ptyioctl.so" "$bus_wurzel/stubs/ptyioctl
 bus_preload="$bus_wurzel/stubs/ptyioctl.so"
 ( cd "$bus_ordner" && rm -f COM1 bus busgeraete.txt.store busstub.log
   # Devices for OnlineTests.vb (format: stubs/busstub/devices.txt). 4661..4664 start from
-  # bvs30_test.eep, a BVS30 page 0 whose bytes differ from the default file.
+  # bvs30_test.eep, a BVS30 page 0 whose bytes differ from the default file. 12001 is an AMI11200
+  # (category 4, which the search tests don't count) for trying dialog_ami11200 online.
   cat > busgeraete.txt <<'EOF'
 PSI 74565 21 00
 4660 4 008 1 123 0 "0:OBDAVIO Geraete/BVS30/BVS30.eep"
@@ -19,6 +20,7 @@ PSI 74565 21 00
 4664 4 008 1 123 0 0:bvs30_test.eep
 4665 4 008 1 123 0 0:bvs30_test.eep
 6699 1 420 1 204 0
+12001 B D04 1 100 0 "0:OBDAVIO Geraete/AMI/AMI11200/ami11200.eep"
 EOF
   printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep )
 socat pty,raw,echo=0,link="$bus_ordner/COM1" pty,raw,echo=0,link="$bus_ordner/bus" &
