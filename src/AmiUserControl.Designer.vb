@@ -60,7 +60,7 @@ Partial Class AmiUserControl
         'AmiUserControl
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.Controls.Add(Me.l_nr)
         Me.Controls.Add(Me.cb_funktion)
         Me.Controls.Add(Me.tb_code)
