@@ -9,7 +9,8 @@ gcc -shared -fPIC -o "$bus_wurzel/stubs/ptyioctl.so" "$bus_wurzel/stubs/ptyioctl
 bus_preload="$bus_wurzel/stubs/ptyioctl.so"
 ( cd "$bus_ordner" && rm -f COM1 bus busgeraete.txt.store busstub.log COM14 leser14
   # Devices for OnlineTests.vb (format: stubs/busstub/devices.txt). 4661..4664 start from
-  # bvs30_test.eep, a BVS30 page 0 whose bytes differ from the default file.
+  # bvs30_test.eep, a BVS30 page 0 whose bytes differ from the default file. 12001 is an AMI11200
+  # (category 4, which the search tests don't count) for trying dialog_ami11200 online.
   cat > busgeraete.txt <<'EOF'
 PSI 74565 21 00
 4660 4 008 1 123 0 "0:OBDAVIO Geraete/BVS30/BVS30.eep"
@@ -22,6 +23,7 @@ PSI 74565 21 00
 14001 6 880 1 105 0 0:fvu14.txt
 14002 7 400 1 105 0
 14003 B 180 1 105 0-8 0:tleser14.txt keys=12345678,00ABCDEF
+12001 B D04 1 100 0 "0:OBDAVIO Geraete/AMI/AMI11200/ami11200.eep"
 EOF
   # ControllerTests.vb: FVU1401 image (camera AS, parameters, direct switching) and key reader page 0.
   printf '0000:85 86 00 87 00 00 00 00\n0008:00 00 00 00 00 00 00 00\n0010:22 0C 00 00 05 00 00 00\n0018:8A 00 00 00 00 00 00 00\n0020:61 8F 00 FF 00 00 00 00\n0028:00 00 00 00 00 00 00 00\n' > fvu14.txt
