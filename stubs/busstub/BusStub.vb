@@ -26,7 +26,10 @@
 '   " 88C0" -> "%" + per-position (address mod 4) XOR of all bytes written to the device since the
 '              last " 5100" or the selection of another device (all pages and retries count)
 '   " 5100" -> "%1", deselects          " 8800" -> "$8801"     " 8880" -> "$8881"
-'   Anything else (SMS words, alarm test, programming mode, camera, key test) gets no answer.
+'   " 5" + S + "C1" (DCS module search) -> " 0C" + B + slot + "0" + FFF for each module of the
+'              device's "module:" field (B = C, D, E for 1, 2, 3 keys; slot 0..3; FFF its firmware)
+'   " 6" + S + "CC" (key test) -> "%1", and a second later " 680" + the "taste:" field + "CC"
+'   Anything else (SMS words, alarm test, programming mode, camera) gets no answer.
 Imports System.IO
 Imports System.Text
 Imports System.Threading
@@ -42,6 +45,7 @@ Module BusStub
         Public Fw As String
         Public Pages As New HashSet(Of Integer)
         Public Eep As New Dictionary(Of Integer, String)
+        Public Modules As String = "", Taste As String = ""   ' keys per DCS module slot; key pressed in the key test
     End Class
 
     Dim geraete As New List(Of Geraet)
@@ -144,6 +148,19 @@ Module BusStub
             Send("%1")
         ElseIf r = " 88C0" Then
             If selDev IsNot Nothing Then Send("%" & csum(0).ToString("X2") & csum(1).ToString("X2") & csum(2).ToString("X2") & csum(3).ToString("X2"))
+        ElseIf r.Length = 9 AndAlso ((r.StartsWith(" 5") AndAlso r.EndsWith("C1")) OrElse (r.StartsWith(" 6") AndAlso r.EndsWith("CC"))) Then
+            Dim d As Geraet = Find(r.Substring(2, 5))
+            If d Is Nothing Then Return
+            If r.StartsWith(" 5") Then
+                For slot As Integer = 0 To d.Modules.Length - 1
+                    If d.Modules(slot) <> "0"c Then Send(" 0C" & Hex(11 + Val(d.Modules(slot))) & slot & "0" & d.Fw)
+                Next
+            Else
+                Send("%1")
+                If d.Taste = "" Then Return
+                Thread.Sleep(1000)
+                Send(" 680" & d.Taste & "CC")
+            End If
         ElseIf r = " 8800" Then
             Send("$8801")
         ElseIf r = " 8880" Then
@@ -242,7 +259,11 @@ Module BusStub
                 Dim pages As String = "0-22,80-89"
                 For k As Integer = 5 To f.Count - 1
                     Dim colon As Integer = f(k).IndexOf(":"c)
-                    If colon > 0 Then
+                    If f(k).StartsWith("module:") Then
+                        d.Modules = f(k).Substring(7)
+                    ElseIf f(k).StartsWith("taste:") Then
+                        d.Taste = f(k).Substring(6)
+                    ElseIf colon > 0 Then
                         Dim eep As String = f(k).Substring(colon + 1).Replace("\"c, "/"c)
                         d.Eep(Convert.ToInt32(f(k).Substring(0, colon), 16)) = Path.Combine(folder, eep)
                     Else
