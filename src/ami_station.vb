@@ -6,9 +6,9 @@ Public Class ami_station
     Public zeilen As Byte
     Public as_address As Byte = 0
     ''' <summary>
-    ''' Not serialized, so it is Nothing after loading. show_me rebuilds it.
+    ''' Not serialized: Nothing in a new station and after loading, until show_me collects it.
     ''' </summary>
-    <NonSerialized()> Public mymodule As New Collection
+    <NonSerialized()> Public mymodule As Collection
 
 
     ''' <summary>
@@ -28,12 +28,12 @@ Public Class ami_station
 
     Public Overrides Function show_me() As Boolean
         Dim myfensterneu As New dialog_ami_station
-        ' Collects modules with this station's address whose positions are neither 0 nor 255. The
-        ' key is "columnxrow", and Collection.Add throws on a duplicate key.
+        ' Collects read modules with this station's address whose positions are neither 0 nor 255.
+        ' The key is "columnxrow", and Collection.Add throws on a duplicate key.
         If mymodule Is Nothing Then
             mymodule = New Collection
             For Each dev As obdavio_device In myprojekt.geraeteliste
-                If TypeOf dev Is ami_modul Then
+                If TypeOf dev Is ami_modul AndAlso dev.o_stoarage.selected Then
                     Dim amimod As ami_modul = dev
                     If amimod.as_address = Me.as_address Then
                         If amimod.y_position <> 0 And amimod.y_position <> 255 And amimod.x_position <> 0 And amimod.x_position <> 255 Then
