@@ -9,7 +9,8 @@ gcc -shared -fPIC -o "$bus_wurzel/stubs/ptyioctl.so" "$bus_wurzel/stubs/ptyioctl
 bus_preload="$bus_wurzel/stubs/ptyioctl.so"
 ( cd "$bus_ordner" && rm -f COM1 bus busgeraete.txt.store busstub.log
   # Devices for OnlineTests.vb (format: stubs/busstub/devices.txt). 4661..4664 start from
-  # bvs30_test.eep, a BVS30 page 0 whose bytes differ from the default file.
+  # bvs30_test.eep, a BVS30 page 0 whose bytes differ from the default file. 11001.. for
+  # ModuleTests.vb: a TCU3 (key 1;5 in the key test), a DCS with modules of 2 and 1 keys, an AMI1010x.
   cat > busgeraete.txt <<'EOF'
 PSI 74565 21 00
 4660 4 008 1 123 0 "0:OBDAVIO Geraete/BVS30/BVS30.eep"
@@ -19,8 +20,12 @@ PSI 74565 21 00
 4664 4 008 1 123 0 0:bvs30_test.eep
 4665 4 008 1 123 0 0:bvs30_test.eep
 6699 1 420 1 204 0
+11001 2 C02 1 123 0-2 taste:1;5
+11003 2 C80 1 123 0 module:21
+11007 2 101 1 304 0 0:ami1010x_test.eep
 EOF
-  printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep )
+  printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep
+  printf '0000:00 00 00 00 00 00 00 00\n' > ami1010x_test.eep )
 socat pty,raw,echo=0,link="$bus_ordner/COM1" pty,raw,echo=0,link="$bus_ordner/bus" &
 bus_socat=$!
 for _ in $(seq 50); do [ -e "$bus_ordner/bus" ] && break; sleep 0.1; done

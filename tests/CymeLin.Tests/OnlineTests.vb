@@ -13,7 +13,7 @@ Public Class OnlineTests
     ''' <summary>
     ''' Runs Application.DoEvents until bedingung holds or sekunden have passed.
     ''' </summary>
-    Private Shared Function Warten(ByVal bedingung As Func(Of Boolean), Optional ByVal sekunden As Integer = 10) As Boolean
+    Friend Shared Function Warten(ByVal bedingung As Func(Of Boolean), Optional ByVal sekunden As Integer = 10) As Boolean
         Dim ende As Date = Now.AddSeconds(sekunden)
         Do Until bedingung()
             If Now > ende Then Return False
@@ -27,7 +27,7 @@ Public Class OnlineTests
     ''' Shows form_main online on COM1 with one new project holding the given bus devices,
     ''' identified by the program (UpdateTree with identification).
     ''' </summary>
-    Private Shared Function Hauptfenster(ByVal ParamArray seriennummern() As String) As form_main
+    Friend Shared Function Hauptfenster(ByVal ParamArray seriennummern() As String) As form_main
         Dim f As form_main = MyProject.Forms.form_main
         f.fixcomport = "COM1"
         If Not f.Visible Then
@@ -49,7 +49,7 @@ Public Class OnlineTests
     ''' <summary>
     ''' Closes form_main without the question about saving projects.
     ''' </summary>
-    Private Shared Sub Schliessen(ByVal f As form_main)
+    Friend Shared Sub Schliessen(ByVal f As form_main)
         f.o_projektliste.Clear()
         f.Close()
     End Sub
