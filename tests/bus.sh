@@ -11,6 +11,7 @@ bus_preload="$bus_wurzel/stubs/ptyioctl.so"
   # Devices for OnlineTests.vb (format: stubs/busstub/devices.txt). 4661..4664 start from
   # bvs30_test.eep, a BVS30 page 0 whose bytes differ from the default file. 12001 is an AMI11200
   # (category 4, which the search tests don't count) for trying dialog_ami11200 online.
+  # 11001.. for ModuleTests.vb: a TCU3 (key 1;5 in the key test), a DCS with modules of 2 and 1 keys, an AMI1010x.
   cat > busgeraete.txt <<'EOF'
 PSI 74565 21 00
 4660 4 008 1 123 0 "0:OBDAVIO Geraete/BVS30/BVS30.eep"
@@ -24,11 +25,15 @@ PSI 74565 21 00
 14002 7 400 1 105 0
 14003 B 180 1 105 0-8 0:tleser14.txt keys=12345678,00ABCDEF
 12001 B D04 1 100 0 "0:OBDAVIO Geraete/AMI/AMI11200/ami11200.eep"
+11001 2 C02 1 123 0-2 taste:1;5
+11003 2 C80 1 123 0 module:21
+11007 2 101 1 304 0 0:ami1010x_test.eep
 EOF
   # ControllerTests.vb: FVU1401 image (camera AS, parameters, direct switching) and key reader page 0.
   printf '0000:85 86 00 87 00 00 00 00\n0008:00 00 00 00 00 00 00 00\n0010:22 0C 00 00 05 00 00 00\n0018:8A 00 00 00 00 00 00 00\n0020:61 8F 00 FF 00 00 00 00\n0028:00 00 00 00 00 00 00 00\n' > fvu14.txt
   printf '0000:00 05 03 00 00 00 00 00\n' > tleser14.txt
-  printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep )
+  printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep
+  printf '0000:00 00 00 00 00 00 00 00\n' > ami1010x_test.eep )
 socat pty,raw,echo=0,link="$bus_ordner/COM1" pty,raw,echo=0,link="$bus_ordner/bus" &
 bus_socat=$!
 for _ in $(seq 50); do [ -e "$bus_ordner/bus" ] && break; sleep 0.1; done

@@ -49,7 +49,7 @@ Public Class OnlineTests
     ''' <summary>
     ''' Closes form_main without the question about saving projects.
     ''' </summary>
-    Private Shared Sub Schliessen(ByVal f As form_main)
+    Friend Shared Sub Schliessen(ByVal f As form_main)
         f.o_projektliste.Clear()
         f.Close()
     End Sub
