@@ -19,6 +19,7 @@ PSI 74565 21 00
 4664 4 008 1 123 0 0:bvs30_test.eep
 4665 4 008 1 123 0 0:bvs30_test.eep
 6699 1 420 1 204 0
+13001 7 800 1 100 0 "0:OBDAVIO Geraete/FBO1100/FBO1100t0.eep"
 EOF
   printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep )
 socat pty,raw,echo=0,link="$bus_ordner/COM1" pty,raw,echo=0,link="$bus_ordner/bus" &
