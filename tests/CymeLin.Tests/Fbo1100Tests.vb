@@ -104,6 +104,24 @@ Public Class Fbo1100Tests
                    fbo.myfenster.Close()
                End Sub)
     End Sub
+    <Fact>
+    Public Sub ASI_Programmieren_oeffnet_die_ASI_der_Ziffernmodus_Seriennummer()
+        UI.Run(Sub()
+                   Dim fbo As Fbo1100Device = Oeffnen("13104")
+                   Dim asi As New TcuDevice2(New obdavio_device("13105", "2", "2"), True, False)
+                   asi.o_stoarage.load_standard(UI.EepDatei(New Byte(255) {}))
+                   fbo.myprojekt.geraeteliste.Add(asi, "13105")
+                   Dim d As dialog_fbo1100 = fbo.myfenster
+                   d.tb_SN20bit_Parallel.Text = "13105"
+                   Assert.Equal(13105, Bin2Dec(fbo.o_stoarage.get_bits(0, "13", 3, 20)))
+                   d.TabControl1.SelectedTab = d.TabTelefonSchnittstelle
+                   d.b_ASIProgrammieren.PerformClick()
+                   Assert.IsType(Of dialog_tcu3)(asi.myfenster)
+                   Assert.True(asi.is_visible)
+                   asi.myfenster.Close()
+                   d.Close()
+               End Sub)
+    End Sub
 End Class
 
 ''' <summary>
