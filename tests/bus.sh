@@ -28,6 +28,7 @@ PSI 74565 21 00
 11001 2 C02 1 123 0-2 taste:1;5
 11003 2 C80 1 123 0 module:21
 11007 2 101 1 304 0 0:ami1010x_test.eep
+13001 7 800 1 100 0 "0:OBDAVIO Geraete/FBO1100/FBO1100t0.eep"
 EOF
   # ControllerTests.vb: FVU1401 image (camera AS, parameters, direct switching) and key reader page 0.
   printf '0000:85 86 00 87 00 00 00 00\n0008:00 00 00 00 00 00 00 00\n0010:22 0C 00 00 05 00 00 00\n0018:8A 00 00 00 00 00 00 00\n0020:61 8F 00 FF 00 00 00 00\n0028:00 00 00 00 00 00 00 00\n' > fvu14.txt
