@@ -80,7 +80,7 @@ Public Class ControllerTests
                                        pr.tb_ip1.Text = "127" : pr.tb_ip2.Text = "0" : pr.tb_ip3.Text = "0" : pr.tb_ip4.Text = "1"
                                        pr.tb_port.Text = "18014"
                                        UI.Klick(pr.B_fbi6110)
-                                       If Not UI.Klick(pr.b_videostreamer_laden) Then pr.tb_port.Text = ""
+                                       If Not UI.Klick(pr.b_videostreamer_laden) Then pr.tb_port.Text = "" Else ende = Now.AddSeconds(15)
                                        Return False
                                    End If
                                    If pr.PictureBox1.Image Is Nothing And Now < ende Then Return False
