@@ -15,8 +15,11 @@ Public Class dialog_add_device
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Dim p As obdavio_project = CType(form_main.o_projektliste(lb_projekt.SelectedItem), obdavio_project)
-        ' The same family codes as the search of each category in form_main.
+        ' The same family codes as the search of each category in form_main; families 1 and 5
+        ' are searched with categories 0 and 2 and go there.
         Dim familie As String = "0"
+        If rb_innen_tc20.Checked Then familie = "1"
+        If rb_senakt_tc20l.Checked Then familie = "5"
         If rb_aussenstation.Checked Then familie = "2"
         If rb_senakt.Checked Then familie = "6"
         If rb_bus.Checked Then familie = "4"

@@ -89,7 +89,10 @@ Imports System.Runtime.Serialization.Formatters.Binary
     ''' Opens the device's dialog; an unrecognised device lets the user choose its type.
     ''' </summary>
     Public Overridable Function show_me() As Boolean
-        dialog_device_selection.ShowDialog(form_main)
+        ' A fresh dialog each time: its Shown adds the family's types to the list.
+        Using auswahl As New dialog_device_selection
+            auswahl.ShowDialog(form_main)
+        End Using
         Return False
     End Function
 

@@ -53,9 +53,10 @@ Public Class ProjectTests
         Assert.Equal(3, neu.i_treenode)
         Haupt.TreeView1.SelectedNode = Haupt.TreeView1.Nodes(0).Nodes(0).Nodes(3).LastNode
         UI.Wenn(Function()
-                    If Not MyProject.Forms.dialog_device_selection.Visible Then Return False
-                    MyProject.Forms.dialog_device_selection.ListBox1.SelectedItem = "(V)BVS30"
-                    Return UI.Klick(MyProject.Forms.dialog_device_selection.OK_Button)
+                    Dim auswahl As dialog_device_selection = DeviceTypeTests.Typauswahl()
+                    If auswahl Is Nothing Then Return False
+                    auswahl.ListBox1.SelectedItem = "(V)BVS30"
+                    Return UI.Klick(auswahl.OK_Button)
                 End Function)
         neu.display(p)
         Return CType(p.geraeteliste(p.geraeteliste.Count), obdavio_device)
