@@ -28,8 +28,13 @@ Imports System.Runtime.Serialization.Formatters.Binary
     Public bezeichung As String = ""
     Public bemerkung As String = ""
 
+    ''' <summary>
+    ''' A class that sets no length reads a whole page 0; lenght2 stays 0, so further pages are read
+    ''' with the length of page 0, as before.
+    ''' </summary>
     Public Sub New()
-        o_stoarage = New eeprom(Me, 0)
+        o_stoarage = New eeprom(Me, 256)
+        o_stoarage.lenght2 = 0
     End Sub
 
     ''' <summary>

@@ -9,7 +9,8 @@ gcc -shared -fPIC -o "$bus_wurzel/stubs/ptyioctl.so" "$bus_wurzel/stubs/ptyioctl
 bus_preload="$bus_wurzel/stubs/ptyioctl.so"
 ( cd "$bus_ordner" && rm -f COM1 bus busgeraete.txt.store busstub.log
   # Devices for OnlineTests.vb (format: stubs/busstub/devices.txt). 4661..4664 start from
-  # bvs30_test.eep, a BVS30 page 0 whose bytes differ from the default file.
+  # bvs30_test.eep, a BVS30 page 0 whose bytes differ from the default file. 7001 (a PAK,
+  # DeviceTypeTests.vb) starts from pak_test.eep: AS 21, bit 7 of byte 4, byte 255 = 5A.
   cat > busgeraete.txt <<'EOF'
 PSI 74565 21 00
 4660 4 008 1 123 0 "0:OBDAVIO Geraete/BVS30/BVS30.eep"
@@ -19,8 +20,11 @@ PSI 74565 21 00
 4664 4 008 1 123 0 0:bvs30_test.eep
 4665 4 008 1 123 0 0:bvs30_test.eep
 6699 1 420 1 204 0
+7001 2 400 1 123 0 0:pak_test.eep
 EOF
-  printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep )
+  printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep
+  { printf '0000:15 00 00 00 80 00 00 00\n'; for a in $(seq 8 8 240); do printf '%04X:00 00 00 00 00 00 00 00\n' "$a"; done
+    printf '00F8:00 00 00 00 00 00 00 5A\n'; } > pak_test.eep )
 socat pty,raw,echo=0,link="$bus_ordner/COM1" pty,raw,echo=0,link="$bus_ordner/bus" &
 bus_socat=$!
 for _ in $(seq 50); do [ -e "$bus_ordner/bus" ] && break; sleep 0.1; done

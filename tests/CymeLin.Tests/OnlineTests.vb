@@ -27,7 +27,7 @@ Public Class OnlineTests
     ''' Shows form_main online on COM1 with one new project holding the given bus devices,
     ''' identified by the program (UpdateTree with identification).
     ''' </summary>
-    Private Shared Function Hauptfenster(ByVal ParamArray seriennummern() As String) As form_main
+    Friend Shared Function Hauptfenster(ByVal ParamArray seriennummern() As String) As form_main
         Dim f As form_main = MyProject.Forms.form_main
         f.fixcomport = "COM1"
         If Not f.Visible Then
@@ -49,7 +49,7 @@ Public Class OnlineTests
     ''' <summary>
     ''' Closes form_main without the question about saving projects.
     ''' </summary>
-    Private Shared Sub Schliessen(ByVal f As form_main)
+    Friend Shared Sub Schliessen(ByVal f As form_main)
         f.o_projektliste.Clear()
         f.Close()
     End Sub
