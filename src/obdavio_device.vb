@@ -28,8 +28,13 @@ Imports System.Runtime.Serialization.Formatters.Binary
     Public bezeichung As String = ""
     Public bemerkung As String = ""
 
+    ''' <summary>
+    ''' A class that sets no length reads a whole page 0; lenght2 stays 0, so further pages are read
+    ''' with the length of page 0, as before.
+    ''' </summary>
     Public Sub New()
-        o_stoarage = New eeprom(Me, 0)
+        o_stoarage = New eeprom(Me, 256)
+        o_stoarage.lenght2 = 0
     End Sub
 
     ''' <summary>
@@ -89,7 +94,10 @@ Imports System.Runtime.Serialization.Formatters.Binary
     ''' Opens the device's dialog; an unrecognised device lets the user choose its type.
     ''' </summary>
     Public Overridable Function show_me() As Boolean
-        dialog_device_selection.ShowDialog(form_main)
+        ' A fresh dialog each time: its Shown adds the family's types to the list.
+        Using auswahl As New dialog_device_selection
+            auswahl.ShowDialog(form_main)
+        End Using
         Return False
     End Function
 

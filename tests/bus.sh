@@ -12,6 +12,7 @@ bus_preload="$bus_wurzel/stubs/ptyioctl.so"
   # bvs30_test.eep, a BVS30 page 0 whose bytes differ from the default file. 12001 is an AMI11200
   # (category 4, which the search tests don't count) for trying dialog_ami11200 online.
   # 11001.. for ModuleTests.vb: a TCU3 (key 1;5 in the key test), a DCS with modules of 2 and 1 keys, an AMI1010x.
+  # 7001 (a PAK, DeviceTypeTests.vb) starts from pak_test.eep: AS 21, bit 7 of byte 4, byte 255 = 5A.
   cat > busgeraete.txt <<'EOF'
 PSI 74565 21 00
 4660 4 008 1 123 0 "0:OBDAVIO Geraete/BVS30/BVS30.eep"
@@ -29,12 +30,15 @@ PSI 74565 21 00
 11003 2 C80 1 123 0 module:21
 11007 2 101 1 304 0 0:ami1010x_test.eep
 13001 7 800 1 100 0 "0:OBDAVIO Geraete/FBO1100/FBO1100t0.eep"
+7001 2 400 1 123 0 0:pak_test.eep
 EOF
   # ControllerTests.vb: FVU1401 image (camera AS, parameters, direct switching) and key reader page 0.
   printf '0000:85 86 00 87 00 00 00 00\n0008:00 00 00 00 00 00 00 00\n0010:22 0C 00 00 05 00 00 00\n0018:8A 00 00 00 00 00 00 00\n0020:61 8F 00 FF 00 00 00 00\n0028:00 00 00 00 00 00 00 00\n' > fvu14.txt
   printf '0000:00 05 03 00 00 00 00 00\n' > tleser14.txt
   printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep
-  printf '0000:00 00 00 00 00 00 00 00\n' > ami1010x_test.eep )
+  printf '0000:00 00 00 00 00 00 00 00\n' > ami1010x_test.eep
+  { printf '0000:15 00 00 00 80 00 00 00\n'; for a in $(seq 8 8 240); do printf '%04X:00 00 00 00 00 00 00 00\n' "$a"; done
+    printf '00F8:00 00 00 00 00 00 00 5A\n'; } > pak_test.eep )
 socat pty,raw,echo=0,link="$bus_ordner/COM1" pty,raw,echo=0,link="$bus_ordner/bus" &
 bus_socat=$!
 for _ in $(seq 50); do [ -e "$bus_ordner/bus" ] && break; sleep 0.1; done
