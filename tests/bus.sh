@@ -8,7 +8,7 @@ dotnet build "$bus_wurzel/stubs/busstub/busstub.vbproj" -c Release -nologo -v q
 gcc -shared -fPIC -o "$bus_wurzel/stubs/ptyioctl.so" "$bus_wurzel/stubs/ptyioctl.c" -ldl
 bus_preload="$bus_wurzel/stubs/ptyioctl.so"
 ( cd "$bus_ordner" && rm -f COM1 bus busgeraete.txt.store busstub.log
-  # Devices for OnlineTests.vb (format: stubs/busstub/devices.txt). 4661..4664 start from
+  # Devices for OnlineTests.vb and OutdoorTests.vb (format: stubs/busstub/devices.txt). 4661..4664 start from
   # bvs30_test.eep, a BVS30 page 0 whose bytes differ from the default file.
   cat > busgeraete.txt <<'EOF'
 PSI 74565 21 00
@@ -19,8 +19,19 @@ PSI 74565 21 00
 4664 4 008 1 123 0 0:bvs30_test.eep
 4665 4 008 1 123 0 0:bvs30_test.eep
 6699 1 420 1 204 0
+10001 1 807 1 105 0 0:ecoos_test.eep
+10002 2 400 1 105 0 "0:OBDAVIO Geraete/PAK/pak.eep"
+10003 2 420 1 A40 0 "0:OBDAVIO Geraete/PES/pes.eep"
+10004 2 4E0 1 105 0 "0:OBDAVIO Geraete/PUK/PUK_DSP.eep"
+10005 1 815 1 105 0-3 "0:OBDAVIO Geraete/SKY/sky2221.eep" "1:OBDAVIO Geraete/SKYLINE/skyline2.eep" "2:OBDAVIO Geraete/SKYLINE/skyline2.eep" "3:OBDAVIO Geraete/SKYLINE/skyline2.eep"
+10006 1 830 1 105 0-3 "0:OBDAVIO Geraete/SKYLINE/skyline3012.eep" "1:OBDAVIO Geraete/SKYLINE/skyline2.eep" "2:OBDAVIO Geraete/SKYLINE/skyline2.eep" "3:OBDAVIO Geraete/SKYLINE/skyline2.eep"
+10007 1 809 1 105 0-3 "0:OBDAVIO Geraete/Carus/CAI2000/cai2000.eep" "1:OBDAVIO Geraete/Carus/CAI2000/cai2000_2.eep" "2:OBDAVIO Geraete/Carus/CAI2000/cai2000_2.eep" "3:OBDAVIO Geraete/Carus/CAI2000/cai2000_2.eep"
 EOF
-  printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep )
+  printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep
+  # 10001..10007 for OutdoorTests.vb. 10001 (an ecoos IVW2211) starts from ecoos_test.eep: door
+  # call tone 5 (byte 3), floor door opener on (byte 15 bit 0), limit AS 33 (byte 22), rest 00.
+  printf '0000:00 00 00 50 00 00 00 00\n0008:00 00 00 00 00 00 00 01\n0010:00 00 00 00 00 00 21 00\n' > ecoos_test.eep
+  for a in 0018 0020 0028 0030 0038; do printf '%s:00 00 00 00 00 00 00 00\n' $a >> ecoos_test.eep; done )
 socat pty,raw,echo=0,link="$bus_ordner/COM1" pty,raw,echo=0,link="$bus_ordner/bus" &
 bus_socat=$!
 for _ in $(seq 50); do [ -e "$bus_ordner/bus" ] && break; sleep 0.1; done

@@ -79,6 +79,192 @@ Public Class OutdoorTests
         Return Nothing
     End Function
 
+    ''' <summary>
+    ''' Clicks the first bell button on the dialog's Panel1, enters a door call serial and a label
+    ''' in the button's dialog and gives OK; returns the dialog's start byte.
+    ''' </summary>
+    Private Function Taste_belegen(ByVal fenster As Form, ByVal seriennummer As Integer, ByVal bezeichnung As String) As Short
+        Dim taste As klingeltaste = Nothing
+        For Each c As Control In fenster.Controls.Find("Panel1", True)(0).Controls
+            If TypeOf c Is klingeltaste Then taste = c : Exit For
+        Next
+        Klicken(taste)
+        Dim start As Short
+        If TypeOf taste Is dialog_pak.klingeltaste Then
+            Dim k As dialog_pak_klingel = Offen(Of dialog_pak_klingel)()
+            Assert.Equal(0, k.cbox_funktion1.SelectedIndex)
+            k.tb_seriennr1.Text = CStr(seriennummer)
+            k.tb_bezeichnung.Text = bezeichnung
+            start = k.startbyte
+            k.OK_Button.PerformClick()
+        Else
+            Dim k As dialog_pes_klingel = Offen(Of dialog_pes_klingel)()
+            Assert.Equal(0, k.cbox_funktion1.SelectedIndex)
+            k.tb_seriennr1.Text = CStr(seriennummer)
+            k.tb_bezeichnung.Text = bezeichnung
+            start = k.startbyte
+            k.OK_Button.PerformClick()
+        End If
+        Assert.False(Haupt.tastendialog)
+        Return start
+    End Function
+
+    <Fact>
+    Public Sub Klingeltaste_speichert_Seriennummer_und_Bezeichnung()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   Dim pak As PakDevice = Erkannt(p, "2"c, "400")
+                   Dim s As Short = Taste_belegen(pak.myfenster, 4711, "Haus A")
+                   Assert.Equal(8, s)
+                   Assert.Equal(4711, Bin2Dec(pak.o_stoarage.get_bits(0, CStr(s), 3, 20)))
+                   Assert.Equal("Haus A", pak.myklingeltastenbezeichnungen("Klingeltaste Nr. 1"))
+                   For Each mach As Func(Of obdavio_device, obdavio_device) In New Func(Of obdavio_device, obdavio_device)() {
+                           Function(r) New PesDevice(r), Function(r) New PukDevice(r), Function(r) New TcuDevice(r), Function(r) New PdsDevice(r, 0)}
+                       p = Projekt()
+                       Dim g As obdavio_device = Gewaehlt(p, mach)
+                       Dim f As Object = g.myfenster
+                       If TypeOf f Is dialog_pes_basis Then CType(f, dialog_pes_basis).cbox_pes.SelectedIndex = 0
+                       If TypeOf f Is dialog_puk Then CType(f, dialog_puk).cbox_puk.SelectedIndex = 0
+                       s = Taste_belegen(g.myfenster, 1048575, "Haus B")
+                       Assert.Equal(1048575, Bin2Dec(g.o_stoarage.get_bits(0, CStr(s), 3, 20)))
+                       Assert.Equal("Haus B", CType(g, Object).myklingeltastenbezeichnungen(1))
+                   Next
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The key of a station's front panel with this index (its private field).
+    ''' </summary>
+    Private Function Stationstaste(ByVal fenster As Form, ByVal index As Short) As Control
+        For Each c As Control In fenster.Controls.Find("Panel1", True)(0).Controls
+            Dim feld As Reflection.FieldInfo = c.GetType.GetField("index", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If feld IsNot Nothing AndAlso CShort(feld.GetValue(c)) = index Then Return c
+        Next
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub Stationstaste_speichert_Funktion_und_Seriennummer()
+        UI.Run(Sub()
+                   For Each geraet As String() In New String()() {New String() {"807", "3"}, New String() {"815", "3"}, New String() {"830", "2"}, New String() {"809", "4"}}
+                       Dim g As ecoos = Erkannt(Projekt(), "1"c, geraet(0), "10")
+                       Klicken(Stationstaste(g.myfenster, CShort(geraet(1))))
+                       Dim t As dialog_ecoos_taste = Offen(Of dialog_ecoos_taste)()
+                       Assert.Equal(0, t.ComboBox1.SelectedIndex)
+                       t.ComboBox1.SelectedIndex = 2
+                       t.Seriennummer1.Text = "777"
+                       t.OK_Button.PerformClick()
+                       Assert.False(Haupt.tastendialog)
+                       Assert.Equal("1010", g.o_stoarage.get_bits(0, "13", 7, 4))
+                       Assert.Equal(777, Bin2Dec(g.o_stoarage.get_bits(0, "3", 3, 20)))
+                       Klicken(Stationstaste(g.myfenster, CShort(geraet(1))))
+                       t = Offen(Of dialog_ecoos_taste)()
+                       Assert.Equal(2, t.ComboBox1.SelectedIndex)
+                       Assert.Equal("777", t.Seriennummer1.Text)
+                       t.Cancel_Button.PerformClick()
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Bildspeicher_und_Kurzmitteilungen_landen_im_Speicher()
+        UI.Run(Sub()
+                   ' Sky 2221, skyline 3012 and CAI2000 have both buttons on their dialogs.
+                   For Each kennung As String In New String() {"815", "830", "809"}
+                       Dim g As ecoos = Erkannt(Projekt(), "1"c, kennung, "10")
+                       Dim knopf As Button = If(TypeOf g.myfenster Is dialog_cai2000, CType(g.myfenster, dialog_cai2000).Fvm1000Button, CType(g.myfenster, dialog_sky).Fvm1000Button)
+                       Assert.True(knopf.Visible)
+                       knopf.PerformClick()
+                       Dim b As dialog_bildspeichertaste_neu = Offen(Of dialog_bildspeichertaste_neu)()
+                       System.Windows.Forms.Application.DoEvents()
+                       b.cb_komfortmodus_aktivieren.Checked = True
+                       b.OK_Button.PerformClick()
+                       Assert.True(g.o_stoarage.get_bit(0, "24", 1))
+                       Dim sms As Button = If(TypeOf g.myfenster Is dialog_cai2000, CType(g.myfenster, dialog_cai2000).b_sms, CType(g.myfenster, dialog_sky).b_sms)
+                       sms.PerformClick()
+                       Dim s As dialog_sms = Offen(Of dialog_sms)()
+                       System.Windows.Forms.Application.DoEvents()
+                       s.cb_SMS_Feature.Checked = True
+                       s.cb_gruppe3.SelectedIndex = 17
+                       s.OK_Button.PerformClick()
+                       Assert.True(g.o_stoarage.get_bit(0, "15", 7))
+                       Assert.Equal(17, g.o_stoarage.get_byte(0, "58"))
+                       Assert.False(Haupt.tastendialog)
+                   Next
+                   ' Skyline 3011 has the older picture memory dialog behind its key 3.
+                   Dim sl As skyline = Erkannt(Projekt(), "1"c, "820", "10")
+                   Klicken(Stationstaste(sl.myfenster, 3))
+                   Dim a As dialog_bildspeichertaste = Offen(Of dialog_bildspeichertaste)()
+                   a.cbox_verz_bildspeicher.SelectedIndex = 7
+                   a.r_video.Checked = True
+                   a.OK_Button.PerformClick()
+                   Assert.Equal(7, sl.o_stoarage.get_byte(0, "28"))
+                   Assert.True(sl.o_stoarage.get_bit(0, "23", 3))
+               End Sub)
+    End Sub
+
+    Private Shared Function Warten(ByVal bedingung As Func(Of Boolean), ByVal sekunden As Integer) As Boolean
+        Dim ende As Date = Now.AddSeconds(sekunden)
+        Do Until bedingung()
+            If Now > ende Then Return False
+            System.Windows.Forms.Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' form_main online on the stand-in (COM1 in the test folder, tests/bus.sh) with one project
+    ''' holding the bus device sn of this family, identified by the program.
+    ''' </summary>
+    Private Function Online(ByVal sn As String, ByVal familie As String) As obdavio_project
+        Haupt.fixcomport = "COM1"
+        If Not Haupt.Visible Then Haupt.Show()
+        If Not Haupt.SP_Bus.IsOpen Then Haupt.online(True)
+        Assert.True(Warten(Function() Haupt.s_psisn <> 0, 5))
+        Haupt.o_projektliste.Clear()
+        Dim p As New obdavio_project("Online", "default")
+        Haupt.o_projektliste.Add(p, p.s_name)
+        p.geraeteliste.Add(New obdavio_device(sn, familie, familie), sn)
+        Haupt.UpdateTree(True)
+        Return p
+    End Function
+
+    ''' <summary>
+    ''' A page as the stand-in keeps it after a write (busgeraete.txt.store): 512 hex digits, or "".
+    ''' </summary>
+    Private Shared Function Gespeichert(ByVal familie As String, ByVal sn As String, ByVal seite As String) As String
+        If Not IO.File.Exists("busgeraete.txt.store") Then Return ""
+        For Each zeile As String In IO.File.ReadAllLines("busgeraete.txt.store")
+            If zeile.StartsWith(familie & " " & sn & " " & seite & " ") Then Return zeile.Split(" "c)(3)
+        Next
+        Return ""
+    End Function
+
+    <Fact>
+    Public Sub Ecoos_online_gelesen_geaendert_aktualisiert_und_zurueckgelesen()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Online("10001", "1")
+                   Dim g As ecoos = p.geraeteliste("10001")
+                   Assert.Equal("IVW2211 (Ecoos):", g.name)
+                   g.display(p)
+                   Dim d As dialog_sky = g.myfenster
+                   Assert.Equal(5, d.cbox_asruf.SelectedIndex)
+                   Assert.True(d.cb_etagen.Checked)
+                   Assert.Equal(33, d.cbox_grenzas.SelectedIndex)
+                   d.cbox_intruf.SelectedIndex = 9
+                   Haupt.TreeView1.SelectedNode = Haupt.TreeView1.Nodes(0).Nodes(0).Nodes(0).Nodes(0)
+                   Haupt.AktualisierenToolStripMenuItem.PerformClick()
+                   Assert.Equal("g"c, g.o_stoarage.Status)
+                   Assert.Equal("0000005000009000", Gespeichert("1", "10001", "00").Substring(0, 16))
+                   g.o_stoarage.c_eepromvalues(0)("6").value = 0
+                   Assert.True(g.o_stoarage.load_from_device())
+                   Assert.Equal(&H90, CInt(g.o_stoarage.get_byte(0, "6")))
+                   d.Close()
+                   Haupt.offline()
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub PAK_oeffnet_offline_und_haelt_die_AS_Adresse()
         UI.Run(Sub()
