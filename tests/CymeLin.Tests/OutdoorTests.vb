@@ -3,9 +3,22 @@ Imports CymeLin.My
 ''' <summary>
 ''' Outdoor panels (PAK, PDS, PES, PUK, TCU2), ecoos, CAI2000, sky and skyline stations: each type
 ''' made as the program makes it, opened offline through display with its default state, and one
-''' of its settings changed through its control.
+''' of its settings changed through its control; the rules their key, picture memory and SMS
+''' dialogs rest on; the project file; an ecoos read from and written to the bus stand-in.
 ''' </summary>
 Public Class OutdoorTests
+    Implements IDisposable
+
+    ''' <summary>
+    ''' Closes the dialogs a test opened.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        UI.Run(Sub()
+                   For Each f As Form In Haupt.MdiChildren
+                       f.Close()
+                   Next
+               End Sub)
+    End Sub
 
     Private ReadOnly Property Haupt As form_main
         Get
@@ -36,8 +49,8 @@ Public Class OutdoorTests
     ''' A device of the bus search (family, type code, firmware) made by Geraet_identifizieren and
     ''' opened through display.
     ''' </summary>
-    Private Function Erkannt(ByVal p As obdavio_project, ByVal familie As Char, ByVal kennung As String, Optional ByVal fw As String = "00") As obdavio_device
-        Dim roh As New obdavio_device("10000", familie, familie)
+    Private Function Erkannt(ByVal p As obdavio_project, ByVal familie As Char, ByVal kennung As String, Optional ByVal fw As String = "00", Optional ByVal sn As String = "10000") As obdavio_device
+        Dim roh As New obdavio_device(sn, familie, familie)
         roh.fw_version = CInt("&H" & fw)
         p.geraeteliste.Add(roh, roh.serialnumber)
         Geraet_identifizieren(kennung, familie, roh, p, fw)
@@ -51,8 +64,8 @@ Public Class OutdoorTests
     ''' A device of the type choice (dialog_device_selection makes it from an unrecognised device
     ''' of family 2 with this constructor call) opened through display.
     ''' </summary>
-    Private Function Gewaehlt(ByVal p As obdavio_project, ByVal mach As Func(Of obdavio_device, obdavio_device)) As obdavio_device
-        Dim g As obdavio_device = mach(New obdavio_device("10000", "2", "2"))
+    Private Function Gewaehlt(ByVal p As obdavio_project, ByVal mach As Func(Of obdavio_device, obdavio_device), Optional ByVal sn As String = "10000") As obdavio_device
+        Dim g As obdavio_device = mach(New obdavio_device(sn, "2", "2"))
         p.geraeteliste.Add(g, g.serialnumber)
         g.display(p)
         Return g
@@ -200,6 +213,40 @@ Public Class OutdoorTests
                    a.OK_Button.PerformClick()
                    Assert.Equal(7, sl.o_stoarage.get_byte(0, "28"))
                    Assert.True(sl.o_stoarage.get_bit(0, "23", 3))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Projektdatei_haelt_Einstellungen_Tastenzahl_und_Bezeichnungen()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   Dim pak As PakDevice = Erkannt(p, "2"c, "400")
+                   CType(pak.myfenster, dialog_pak).cbox_pak.SelectedIndex = 2
+                   Taste_belegen(pak.myfenster, 4711, "Haus A")
+                   Dim pes As PesDevice = Gewaehlt(p, Function(r) New VideoPes(r), "10009")
+                   CType(pes.myfenster, dialog_pes).cbox_pes.SelectedIndex = 3
+                   Dim eco As ecoos = Erkannt(p, "1"c, "800", "10", "10010")
+                   CType(eco.myfenster, dialog_sky).cb_internruf.Checked = True
+                   Haupt.UpdateTree(False)
+                   p.datei = IO.Path.GetTempFileName()
+                   Haupt.MenuProjekteSpeichern.PerformClick()
+                   Dim gelesen As obdavio_project
+                   Using datei As New IO.FileStream(p.datei, IO.FileMode.Open)
+                       gelesen = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(datei), obdavio_project)
+                   End Using
+                   ' The copies open offline with what was set, from their own memory image.
+                   Projekt()
+                   Dim pak2 As PakDevice = gelesen.geraeteliste("10000")
+                   pak2.display(gelesen)
+                   Assert.Equal(2, CType(pak2.myfenster, dialog_pak).cbox_pak.SelectedIndex)
+                   Assert.Equal(4711, Bin2Dec(pak2.o_stoarage.get_bits(0, "8", 3, 20)))
+                   Assert.Equal("Haus A", pak2.myklingeltastenbezeichnungen("Klingeltaste Nr. 1"))
+                   Dim pes2 As VideoPes = gelesen.geraeteliste("10009")
+                   pes2.display(gelesen)
+                   Assert.Equal(3, CType(pes2.myfenster, dialog_pes).cbox_pes.SelectedIndex)
+                   Dim eco2 As ecoos = gelesen.geraeteliste("10010")
+                   eco2.display(gelesen)
+                   Assert.True(CType(eco2.myfenster, dialog_sky).cb_internruf.Checked)
                End Sub)
     End Sub
 
