@@ -31,6 +31,13 @@ PSI 74565 21 00
 11007 2 101 1 304 0 0:ami1010x_test.eep
 13001 7 800 1 100 0 "0:OBDAVIO Geraete/FBO1100/FBO1100t0.eep"
 7001 2 400 1 123 0 0:pak_test.eep
+10001 1 807 1 105 0 0:ecoos_test.eep
+10002 2 400 1 105 0 "0:OBDAVIO Geraete/PAK/pak.eep"
+10003 2 420 1 A40 0 "0:OBDAVIO Geraete/PES/pes.eep"
+10004 2 4E0 1 105 0 "0:OBDAVIO Geraete/PUK/PUK_DSP.eep"
+10005 1 815 1 105 0-3 "0:OBDAVIO Geraete/SKY/sky2221.eep" "1:OBDAVIO Geraete/SKYLINE/skyline2.eep" "2:OBDAVIO Geraete/SKYLINE/skyline2.eep" "3:OBDAVIO Geraete/SKYLINE/skyline2.eep"
+10006 1 830 1 105 0-3 "0:OBDAVIO Geraete/SKYLINE/skyline3012.eep" "1:OBDAVIO Geraete/SKYLINE/skyline2.eep" "2:OBDAVIO Geraete/SKYLINE/skyline2.eep" "3:OBDAVIO Geraete/SKYLINE/skyline2.eep"
+10007 1 809 1 105 0-3 "0:OBDAVIO Geraete/Carus/CAI2000/cai2000.eep" "1:OBDAVIO Geraete/Carus/CAI2000/cai2000_2.eep" "2:OBDAVIO Geraete/Carus/CAI2000/cai2000_2.eep" "3:OBDAVIO Geraete/Carus/CAI2000/cai2000_2.eep"
 EOF
   # ControllerTests.vb: FVU1401 image (camera AS, parameters, direct switching) and key reader page 0.
   printf '0000:85 86 00 87 00 00 00 00\n0008:00 00 00 00 00 00 00 00\n0010:22 0C 00 00 05 00 00 00\n0018:8A 00 00 00 00 00 00 00\n0020:61 8F 00 FF 00 00 00 00\n0028:00 00 00 00 00 00 00 00\n' > fvu14.txt
@@ -38,7 +45,11 @@ EOF
   printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep
   printf '0000:00 00 00 00 00 00 00 00\n' > ami1010x_test.eep
   { printf '0000:15 00 00 00 80 00 00 00\n'; for a in $(seq 8 8 240); do printf '%04X:00 00 00 00 00 00 00 00\n' "$a"; done
-    printf '00F8:00 00 00 00 00 00 00 5A\n'; } > pak_test.eep )
+    printf '00F8:00 00 00 00 00 00 00 5A\n'; } > pak_test.eep
+  # 10001..10007 for OutdoorTests.vb. 10001 (an ecoos IVW2211) starts from ecoos_test.eep: door
+  # call tone 5 (byte 3), floor door opener on (byte 15 bit 0), limit AS 33 (byte 22), rest 00.
+  printf '0000:00 00 00 50 00 00 00 00\n0008:00 00 00 00 00 00 00 01\n0010:00 00 00 00 00 00 21 00\n' > ecoos_test.eep
+  for a in 0018 0020 0028 0030 0038; do printf '%s:00 00 00 00 00 00 00 00\n' $a >> ecoos_test.eep; done )
 socat pty,raw,echo=0,link="$bus_ordner/COM1" pty,raw,echo=0,link="$bus_ordner/bus" &
 bus_socat=$!
 for _ in $(seq 50); do [ -e "$bus_ordner/bus" ] && break; sleep 0.1; done
