@@ -9,8 +9,8 @@ Public Class Device
         Me.s_label = olddevice.s_label
         Me.s_serialnumber = olddevice.serialnumber
         Me.s_version = olddevice.version
-        ' standard() only matches "TC2000:", "TC20P:" and "TC20F:", so with this name it loads no
-        ' default image.
+        ' Until its dialog has read the type from byte 0, standard() loads the TC2000 image for this
+        ' name.
         Me.s_name = "TC20x:"
         Me.i_treenode = 0
         o_stoarage.sides = 0
@@ -35,7 +35,7 @@ Public Class Device
     End Function
     Overrides Sub standard()
         Select Case s_name
-            Case "TC2000:"
+            Case "TC2000:", "TC20x:"
                 Me.o_stoarage.load_standard(Application.StartupPath & "\OBDAVIO Geraete\TC20\TC2000.eep", "leer", "leer", "leer", "leer", "leer", "leer", "leer", "leer", "leer")
             Case "TC20P:"
                 Me.o_stoarage.load_standard(Application.StartupPath & "\OBDAVIO Geraete\TC20\TC20P.eep", "leer", "leer", "leer", "leer", "leer", "leer", "leer", "leer", "leer")

@@ -153,9 +153,10 @@
                 path = "\OBDAVIO Geraete\IMM\imm2000.eep"
         End Select
         ' Argument n+1 is slot n and "leer" marks an empty slot. Case 4 puts imm0030 in slot 4.
-        ' Codes not listed here (2, 3, 13, 24...) load nothing.
+        ' Codes not listed here (2, 3, 13, 24...) load nothing. 9 is the code of a device not yet
+        ' probed (as identified), which loads the base module alone.
         Select Case Me.o_stoarage.sides
-            Case 0
+            Case 0, 9
                 Me.o_stoarage.load_standard(System.Windows.Forms.Application.StartupPath & path,
                               "leer", "leer", "leer", "leer",
                               "leer", "leer", "leer", "leer", "leer")

@@ -6,8 +6,9 @@ Public Class dialog_caixxxx
         Panel1.BackgroundImageLayout = ImageLayout.Zoom
 
         ' Only the text before the colon, set in show_me, picks the picture and the module layout.
+        ' CAIxxxx (not yet probed) is the base module alone, as standard() loads it.
         Select Case myowner.s_name.Split(":")(0)
-            Case "CAI1000"
+            Case "CAI1000", "CAIxxxx"
                 Panel1.BackgroundImage = My.Resources.cai1000
             Case "CAI1100"
                 Panel1.BackgroundImage = My.Resources.cai1100

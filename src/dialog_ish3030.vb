@@ -126,7 +126,7 @@ Public Class dialog_ish3030
         myowner.o_stoarage.set_bits(0, 3, 7, Dec2Bin(cbox_asruf.SelectedIndex), 4)
     End Sub
 
-    Private Sub sn_parallel_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sn_parallel.Leave, sn_parallel.TextChanged
+    Private Sub sn_parallel_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sn_parallel.Leave
         If sn_parallel.Text = "" Then sn_parallel.Text = "0"
         myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(CInt(sn_parallel.Text)), 20)
     End Sub

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Dialog der Video-Innenstation IVH3222 (Ivh3222Device): wie dialog_ish3030, aber mit den
-''' IVH3222-Ruftönen, dem Gerätebild und ohne Funksensor.
+''' IVH3222-Ruftönen, dem Gerätebild unter der gezeichneten Station und ohne Funksensor.
 ''' </summary>
 Public Class dialog_ivh3222
     Inherits dialog_ish3030
@@ -14,9 +14,5 @@ Public Class dialog_ivh3222
 
     Protected Overrides Sub init_rufton(ByVal cb As rufton_cb)
         cb.initivh3222()
-    End Sub
-
-    ' Das Gerätebild ersetzt die gezeichnete Station.
-    Protected Overrides Sub dialog_ish3030_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
     End Sub
 End Class

@@ -156,7 +156,7 @@ Public MustInherit Class dialog_vmx_basis
         draw_tasten()
     End Sub
 
-    Private Sub sn_parallel_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles sn_parallel.TextChanged, sn_parallel.Leave
+    Private Sub sn_parallel_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles sn_parallel.Leave
         If sn_parallel.Text = "" Then sn_parallel.Text = "0"
         geraet.o_stoarage.set_bits(0, 9, 3, Dec2Bin(CInt(sn_parallel.Text)), 20)
     End Sub

@@ -19,8 +19,16 @@ PSI 74565 21 00
 4664 4 008 1 123 0 0:bvs30_test.eep
 4665 4 008 1 123 0 0:bvs30_test.eep
 6699 1 420 1 204 0
+9001 0 000 1 123 0 0:indoor_test.eep
+9002 1 280 1 123 0 0:indoor_test.eep
+9003 5 102 1 123 0 0:indoor_test.eep
+9004 1 400 1 123 0 0:indoor_test.eep
 EOF
-  printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep )
+  printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep
+  # 9001..9004 (IndoorTests.vb: ISH3030, TC40, FIL1101, e60) start from indoor_test.eep, 72 bytes with
+  # the ring tones 3, 4, 5 and 2 in the high nibbles of bytes 3, 6, 9 and 12.
+  printf '0000:00 00 00 30 00 00 40 00\n0008:00 50 00 00 20 00 00 00\n' > indoor_test.eep
+  for a in 0010 0018 0020 0028 0030 0038 0040; do printf '%s:00 00 00 00 00 00 00 00\n' $a; done >> indoor_test.eep )
 socat pty,raw,echo=0,link="$bus_ordner/COM1" pty,raw,echo=0,link="$bus_ordner/bus" &
 bus_socat=$!
 for _ in $(seq 50); do [ -e "$bus_ordner/bus" ] && break; sleep 0.1; done

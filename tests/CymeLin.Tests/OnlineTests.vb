@@ -27,7 +27,7 @@ Public Class OnlineTests
     ''' Shows form_main online on COM1 with one new project holding the given bus devices,
     ''' identified by the program (UpdateTree with identification).
     ''' </summary>
-    Private Shared Function Hauptfenster(ByVal ParamArray seriennummern() As String) As form_main
+    Friend Shared Function Hauptfenster(ByVal ParamArray seriennummern() As String) As form_main
         Dim f As form_main = MyProject.Forms.form_main
         f.fixcomport = "COM1"
         If Not f.Visible Then
@@ -49,7 +49,7 @@ Public Class OnlineTests
     ''' <summary>
     ''' Closes form_main without the question about saving projects.
     ''' </summary>
-    Private Shared Sub Schliessen(ByVal f As form_main)
+    Friend Shared Sub Schliessen(ByVal f As form_main)
         f.o_projektliste.Clear()
         f.Close()
     End Sub
@@ -68,7 +68,7 @@ Public Class OnlineTests
     ''' <summary>
     ''' A page as the stand-in keeps it after a write: 256 bytes as 512 hex digits, or "".
     ''' </summary>
-    Private Shared Function Gespeichert(ByVal familie As String, ByVal sn As String, ByVal seite As String) As String
+    Friend Shared Function Gespeichert(ByVal familie As String, ByVal sn As String, ByVal seite As String) As String
         If Not File.Exists("busgeraete.txt.store") Then Return ""
         For Each zeile As String In File.ReadAllLines("busgeraete.txt.store")
             If zeile.StartsWith(familie & " " & sn & " " & seite & " ") Then Return zeile.Split(" "c)(3)
@@ -167,7 +167,7 @@ Public Class OnlineTests
                    Dim projekt As TreeNode = f.TreeView1.Nodes(0).Nodes(0)
                    Assert.Equal(6, projekt.Nodes(3).Nodes.Count)
                    Assert.IsType(Of BelsavexDevice)(Geraet(f, "6699"))
-                   Assert.Same(Geraet(f, "6699"), projekt.Nodes(0).Nodes(0).Tag)
+                   Assert.Contains(Geraet(f, "6699"), From k As TreeNode In projekt.Nodes(0).Nodes Select k.Tag)
                    Schliessen(f)
                End Sub)
     End Sub

@@ -1,0 +1,382 @@
+Imports CymeLin.My
+
+''' <summary>
+''' Indoor and video indoor stations (issue 9): each type made as the program makes it, opened
+''' offline with its default state through display(), one setting changed through its control.
+''' </summary>
+Public Class IndoorTests
+
+    Private Shared ReadOnly Property Haupt As form_main
+        Get
+            Return MyProject.Forms.form_main
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' form_main offline (demo path) with one new, empty project.
+    ''' </summary>
+    Private Shared Function Projekt() As obdavio_project
+        If Haupt.Visible Then
+            For Each f As Form In Haupt.MdiChildren
+                f.Close()
+            Next
+            If Haupt.SP_Bus.IsOpen Then Haupt.offline()
+        Else
+            Haupt.demo = True
+            Haupt.Show()
+        End If
+        Haupt.tastendialog = False
+        Haupt.o_projektliste.Clear()
+        Dim p As New obdavio_project("Innen", "default")
+        Haupt.o_projektliste.Add(p, p.s_name)
+        Return p
+    End Function
+
+    ''' <summary>
+    ''' A device of family familie found on the bus and identified by its type code, as the search does.
+    ''' </summary>
+    Private Shared Function Erkannt(ByVal p As obdavio_project, ByVal familie As String, ByVal kennung As String, Optional ByVal fw As String = "123") As obdavio_device
+        Dim sn As String = CStr(9100 + p.geraeteliste.Count)
+        p.geraeteliste.Add(New obdavio_device(sn, familie, familie), sn)
+        Modul_OBDAVIO.Geraet_identifizieren(kennung, familie, p.geraeteliste(sn), p, fw)
+        Haupt.UpdateTree(False)
+        Return p.geraeteliste(sn)
+    End Function
+
+    ''' <summary>
+    ''' A device given its type in the type choice: the new object replaces the plain one under its key.
+    ''' </summary>
+    Private Shared Function Gewaehlt(ByVal p As obdavio_project, ByVal typ As Func(Of obdavio_device, obdavio_device)) As obdavio_device
+        Dim sn As String = CStr(9100 + p.geraeteliste.Count)
+        Dim neu As obdavio_device = typ(New obdavio_device(sn, "0", "0"))
+        p.geraeteliste.Add(neu, sn)
+        neu.erkannt = True
+        Haupt.UpdateTree(False)
+        Return neu
+    End Function
+
+    Private Shared Function Oeffnen(Of T As Form)(ByVal g As obdavio_device, ByVal p As obdavio_project) As T
+        g.display(p)
+        Assert.True(g.is_visible)
+        Assert.True(g.o_stoarage.selected)
+        Return Assert.IsType(Of T)(g.myfenster)
+    End Function
+
+    ''' <summary>
+    ''' Clicks a drawn key of a dialog and returns the key dialog it opens.
+    ''' </summary>
+    Private Shared Function Taste(Of T As Form)(ByVal knopf As Control) As T
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(knopf, New Object() {EventArgs.Empty})
+        For Each f As Form In System.Windows.Forms.Application.OpenForms
+            If TypeOf f Is T Then Return f
+        Next
+        Throw New Exception("kein " & GetType(T).Name)
+    End Function
+
+    ''' <summary>
+    ''' The keys a dialog keeps in its protected field of that name.
+    ''' </summary>
+    Private Shared Function Tasten(ByVal d As Form, ByVal feld As String) As Object
+        Dim t As Type = d.GetType()
+        Do While t.GetField(feld, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) Is Nothing
+            t = t.BaseType
+        Loop
+        Return t.GetField(feld, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d)
+    End Function
+
+    Private Shared Sub Verlassen(ByVal feld As Control)
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(feld, New Object() {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub ISH3030_Rufton_Internruf()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   Dim g As obdavio_device = Erkannt(p, "0", "000")
+                   Dim d As dialog_ish3030 = Oeffnen(Of dialog_ish3030)(g, p)
+                   d.cbox_intruf.SelectedIndex = 5
+                   Assert.Equal("0101", g.o_stoarage.get_bits(0, 6, 7, 4))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub IVH3222_Rufton_Tuerruf()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   Dim g As obdavio_device = Erkannt(p, "0", "800")
+                   Dim d As dialog_ivh3222 = Oeffnen(Of dialog_ivh3222)(g, p)
+                   d.cbox_asruf.SelectedIndex = 3
+                   Assert.Equal("0011", g.o_stoarage.get_bits(0, 3, 7, 4))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub IMM_Tastenmodul_Taste_als_Internruf()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   Dim g As obdavio_device = Erkannt(p, "0", "B00")
+                   ' Slots 1 and 5 answered the probe.
+                   g.o_stoarage.sides = 15
+                   Dim d As dialog_imm = Oeffnen(Of dialog_imm)(g, p)
+                   Assert.Equal(128, g.o_stoarage.c_eepromvalues(1).Count)
+                   Dim t As dialog_imm_taste = Taste(Of dialog_imm_taste)(CType(Tasten(d, "immtasten")(0)(1), Control))
+                   t.cbox_funktion.SelectedIndex = 1
+                   t.sn_feld.Text = "12345"
+                   t.OK_Button.PerformClick()
+                   Assert.Equal("0001", g.o_stoarage.get_bits(1, 32, 7, 4))
+                   Assert.Equal(12345, Bin2Dec(g.o_stoarage.get_bits(1, 32, 3, 20)))
+                   Assert.False(Haupt.tastendialog)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CAIxxxx_Grundmodul_Rufton_Etagenruf()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   Dim g As obdavio_device = Erkannt(p, "1", "208")
+                   Dim d As dialog_caixxxx = Oeffnen(Of dialog_caixxxx)(g, p)
+                   d.cbox_ertruf.SelectedIndex = 2
+                   Assert.Equal("0010", g.o_stoarage.get_bits(0, 9, 7, 4))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VMH_Taste_1_als_Internruf_3()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   Dim g As obdavio_device = Erkannt(p, "0", "C01")
+                   Dim d As dialog_vmx = Oeffnen(Of dialog_vmx)(g, p)
+                   Dim t As dialog_vm_taste = Taste(Of dialog_vm_taste)(CType(Tasten(d, "tasten")(1), Control))
+                   t.ComboBox1.SelectedIndex = 1
+                   t.Seriennummer1.Text = "4711"
+                   t.OK_Button.PerformClick()
+                   Assert.Equal(4711, Bin2Dec(g.o_stoarage.get_bits(0, 9, 3, 20)))
+                   Assert.NotEqual("00", g.o_stoarage.get_bits(0, 13, 3, 2))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ISH1030_und_TTN_aus_der_Typwahl_Gruppe()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   Dim g As obdavio_device = Gewaehlt(p, Function(alt) New IndoorStation(alt, 0))
+                   Dim d As dialog_ish = Oeffnen(Of dialog_ish)(g, p)
+                   d.cbox_intruf.SelectedIndex = 4
+                   Assert.Equal("0100", g.o_stoarage.get_bits(0, 6, 7, 4))
+                   Dim ttn As obdavio_device = Gewaehlt(p, Function(alt) New IndoorStation(alt, 1))
+                   Dim d2 As dialog_ish = Oeffnen(Of dialog_ish)(ttn, p)
+                   Assert.True(d2.gruppe_ttn.Visible)
+                   d2.cb_gruppe2.SelectedIndex = 33
+                   Assert.Equal(33, Bin2Dec(ttn.o_stoarage.get_bits(0, 8, 5, 6)))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TC20x_aus_der_Typwahl_oeffnet_als_TC2000()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   Dim g As obdavio_device = Gewaehlt(p, Function(alt) New Device(alt))
+                   Dim d As dialog_tc20x = Oeffnen(Of dialog_tc20x)(g, p)
+                   Assert.Equal("TC2000", d.l_typ.Text)
+                   d.cbox_asruf.SelectedIndex = 6
+                   Assert.Equal("0110", g.o_stoarage.get_bits(0, 3, 7, 4))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FIL1101_Alarmgruppe()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   Dim g As obdavio_device = Erkannt(p, "5", "102")
+                   Dim d As dialog_fil = Oeffnen(Of dialog_fil)(g, p)
+                   d.cb_gruppe1.SelectedIndex = 17
+                   Assert.Equal(17, CInt(g.o_stoarage.get_byte(0, 32)))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TKLW_Grenz_AS()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   Dim g As obdavio_device = Erkannt(p, "5", "104")
+                   Dim d As dialog_tklw = Oeffnen(Of dialog_tklw)(g, p)
+                   d.cbox_grenzas.SelectedIndex = 12
+                   Assert.Equal(12, CInt(g.o_stoarage.get_byte(0, 22)))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub E60_Typ_und_Taste_Lichtschalten()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   Dim g As obdavio_device = Erkannt(p, "1", "400")
+                   Dim d As dialog_e60 = Oeffnen(Of dialog_e60)(g, p)
+                   Assert.Equal(8, d.cbox_is_auswahl.Items.Count)
+                   d.cbox_is_auswahl.SelectedIndex = 2
+                   Assert.Equal("TKISA514AAL:", g.s_name)
+                   Dim t As dialog_e60_taste = Taste(Of dialog_e60_taste)(CType(Tasten(d, "e60tasten")(3), Control))
+                   t.ComboBox1.SelectedIndex = 0
+                   t.OK_Button.PerformClick()
+                   Assert.True(g.o_stoarage.get_bit(0, 13, 2))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TKIS_Gespraechslautstaerke()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   Dim g As obdavio_device = Erkannt(p, "1", "410")
+                   Dim d As dialog_belsavex_is = Oeffnen(Of dialog_belsavex_is)(g, p)
+                   Assert.Equal(23, d.cbox_is_auswahl.Items.Count)
+                   d.TrackBar_gespraech.Value = 5
+                   GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d.TrackBar_gespraech, New Object() {EventArgs.Empty})
+                   Assert.Equal(5, CInt(g.o_stoarage.get_byte(0, 21)))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TKISV_Videokonfiguration_zweiter_Speicher()
+        Dim erw As Boolean = MySettings.Default.erwtkisv
+        Try
+            UI.Run(Sub()
+                       MySettings.Default.erwtkisv = True
+                       Dim p As obdavio_project = Projekt()
+                       Dim g As BelsavexDevice = Erkannt(p, "1", "420", "204")
+                       Assert.True(g.videokonfiguration)
+                       Dim d As dialog_belsavex_is = Oeffnen(Of dialog_belsavex_is)(g, p)
+                       Assert.Equal(2328, g.o_stoarage2.c_eepromvalues(0).Count)
+                       d.cbox_video_anzahl.SelectedIndex = 2
+                       Assert.Equal(2, CInt(g.o_stoarage2.get_byte(0, 16)))
+                   End Sub)
+        Finally
+            MySettings.Default.erwtkisv = erw
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TC40_Taste_4_als_Rufumleitung()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   Dim g As obdavio_device = Erkannt(p, "1", "280")
+                   Dim d As dialog_tc40 = Oeffnen(Of dialog_tc40)(g, p)
+                   Dim t As dialog_tc40_taste = Taste(Of dialog_tc40_taste)(CType(Tasten(d, "tasten")(4), Control))
+                   t.ComboBox1.SelectedIndex = 2
+                   t.Seriennummer1.Text = "815"
+                   t.OK_Button.PerformClick()
+                   Assert.Equal("10", g.o_stoarage.get_bits(0, &HD, 5, 2))
+                   Assert.Equal(815, Bin2Dec(g.o_stoarage.get_bits(0, 3, 3, 20)))
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Each default file holds the bytes its class reads: the length the class sets, and the type
+    ''' in byte 0 where the dialog takes it from there.
+    ''' </summary>
+    <Fact>
+    Public Sub Grundzustaende_haben_die_Laenge_der_Klasse()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   For Each art As String() In New String()() {
+                       New String() {"0", "000"}, New String() {"0", "001"}, New String() {"0", "002"}, New String() {"0", "003"},
+                       New String() {"1", "010"}, New String() {"1", "011"}, New String() {"1", "013"}, New String() {"1", "015"},
+                       New String() {"0", "800"}, New String() {"0", "B00"}, New String() {"1", "200"}, New String() {"0", "C00"},
+                       New String() {"0", "C01"}, New String() {"0", "C02"}, New String() {"1", "400"}, New String() {"1", "410"},
+                       New String() {"1", "280"}, New String() {"5", "102"}, New String() {"5", "104"}}
+                       Dim g As obdavio_device = Erkannt(p, art(0), art(1))
+                       Dim laenge As Integer = g.o_stoarage.lenght1
+                       g.standard()
+                       Assert.Equal(laenge, g.o_stoarage.c_eepromvalues(0).Count)
+                   Next
+                   For Each typ As String In New String() {"TC2000:", "TC20P:", "TC20F:"}
+                       Dim tc As obdavio_device = Gewaehlt(p, Function(alt) New Device(alt))
+                       tc.s_name = typ
+                       Dim d As dialog_tc20x = Oeffnen(Of dialog_tc20x)(tc, p)
+                       Assert.Equal(typ, tc.s_name)
+                       Assert.Equal(16, tc.o_stoarage.c_eepromvalues(0).Count)
+                   Next
+                   For Each typ As String In New String() {"TC20L:", "TC20LS:"}
+                       Dim tl As obdavio_device = Gewaehlt(p, Function(alt) New Tc20lDevice(alt))
+                       tl.s_name = typ
+                       Dim d As dialog_tc20l = Oeffnen(Of dialog_tc20l)(tl, p)
+                       Assert.Equal(typ, tl.s_name)
+                       Assert.Equal(16, tl.o_stoarage.c_eepromvalues(0).Count)
+                   Next
+                   Dim imm As obdavio_device = Erkannt(p, "0", "B00")
+                   imm.o_stoarage.sides = 45
+                   imm.standard()
+                   Assert.Equal(128, imm.o_stoarage.c_eepromvalues(4).Count)
+                   Assert.Equal(128, imm.o_stoarage.c_eepromvalues(5).Count)
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Opening a dialog leaves the device unchanged, and the parallel serial number is taken when
+    ''' the field is left, not while it is typed (an emptied field stays empty).
+    ''' </summary>
+    <Fact>
+    Public Sub Oeffnen_aendert_nichts_und_Seriennummer_beim_Verlassen()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Projekt()
+                   For Each art As String() In New String()() {New String() {"0", "000"}, New String() {"0", "C00"}, New String() {"1", "280"}}
+                       Dim g As obdavio_device = Erkannt(p, art(0), art(1))
+                       g.standard()
+                       g.o_stoarage.alles_unveraendert()
+                       g.display(p)
+                       System.Windows.Forms.Application.DoEvents()
+                       Assert.Equal("a"c, g.o_stoarage.Status)
+                       Assert.False(g.o_stoarage.c_eepromvalues(0)("9").b_changed)
+                       Dim feld As TextBox = CType(g.myfenster.Controls.Find("sn_parallel", True)(0), TextBox)
+                       feld.Text = ""
+                       Assert.Equal("", feld.Text)
+                       feld.Text = "54321"
+                       Verlassen(feld)
+                       Assert.Equal(54321, Bin2Dec(g.o_stoarage.get_bits(0, 9, 3, 20)))
+                       Assert.Equal("e"c, g.o_stoarage.Status)
+                   Next
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Online against the bus stand-in (tests/bus.sh, 9001..9004 seeded from indoor_test.eep): the
+    ''' program identifies each station, its dialog shows the bytes read, a changed setting reaches the
+    ''' stand-in's store with "Alle aktualisieren" and is read back equal (Status g).
+    ''' </summary>
+    <Fact>
+    Public Sub Online_gelesen_geaendert_und_aktualisiert()
+        UI.Run(Sub()
+                   Dim f As form_main = OnlineTests.Hauptfenster()
+                   Dim p As obdavio_project = f.o_projektliste(1)
+                   For Each a As String() In New String()() {New String() {"9001", "0"}, New String() {"9002", "1"}, New String() {"9003", "5"}, New String() {"9004", "1"}}
+                       p.geraeteliste.Add(New obdavio_device(a(0), a(1), a(1)), a(0))
+                   Next
+                   f.UpdateTree(True)
+                   Dim ish As Ish3030Device = p.geraeteliste("9001"), tc As tc40 = p.geraeteliste("9002")
+                   Dim fil As FilDevice = p.geraeteliste("9003"), e60 As DeviceBase = p.geraeteliste("9004")
+                   ish.display(p)
+                   Dim d1 As dialog_ish3030 = ish.myfenster
+                   Assert.Equal(3, d1.cbox_asruf.SelectedIndex)
+                   d1.cbox_asruf.SelectedIndex = 9
+                   tc.display(p)
+                   Dim d2 As dialog_tc40 = tc.myfenster
+                   Assert.Equal(4, d2.cbox_intruf.SelectedIndex)
+                   d2.cbox_intruf.SelectedIndex = 1
+                   fil.display(p)
+                   Dim d3 As dialog_fil = fil.myfenster
+                   Assert.Equal(72, fil.o_stoarage.c_eepromvalues(0).Count)
+                   d3.cb_gruppe1.SelectedIndex = 17
+                   e60.display(p)
+                   Dim d4 As dialog_e60 = e60.myfenster
+                   Assert.Equal(5, d4.cbox_ertruf.SelectedIndex)
+                   d4.cbox_ertruf.SelectedIndex = 7
+                   f.AlleGeräteEEPROMsAktualisierenToolStripMenuItem.PerformClick()
+                   For Each g As obdavio_device In New obdavio_device() {ish, tc, fil, e60}
+                       Assert.Equal("g"c, g.o_stoarage.Status)
+                   Next
+                   Assert.Equal("90", OnlineTests.Gespeichert("0", "9001", "00").Substring(6, 2))
+                   Assert.Equal("10", OnlineTests.Gespeichert("1", "9002", "00").Substring(12, 2))
+                   Assert.Equal("11", OnlineTests.Gespeichert("5", "9003", "00").Substring(64, 2))
+                   Assert.Equal("70", OnlineTests.Gespeichert("1", "9004", "00").Substring(18, 2))
+                   OnlineTests.Schliessen(f)
+               End Sub)
+    End Sub
+End Class
