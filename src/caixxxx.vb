@@ -11,6 +11,9 @@
         icon = 8
         typ = 2
         s_name = "CAIxxxx"
+        ' The lengths of an ImmDevice: 32 bytes on page 0, 128 on each slot page.
+        o_stoarage.lenght1 = 32
+        o_stoarage.lenght2 = 128
     End Sub
 
     Overrides Function show_me() As Boolean

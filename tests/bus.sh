@@ -23,9 +23,10 @@ PSI 74565 21 00
 9002 1 280 1 123 0 0:indoor_test.eep
 9003 5 102 1 123 0 0:indoor_test.eep
 9004 1 400 1 123 0 0:indoor_test.eep
+9005 1 208 1 123 0 0:indoor_test.eep
 EOF
   printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep
-  # 9001..9004 (IndoorTests.vb: ISH3030, TC40, FIL1101, e60) start from indoor_test.eep, 72 bytes with
+  # 9001..9005 (IndoorTests.vb: ISH3030, TC40, FIL1101, e60, CAI) start from indoor_test.eep, 72 bytes with
   # the ring tones 3, 4, 5 and 2 in the high nibbles of bytes 3, 6, 9 and 12.
   printf '0000:00 00 00 30 00 00 40 00\n0008:00 50 00 00 20 00 00 00\n' > indoor_test.eep
   for a in 0010 0018 0020 0028 0030 0038 0040; do printf '%s:00 00 00 00 00 00 00 00\n' $a; done >> indoor_test.eep )

@@ -337,7 +337,7 @@ Public Class IndoorTests
     End Sub
 
     ''' <summary>
-    ''' Online against the bus stand-in (tests/bus.sh, 9001..9004 seeded from indoor_test.eep): the
+    ''' Online against the bus stand-in (tests/bus.sh, 9001..9005 seeded from indoor_test.eep): the
     ''' program identifies each station, its dialog shows the bytes read, a changed setting reaches the
     ''' stand-in's store with "Alle aktualisieren" and is read back equal (Status g).
     ''' </summary>
@@ -346,7 +346,7 @@ Public Class IndoorTests
         UI.Run(Sub()
                    Dim f As form_main = OnlineTests.Hauptfenster()
                    Dim p As obdavio_project = f.o_projektliste(1)
-                   For Each a As String() In New String()() {New String() {"9001", "0"}, New String() {"9002", "1"}, New String() {"9003", "5"}, New String() {"9004", "1"}}
+                   For Each a As String() In New String()() {New String() {"9001", "0"}, New String() {"9002", "1"}, New String() {"9003", "5"}, New String() {"9004", "1"}, New String() {"9005", "1"}}
                        p.geraeteliste.Add(New obdavio_device(a(0), a(1), a(1)), a(0))
                    Next
                    f.UpdateTree(True)
@@ -368,6 +368,10 @@ Public Class IndoorTests
                    Dim d4 As dialog_e60 = e60.myfenster
                    Assert.Equal(5, d4.cbox_ertruf.SelectedIndex)
                    d4.cbox_ertruf.SelectedIndex = 7
+                   Dim cai As caixxxx = p.geraeteliste("9005")
+                   cai.display(p)
+                   Assert.Equal(32, cai.o_stoarage.c_eepromvalues(0).Count)
+                   Assert.Equal(3, CType(cai.myfenster, dialog_caixxxx).cbox_asruf.SelectedIndex)
                    f.AlleGeräteEEPROMsAktualisierenToolStripMenuItem.PerformClick()
                    For Each g As obdavio_device In New obdavio_device() {ish, tc, fil, e60}
                        Assert.Equal("g"c, g.o_stoarage.Status)
