@@ -11,13 +11,13 @@ Partial Public Class form_main
         If TreeView1.SelectedNode.Level = 3 Then
             selected_device = CType(TreeView1.SelectedNode.Tag, obdavio_device)
             selected_project = CType(TreeView1.SelectedNode.Parent.Parent.Tag, obdavio_project)
-            ' The factory-state question is asked only with erwtkisv on and for a belsavex_is device in
+            ' The factory-state question is asked only with erwtkisv on and for a BelsavexDevice in
             ' video configuration. Otherwise werkszustand_laden keeps its current value.
             If My.Settings.erwtkisv Then
                 Dim nachfrage As Boolean = False
-                If selected_device.ToString.Contains("belsavex_is") Then
+                If selected_device.ToString.Contains("BelsavexDevice") Then
                     ' This implicit conversion relies on every device whose ToString contains
-                    ' "belsavex_is" being a BelsavexDevice. Any other object would make it throw.
+                    ' "BelsavexDevice" being a BelsavexDevice. Any other object would make it throw.
                     Dim tkisv As BelsavexDevice = selected_device
                     nachfrage = tkisv.videokonfiguration
                 End If
@@ -58,7 +58,7 @@ Partial Public Class form_main
                         ipkey.deregister(selected_device.serialnumber)
                     Next
                 End If
-                If selected_device.ToString.Contains("belsavex_is") And werkszustand_laden Then
+                If selected_device.ToString.Contains("BelsavexDevice") And werkszustand_laden Then
                     ' The upper bound is inclusive, so indexes 0 through Min(sides, 8) are
                     ' cleared. With sides = 3 that is four entries, and any value above 8 clears
                     ' nine. c_eepromvalues must hold at least that many entries.
@@ -112,11 +112,11 @@ Partial Public Class form_main
             Dim selected_device As obdavio_device = CType(TreeView1.SelectedNode.Tag, obdavio_device)
             If My.Settings.erwtkisv Then
                 Dim nachfrage As Boolean = False
-                If selected_device.ToString.Contains("belsavex_is") Then
+                If selected_device.ToString.Contains("BelsavexDevice") Then
                     Dim tkisv As BelsavexDevice = selected_device
                     If tkisv.videokonfiguration Then
                         ' Unlike the read-out, this asks only while the second storage is not
-                        ' b_selected. For a belsavex_is device in video configuration, o_stoarage2 must
+                        ' b_selected. For a BelsavexDevice in video configuration, o_stoarage2 must
                         ' exist here.
                         If Not selected_device.o_stoarage2.b_selected Then
                             nachfrage = True
@@ -194,10 +194,10 @@ Partial Public Class form_main
         End If
         If My.Settings.erwtkisv Then
             Dim nachfrage As Boolean = False
-            ' Or accumulates, so a single belsavex_is device in video configuration among many is
+            ' Or accumulates, so a single BelsavexDevice in video configuration among many is
             ' enough to trigger the warning.
             For Each akt_device In akt_project.geraeteliste
-                If akt_device.ToString.Contains("belsavex_is") Then
+                If akt_device.ToString.Contains("BelsavexDevice") Then
                     Dim tkisv As BelsavexDevice = akt_device
                     nachfrage = nachfrage Or tkisv.videokonfiguration
                 End If

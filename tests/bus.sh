@@ -24,6 +24,7 @@ PSI 74565 21 00
 9003 5 102 1 123 0 0:indoor_test.eep
 9004 1 400 1 123 0 0:indoor_test.eep
 9005 1 208 1 123 0 0:indoor_test.eep
+9006 1 420 1 204 0,80-89
 EOF
   printf '0000:00 81 00 05 3F 06 0A 14\n0008:00 00 00 00 00 00 00 00\n0010:00 00 00 00 00 00 00 00\n' > bvs30_test.eep
   # 9001..9005 (IndoorTests.vb: ISH3030, TC40, FIL1101, e60, CAI) start from indoor_test.eep, 72 bytes with

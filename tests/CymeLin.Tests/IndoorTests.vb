@@ -383,4 +383,39 @@ Public Class IndoorTests
                    OnlineTests.Schliessen(f)
                End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Reading a TKISV in video configuration (erwtkisv, firmware from 338) asks first whether to
+    ''' start from the factory state; that choice loads both stores' default state instead of reading.
+    ''' </summary>
+    <Fact>
+    Public Sub TKISV_Auslesen_fragt_nach_dem_Werkszustand()
+        Dim erw As Boolean = MySettings.Default.erwtkisv
+        Try
+            UI.Run(Sub()
+                       MySettings.Default.erwtkisv = True
+                       Dim f As form_main = OnlineTests.Hauptfenster()
+                       Dim p As obdavio_project = f.o_projektliste(1)
+                       p.geraeteliste.Add(New obdavio_device("9006", "1", "1"), "9006")
+                       f.UpdateTree(True)
+                       Dim g As BelsavexDevice = p.geraeteliste("9006")
+                       Assert.True(g.videokonfiguration)
+                       f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes(0).Nodes(0).Nodes(0)
+                       Dim gefragt As Boolean = False
+                       UI.Wenn(Function()
+                                   If Not MyProject.Forms.dialog_werkszustand.Visible Then Return False
+                                   gefragt = True
+                                   Return UI.Klick(MyProject.Forms.dialog_werkszustand.b_weiter)
+                               End Function)
+                       f.AuslesenToolStripMenuItem.PerformClick()
+                       Assert.True(gefragt)
+                       Assert.IsType(Of dialog_belsavex_is)(g.myfenster)
+                       Assert.Equal(2328, g.o_stoarage2.c_eepromvalues(0).Count)
+                       Assert.False(f.werkszustand_laden)
+                       OnlineTests.Schliessen(f)
+                   End Sub)
+        Finally
+            MySettings.Default.erwtkisv = erw
+        End Try
+    End Sub
 End Class
