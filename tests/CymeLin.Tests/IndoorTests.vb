@@ -111,7 +111,7 @@ Public Class IndoorTests
     End Sub
 
     <Fact>
-    Public Sub IMM_Tastenmodul_Taste_als_Internruf()
+    Public Sub IMM_Tasten_der_Module_1_und_5()
         UI.Run(Sub()
                    Dim p As obdavio_project = Projekt()
                    Dim g As obdavio_device = Erkannt(p, "0", "B00")
@@ -126,6 +126,12 @@ Public Class IndoorTests
                    Assert.Equal("0001", g.o_stoarage.get_bits(1, 32, 7, 4))
                    Assert.Equal(12345, Bin2Dec(g.o_stoarage.get_bits(1, 32, 3, 20)))
                    Assert.False(Haupt.tastendialog)
+                   Dim t5 As dialog_imm0050_taste = Taste(Of dialog_imm0050_taste)(CType(Tasten(d, "immtasten")(4)(1), Control))
+                   t5.ComboBox1.SelectedIndex = 1
+                   t5.Seriennummer1.Text = "222"
+                   t5.OK_Button.PerformClick()
+                   Assert.Equal("10", g.o_stoarage.get_bits(5, 16, 1, 2))
+                   Assert.Equal(222, Bin2Dec(g.o_stoarage.get_bits(5, 17, 3, 20)))
                End Sub)
     End Sub
 
@@ -172,7 +178,7 @@ Public Class IndoorTests
     End Sub
 
     <Fact>
-    Public Sub TC20x_aus_der_Typwahl_oeffnet_als_TC2000()
+    Public Sub TC20x_aus_der_Typwahl_oeffnet_als_TC2000_TC20P_Taste()
         UI.Run(Sub()
                    Dim p As obdavio_project = Projekt()
                    Dim g As obdavio_device = Gewaehlt(p, Function(alt) New Device(alt))
@@ -180,6 +186,16 @@ Public Class IndoorTests
                    Assert.Equal("TC2000", d.l_typ.Text)
                    d.cbox_asruf.SelectedIndex = 6
                    Assert.Equal("0110", g.o_stoarage.get_bits(0, 3, 7, 4))
+                   ' A TC20P: its first left key is programmed with dialog_tc_taste.
+                   Dim tp As obdavio_device = Gewaehlt(p, Function(alt) New Device(alt))
+                   tp.s_name = "TC20P:"
+                   Dim dp As dialog_tc20x = Oeffnen(Of dialog_tc20x)(tp, p)
+                   Dim t As dialog_tc_taste = Taste(Of dialog_tc_taste)(CType(Tasten(dp, "tctasten")(1), Control))
+                   t.ComboBox1.SelectedIndex = 2
+                   t.Seriennummer1.Text = "3333"
+                   t.OK_Button.PerformClick()
+                   Assert.Equal("10", tp.o_stoarage.get_bits(0, 13, 5, 2))
+                   Assert.Equal(3333, Bin2Dec(tp.o_stoarage.get_bits(0, 3, 3, 20)))
                End Sub)
     End Sub
 
