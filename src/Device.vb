@@ -9,8 +9,8 @@ Public Class Device
         Me.s_label = olddevice.s_label
         Me.s_serialnumber = olddevice.serialnumber
         Me.s_version = olddevice.version
-        ' Offline this name loads the TC2000 default image; dialog_tc20x names the type from the
-        ' memory.
+        ' Until its dialog has read the type from byte 0, standard() loads the TC2000 image for this
+        ' name.
         Me.s_name = "TC20x:"
         Me.i_treenode = 0
         o_stoarage.sides = 0

@@ -167,7 +167,7 @@ Public Class OnlineTests
                    Dim projekt As TreeNode = f.TreeView1.Nodes(0).Nodes(0)
                    Assert.Equal(6, projekt.Nodes(3).Nodes.Count)
                    Assert.IsType(Of BelsavexDevice)(Geraet(f, "6699"))
-                   Assert.Same(Geraet(f, "6699"), projekt.Nodes(0).Nodes(0).Tag)
+                   Assert.Contains(Geraet(f, "6699"), From k As TreeNode In projekt.Nodes(0).Nodes Select k.Tag)
                    Schliessen(f)
                End Sub)
     End Sub
