@@ -175,11 +175,9 @@ Public Class dialog_ish
     End Sub
 
     ''' <summary>
-    ''' This runs on both Leave and TextChanged, so every keystroke writes the 20-bit field. Empty
-    ''' text becomes "0" so CInt gets a number. That assignment fires TextChanged once more, with
-    ''' "0".
+    ''' Writes the 20-bit field when the box is left. Empty text becomes "0" so CInt gets a number.
     ''' </summary>
-    Private Sub sn_parallel_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sn_parallel.Leave, sn_parallel.TextChanged
+    Private Sub sn_parallel_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sn_parallel.Leave
         'Funktion: ändert Parallele Seriennummer
         If sn_parallel.Text = "" Then sn_parallel.Text = "0"
         myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(CInt(sn_parallel.Text)), 20)

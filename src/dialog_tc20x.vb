@@ -80,8 +80,6 @@ Public Class dialog_tc20x
         Else
             cbox_as2ruf.SelectedIndex = tmp
         End If
-        ' This assignment fires sn_parallel_Leave through TextChanged, which writes the value
-        ' straight back.
         sn_parallel.Text = (Bin2Dec(myowner.o_stoarage.get_bits(0, 9, 3, 20)))
         If kennung = 10 Then
             gruppe_ttn.Visible = True
@@ -347,8 +345,8 @@ Public Class dialog_tc20x
         myowner.o_stoarage.set_bits(0, 3, 7, Dec2Bin(cbox_asruf.SelectedIndex), 4)
     End Sub
 
-    Private Sub sn_parallel_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles sn_parallel.TextChanged, sn_parallel.Leave
-        ' Runs on every text change as well as on Leave. An empty box is stored as 0. The field is
+    Private Sub sn_parallel_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles sn_parallel.Leave
+        ' Runs when the box is left. An empty box is stored as 0. The field is
         ' 20 bits wide, so it holds 0 to 1048575.
         If sn_parallel.Text = "" Then sn_parallel.Text = "0"
         myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(CInt(sn_parallel.Text)), 20)

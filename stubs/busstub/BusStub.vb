@@ -29,7 +29,8 @@
 '   " A1" + AS -> the key reader with that AS address presents its next key (see Key reader below)
 '   " 5" + S + "C1" (DCS module search) -> " 0C" + B + slot + "0" + FFF for each module of the
 '              device's "module:" field (B = C, D, E for 1, 2, 3 keys; slot 0..3; FFF its firmware)
-'   " 6" + S + "CC" (key test) -> "%1", and a second later " 680" + the "taste:" field + "CC"
+'   " 6" + S + "CC" (key test) -> "%1", and a second later " 680" + the "taste:" field + "CC";
+'              for a station listed with "funk" (radio sensor test) " 690000CC" instead
 '   Anything else (SMS words, alarm test, programming mode, camera) gets no answer.
 Imports System.IO
 Imports System.Text
@@ -48,6 +49,7 @@ Module BusStub
         Public Eep As New Dictionary(Of Integer, String)
         Public Keys As New List(Of String), KeyNext As Integer   ' key reader: keys=... in the list
         Public Modules As String = "", Taste As String = ""   ' keys per DCS module slot; key pressed in the key test
+        Public Funk As Boolean   ' a radio sensor is triggered in the radio sensor test
     End Class
 
     Dim geraete As New List(Of Geraet)
@@ -165,9 +167,9 @@ Module BusStub
                 Next
             Else
                 Send("%1")
-                If d.Taste = "" Then Return
+                If d.Taste = "" AndAlso Not d.Funk Then Return
                 Thread.Sleep(1000)
-                Send(" 680" & d.Taste & "CC")
+                Send(If(d.Funk, " 690000CC", " 680" & d.Taste & "CC"))
             End If
         ElseIf r = " 8800" Then
             Send("$8801")
@@ -275,6 +277,8 @@ Module BusStub
                         d.Modules = f(k).Substring(7)
                     ElseIf f(k).StartsWith("taste:") Then
                         d.Taste = f(k).Substring(6)
+                    ElseIf f(k) = "funk" Then
+                        d.Funk = True
                     ElseIf colon > 0 Then
                         Dim eep As String = f(k).Substring(colon + 1).Replace("\"c, "/"c)
                         d.Eep(Convert.ToInt32(f(k).Substring(0, colon), 16)) = Path.Combine(folder, eep)

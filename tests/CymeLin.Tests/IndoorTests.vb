@@ -333,8 +333,8 @@ Public Class IndoorTests
     Public Sub Oeffnen_aendert_nichts_und_Seriennummer_beim_Verlassen()
         UI.Run(Sub()
                    Dim p As obdavio_project = Projekt()
-                   For Each art As String() In New String()() {New String() {"0", "000"}, New String() {"0", "C00"}, New String() {"1", "280"}}
-                       Dim g As obdavio_device = Erkannt(p, art(0), art(1))
+                   For Each g As obdavio_device In New obdavio_device() {Erkannt(p, "0", "000"), Erkannt(p, "0", "C00"), Erkannt(p, "1", "280"),
+                           Gewaehlt(p, Function(alt) New IndoorStation(alt, 0)), Gewaehlt(p, Function(alt) New Device(alt))}
                        g.standard()
                        g.o_stoarage.alles_unveraendert()
                        g.display(p)
@@ -350,6 +350,48 @@ Public Class IndoorTests
                        Assert.Equal("e"c, g.o_stoarage.Status)
                    Next
                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A saved project, read back as the program opens it, keeps each station's type, settings,
+    ''' module keys and second store.
+    ''' </summary>
+    <Fact>
+    Public Sub Projektdatei_haelt_Typ_Einstellungen_und_zweiten_Speicher()
+        Dim erw As Boolean = MySettings.Default.erwtkisv
+        Try
+            UI.Run(Sub()
+                       MySettings.Default.erwtkisv = True
+                       Dim p As obdavio_project = Projekt()
+                       Oeffnen(Of dialog_ish3030)(Erkannt(p, "0", "000"), p).cbox_intruf.SelectedIndex = 5
+                       Dim imm As obdavio_device = Erkannt(p, "0", "B00")
+                       imm.o_stoarage.sides = 15
+                       Dim t As dialog_imm_taste = Taste(Of dialog_imm_taste)(CType(Tasten(Oeffnen(Of dialog_imm)(imm, p), "immtasten")(0)(1), Control))
+                       t.cbox_funktion.SelectedIndex = 1
+                       t.sn_feld.Text = "12345"
+                       t.OK_Button.PerformClick()
+                       Dim tc As obdavio_device = Gewaehlt(p, Function(alt) New Device(alt))
+                       tc.s_name = "TC20P:"
+                       Oeffnen(Of dialog_tc20x)(tc, p).cbox_asruf.SelectedIndex = 6
+                       Oeffnen(Of dialog_belsavex_is)(Erkannt(p, "1", "420", "204"), p).cbox_video_anzahl.SelectedIndex = 2
+                       p.datei = IO.Path.GetTempFileName()
+                       Haupt.MenuProjekteSpeichern.PerformClick()
+                       Dim gelesen As obdavio_project
+                       Using datei As New IO.FileStream(p.datei, IO.FileMode.Open)
+                           gelesen = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(datei), obdavio_project)
+                       End Using
+                       Projekt()
+                       Assert.Equal(5, Oeffnen(Of dialog_ish3030)(gelesen.geraeteliste("9100"), gelesen).cbox_intruf.SelectedIndex)
+                       Oeffnen(Of dialog_imm)(gelesen.geraeteliste("9101"), gelesen)
+                       Assert.Equal(12345, Bin2Dec(gelesen.geraeteliste("9101").o_stoarage.get_bits(1, 32, 3, 20)))
+                       Dim d As dialog_tc20x = Oeffnen(Of dialog_tc20x)(gelesen.geraeteliste("9102"), gelesen)
+                       Assert.Equal("TC20P", d.l_typ.Text)
+                       Assert.Equal(6, d.cbox_asruf.SelectedIndex)
+                       Assert.Equal(2, Oeffnen(Of dialog_belsavex_is)(gelesen.geraeteliste("9103"), gelesen).cbox_video_anzahl.SelectedIndex)
+                   End Sub)
+        Finally
+            MySettings.Default.erwtkisv = erw
+        End Try
     End Sub
 
     ''' <summary>
