@@ -38,7 +38,7 @@ PSI 74565 21 00
 10005 1 815 1 105 0-3 "0:OBDAVIO Geraete/SKY/sky2221.eep" "1:OBDAVIO Geraete/SKYLINE/skyline2.eep" "2:OBDAVIO Geraete/SKYLINE/skyline2.eep" "3:OBDAVIO Geraete/SKYLINE/skyline2.eep"
 10006 1 830 1 105 0-3 "0:OBDAVIO Geraete/SKYLINE/skyline3012.eep" "1:OBDAVIO Geraete/SKYLINE/skyline2.eep" "2:OBDAVIO Geraete/SKYLINE/skyline2.eep" "3:OBDAVIO Geraete/SKYLINE/skyline2.eep"
 10007 1 809 1 105 0-3 "0:OBDAVIO Geraete/Carus/CAI2000/cai2000.eep" "1:OBDAVIO Geraete/Carus/CAI2000/cai2000_2.eep" "2:OBDAVIO Geraete/Carus/CAI2000/cai2000_2.eep" "3:OBDAVIO Geraete/Carus/CAI2000/cai2000_2.eep"
-9001 0 000 1 123 0 0:indoor_test.eep
+9001 0 000 1 123 0 0:indoor_test.eep funk
 9002 1 280 1 123 0 0:indoor_test.eep
 9003 5 102 1 123 0 0:indoor_test.eep
 9004 1 400 1 123 0 0:indoor_test.eep
@@ -56,7 +56,7 @@ EOF
   # call tone 5 (byte 3), floor door opener on (byte 15 bit 0), limit AS 33 (byte 22), rest 00.
   printf '0000:00 00 00 50 00 00 00 00\n0008:00 00 00 00 00 00 00 01\n0010:00 00 00 00 00 00 21 00\n' > ecoos_test.eep
   for a in 0018 0020 0028 0030 0038; do printf '%s:00 00 00 00 00 00 00 00\n' $a >> ecoos_test.eep; done
-  # 9001..9005 (IndoorTests.vb: ISH3030, TC40, FIL1101, e60, CAI) start from indoor_test.eep, 72 bytes with
+  # 9001..9005 (IndoorTests.vb: ISH3030 with a radio sensor, TC40, FIL1101, e60, CAI) start from indoor_test.eep, 72 bytes with
   # the ring tones 3, 4, 5 and 2 in the high nibbles of bytes 3, 6, 9 and 12.
   printf '0000:00 00 00 30 00 00 40 00\n0008:00 50 00 00 20 00 00 00\n' > indoor_test.eep
   for a in 0010 0018 0020 0028 0030 0038 0040; do printf '%s:00 00 00 00 00 00 00 00\n' $a; done >> indoor_test.eep )

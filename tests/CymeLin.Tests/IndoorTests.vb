@@ -374,6 +374,13 @@ Public Class IndoorTests
                        tc.s_name = "TC20P:"
                        Oeffnen(Of dialog_tc20x)(tc, p).cbox_asruf.SelectedIndex = 6
                        Oeffnen(Of dialog_belsavex_is)(Erkannt(p, "1", "420", "204"), p).cbox_video_anzahl.SelectedIndex = 2
+                       Dim uebrige As New List(Of obdavio_device)
+                       For Each art As String() In New String()() {New String() {"0", "800"}, New String() {"0", "C00"}, New String() {"1", "400"},
+                               New String() {"1", "280"}, New String() {"5", "102"}, New String() {"5", "104"}, New String() {"1", "200"}}
+                           uebrige.Add(Erkannt(p, art(0), art(1)))
+                           uebrige(uebrige.Count - 1).standard()
+                           uebrige(uebrige.Count - 1).o_stoarage.set_byte(0, "9", &H5A)
+                       Next
                        p.datei = IO.Path.GetTempFileName()
                        Haupt.MenuProjekteSpeichern.PerformClick()
                        Dim gelesen As obdavio_project
@@ -388,10 +395,34 @@ Public Class IndoorTests
                        Assert.Equal("TC20P", d.l_typ.Text)
                        Assert.Equal(6, d.cbox_asruf.SelectedIndex)
                        Assert.Equal(2, Oeffnen(Of dialog_belsavex_is)(gelesen.geraeteliste("9103"), gelesen).cbox_video_anzahl.SelectedIndex)
+                       For Each g As obdavio_device In uebrige
+                           Assert.IsType(g.GetType(), gelesen.geraeteliste(g.serialnumber))
+                           Assert.Equal(&H5A, CInt(gelesen.geraeteliste(g.serialnumber).o_stoarage.get_byte(0, "9")))
+                       Next
                    End Sub)
         Finally
             MySettings.Default.erwtkisv = erw
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The radio sensor test online: the station (9001, "funk" in tests/bus.sh) reports a sensor,
+    ''' and the bus is online again afterwards.
+    ''' </summary>
+    <Fact>
+    Public Sub ISH3030_Funksensor_anlernen_online()
+        UI.Run(Sub()
+                   Dim f As form_main = OnlineTests.Hauptfenster()
+                   Dim p As obdavio_project = f.o_projektliste(1)
+                   p.geraeteliste.Add(New obdavio_device("9001", "0", "0"), "9001")
+                   f.UpdateTree(True)
+                   p.geraeteliste("9001").display(p)
+                   Meldung.Beantworten(DialogResult.OK)
+                   CType(p.geraeteliste("9001").myfenster, dialog_ish3030).b_funksensor.PerformClick()
+                   Assert.Equal("Funksensor erkannt: 690000CC", Meldung.Texte(Meldung.Texte.Count - 1))
+                   Assert.True(f.SP_Bus.IsOpen)
+                   OnlineTests.Schliessen(f)
+               End Sub)
     End Sub
 
     ''' <summary>
