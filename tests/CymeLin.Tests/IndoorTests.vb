@@ -381,12 +381,7 @@ Public Class IndoorTests
                            uebrige(uebrige.Count - 1).standard()
                            uebrige(uebrige.Count - 1).o_stoarage.set_byte(0, "9", &H5A)
                        Next
-                       p.datei = IO.Path.GetTempFileName()
-                       Haupt.MenuProjekteSpeichern.PerformClick()
-                       Dim gelesen As obdavio_project
-                       Using datei As New IO.FileStream(p.datei, IO.FileMode.Open)
-                           gelesen = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(datei), obdavio_project)
-                       End Using
+                       Dim gelesen As obdavio_project = Gespeichert_und_gelesen(p)
                        Projekt()
                        Assert.Equal(5, Oeffnen(Of dialog_ish3030)(gelesen.geraeteliste("9100"), gelesen).cbox_intruf.SelectedIndex)
                        Oeffnen(Of dialog_imm)(gelesen.geraeteliste("9101"), gelesen)

@@ -228,12 +228,7 @@ Public Class OutdoorTests
                    Dim eco As ecoos = Erkannt(p, "1"c, "800", "10", "10010")
                    CType(eco.myfenster, dialog_sky).cb_internruf.Checked = True
                    Haupt.UpdateTree(False)
-                   p.datei = IO.Path.GetTempFileName()
-                   Haupt.MenuProjekteSpeichern.PerformClick()
-                   Dim gelesen As obdavio_project
-                   Using datei As New IO.FileStream(p.datei, IO.FileMode.Open)
-                       gelesen = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(datei), obdavio_project)
-                   End Using
+                   Dim gelesen As obdavio_project = Gespeichert_und_gelesen(p)
                    ' The copies open offline with what was set, from their own memory image.
                    Projekt()
                    Dim pak2 As PakDevice = gelesen.geraeteliste("10000")

@@ -108,12 +108,7 @@ Public Class ProjectTests
                    bvs.standard()
                    bvs.o_stoarage.set_byte(0, "5", 42)
                    bvs.childs.Add(New PetDevice(bvs))
-                   p.datei = IO.Path.GetTempFileName()
-                   Haupt.MenuProjekteSpeichern.PerformClick()
-                   Dim gelesen As obdavio_project
-                   Using datei As New IO.FileStream(p.datei, IO.FileMode.Open)
-                       gelesen = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(datei), obdavio_project)
-                   End Using
+                   Dim gelesen As obdavio_project = Gespeichert_und_gelesen(p)
                    Dim kopie As Bvs30Device = CType(gelesen.geraeteliste(bvs.serialnumber), Bvs30Device)
                    Assert.Equal(42, kopie.o_stoarage.get_byte(0, "5"))
                    Assert.False(kopie.is_visible)

@@ -73,6 +73,18 @@ Public Module UI
         IO.File.WriteAllText(datei, zeilen.ToString())
         Return datei
     End Function
+
+    ''' <summary>
+    ''' Saves the project into a new file with form_main's menu and reads the file back as the program
+    ''' opens a project.
+    ''' </summary>
+    Public Function Gespeichert_und_gelesen(ByVal p As obdavio_project) As obdavio_project
+        p.datei = IO.Path.GetTempFileName()
+        CymeLin.My.MyProject.Forms.form_main.MenuProjekteSpeichern.PerformClick()
+        Using datei As New IO.FileStream(p.datei, IO.FileMode.Open)
+            Return CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(datei), obdavio_project)
+        End Using
+    End Function
 End Module
 
 Public Module Meldung
