@@ -34,14 +34,7 @@ Public Class DeviceTypeTests
                        MySettings.Default.obdavio = True
                        MySettings.Default.belsavex = True
                        Dim haupt As form_main = MyProject.Forms.form_main
-                       If Not haupt.Visible Then
-                           haupt.demo = True
-                           haupt.Show()
-                       End If
-                       If haupt.SP_Bus.IsOpen Then haupt.offline()
-                       haupt.o_projektliste.Clear()
-                       Dim p As New obdavio_project("Typen", "default")
-                       haupt.o_projektliste.Add(p, p.s_name)
+                       Dim p As obdavio_project = Leeres_Projekt("Typen")
                        haupt.UpdateTree(False)
 
                        Dim typ As String = ""

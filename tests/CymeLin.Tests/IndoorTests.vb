@@ -13,26 +13,6 @@ Public Class IndoorTests
     End Property
 
     ''' <summary>
-    ''' form_main offline (demo path) with one new, empty project.
-    ''' </summary>
-    Private Shared Function Projekt() As obdavio_project
-        If Haupt.Visible Then
-            For Each f As Form In Haupt.MdiChildren
-                f.Close()
-            Next
-            If Haupt.SP_Bus.IsOpen Then Haupt.offline()
-        Else
-            Haupt.demo = True
-            Haupt.Show()
-        End If
-        Haupt.tastendialog = False
-        Haupt.o_projektliste.Clear()
-        Dim p As New obdavio_project("Innen", "default")
-        Haupt.o_projektliste.Add(p, p.s_name)
-        Return p
-    End Function
-
-    ''' <summary>
     ''' A device of family familie found on the bus and identified by its type code, as the search does.
     ''' </summary>
     Private Shared Function Erkannt(ByVal p As obdavio_project, ByVal familie As String, ByVal kennung As String, Optional ByVal fw As String = "123") As obdavio_device
@@ -91,7 +71,7 @@ Public Class IndoorTests
     <Fact>
     Public Sub ISH3030_Rufton_Internruf()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
                    Dim g As obdavio_device = Erkannt(p, "0", "000")
                    Dim d As dialog_ish3030 = Oeffnen(Of dialog_ish3030)(g, p)
                    d.cbox_intruf.SelectedIndex = 5
@@ -102,7 +82,7 @@ Public Class IndoorTests
     <Fact>
     Public Sub IVH3222_Rufton_Tuerruf()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
                    Dim g As obdavio_device = Erkannt(p, "0", "800")
                    Dim d As dialog_ivh3222 = Oeffnen(Of dialog_ivh3222)(g, p)
                    d.cbox_asruf.SelectedIndex = 3
@@ -113,7 +93,7 @@ Public Class IndoorTests
     <Fact>
     Public Sub IMM_Tasten_der_Module_1_und_5()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
                    Dim g As obdavio_device = Erkannt(p, "0", "B00")
                    ' Slots 1 and 5 answered the probe.
                    g.o_stoarage.sides = 15
@@ -138,7 +118,7 @@ Public Class IndoorTests
     <Fact>
     Public Sub CAIxxxx_Grundmodul_Rufton_Etagenruf()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
                    Dim g As obdavio_device = Erkannt(p, "1", "208")
                    Dim d As dialog_caixxxx = Oeffnen(Of dialog_caixxxx)(g, p)
                    d.cbox_ertruf.SelectedIndex = 2
@@ -149,7 +129,7 @@ Public Class IndoorTests
     <Fact>
     Public Sub VMH_Taste_1_als_Internruf_3()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
                    Dim g As obdavio_device = Erkannt(p, "0", "C01")
                    Dim d As dialog_vmx = Oeffnen(Of dialog_vmx)(g, p)
                    Dim t As dialog_vm_taste = Taste(Of dialog_vm_taste)(CType(Tasten(d, "tasten")(1), Control))
@@ -164,7 +144,7 @@ Public Class IndoorTests
     <Fact>
     Public Sub ISH1030_und_TTN_aus_der_Typwahl_Gruppe()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
                    Dim g As obdavio_device = Gewaehlt(p, Function(alt) New IndoorStation(alt, 0))
                    Dim d As dialog_ish = Oeffnen(Of dialog_ish)(g, p)
                    d.cbox_intruf.SelectedIndex = 4
@@ -180,7 +160,7 @@ Public Class IndoorTests
     <Fact>
     Public Sub TC20x_aus_der_Typwahl_oeffnet_als_TC2000_TC20P_Taste()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
                    Dim g As obdavio_device = Gewaehlt(p, Function(alt) New Device(alt))
                    Dim d As dialog_tc20x = Oeffnen(Of dialog_tc20x)(g, p)
                    Assert.Equal("TC2000", d.l_typ.Text)
@@ -202,7 +182,7 @@ Public Class IndoorTests
     <Fact>
     Public Sub FIL1101_Alarmgruppe()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
                    Dim g As obdavio_device = Erkannt(p, "5", "102")
                    Dim d As dialog_fil = Oeffnen(Of dialog_fil)(g, p)
                    d.cb_gruppe1.SelectedIndex = 17
@@ -213,7 +193,7 @@ Public Class IndoorTests
     <Fact>
     Public Sub TKLW_Grenz_AS()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
                    Dim g As obdavio_device = Erkannt(p, "5", "104")
                    Dim d As dialog_tklw = Oeffnen(Of dialog_tklw)(g, p)
                    d.cbox_grenzas.SelectedIndex = 12
@@ -224,7 +204,7 @@ Public Class IndoorTests
     <Fact>
     Public Sub E60_Typ_und_Taste_Lichtschalten()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
                    Dim g As obdavio_device = Erkannt(p, "1", "400")
                    Dim d As dialog_e60 = Oeffnen(Of dialog_e60)(g, p)
                    Assert.Equal(8, d.cbox_is_auswahl.Items.Count)
@@ -240,7 +220,7 @@ Public Class IndoorTests
     <Fact>
     Public Sub TKIS_Gespraechslautstaerke()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
                    Dim g As obdavio_device = Erkannt(p, "1", "410")
                    Dim d As dialog_belsavex_is = Oeffnen(Of dialog_belsavex_is)(g, p)
                    Assert.Equal(23, d.cbox_is_auswahl.Items.Count)
@@ -256,7 +236,7 @@ Public Class IndoorTests
         Try
             UI.Run(Sub()
                        MySettings.Default.erwtkisv = True
-                       Dim p As obdavio_project = Projekt()
+                       Dim p As obdavio_project = Leeres_Projekt("Innen")
                        Dim g As BelsavexDevice = Erkannt(p, "1", "420", "204")
                        Assert.True(g.videokonfiguration)
                        Dim d As dialog_belsavex_is = Oeffnen(Of dialog_belsavex_is)(g, p)
@@ -272,7 +252,7 @@ Public Class IndoorTests
     <Fact>
     Public Sub TC40_Taste_4_als_Rufumleitung()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
                    Dim g As obdavio_device = Erkannt(p, "1", "280")
                    Dim d As dialog_tc40 = Oeffnen(Of dialog_tc40)(g, p)
                    Dim t As dialog_tc40_taste = Taste(Of dialog_tc40_taste)(CType(Tasten(d, "tasten")(4), Control))
@@ -291,7 +271,7 @@ Public Class IndoorTests
     <Fact>
     Public Sub Grundzustaende_haben_die_Laenge_der_Klasse()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
                    For Each art As String() In New String()() {
                        New String() {"0", "000"}, New String() {"0", "001"}, New String() {"0", "002"}, New String() {"0", "003"},
                        New String() {"1", "010"}, New String() {"1", "011"}, New String() {"1", "013"}, New String() {"1", "015"},
@@ -332,7 +312,7 @@ Public Class IndoorTests
     <Fact>
     Public Sub Oeffnen_aendert_nichts_und_Seriennummer_beim_Verlassen()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
                    For Each g As obdavio_device In New obdavio_device() {Erkannt(p, "0", "000"), Erkannt(p, "0", "C00"), Erkannt(p, "1", "280"),
                            Gewaehlt(p, Function(alt) New IndoorStation(alt, 0)), Gewaehlt(p, Function(alt) New Device(alt))}
                        g.standard()
@@ -362,7 +342,7 @@ Public Class IndoorTests
         Try
             UI.Run(Sub()
                        MySettings.Default.erwtkisv = True
-                       Dim p As obdavio_project = Projekt()
+                       Dim p As obdavio_project = Leeres_Projekt("Innen")
                        Oeffnen(Of dialog_ish3030)(Erkannt(p, "0", "000"), p).cbox_intruf.SelectedIndex = 5
                        Dim imm As obdavio_device = Erkannt(p, "0", "B00")
                        imm.o_stoarage.sides = 15
@@ -382,7 +362,7 @@ Public Class IndoorTests
                            uebrige(uebrige.Count - 1).o_stoarage.set_byte(0, "9", &H5A)
                        Next
                        Dim gelesen As obdavio_project = Gespeichert_und_gelesen(p)
-                       Projekt()
+                       Leeres_Projekt("Innen")
                        Assert.Equal(5, Oeffnen(Of dialog_ish3030)(gelesen.geraeteliste("9100"), gelesen).cbox_intruf.SelectedIndex)
                        Oeffnen(Of dialog_imm)(gelesen.geraeteliste("9101"), gelesen)
                        Assert.Equal(12345, Bin2Dec(gelesen.geraeteliste("9101").o_stoarage.get_bits(1, 32, 3, 20)))

@@ -16,14 +16,7 @@ Public Class ModuleTests
     Private Shared Sub Offline(ByVal test As Action(Of obdavio_project))
         UI.Run(Sub()
                    Dim f As form_main = MyProject.Forms.form_main
-                   If Not f.Visible Then
-                       f.demo = True
-                       f.Show()
-                   End If
-                   If f.SP_Bus.IsOpen Then f.offline()
-                   f.o_projektliste.Clear()
-                   Dim p As New obdavio_project("Module", "default")
-                   f.o_projektliste.Add(p, p.s_name)
+                   Dim p As obdavio_project = Leeres_Projekt("Module")
                    Try
                        test(p)
                    Finally

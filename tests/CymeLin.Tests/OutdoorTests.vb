@@ -27,25 +27,6 @@ Public Class OutdoorTests
     End Property
 
     ''' <summary>
-    ''' form_main offline (as the demo path opens it) with one empty project.
-    ''' </summary>
-    Private Function Projekt() As obdavio_project
-        If Not Haupt.Visible Then
-            Haupt.demo = True
-            Haupt.Show()
-        End If
-        If Haupt.SP_Bus.IsOpen Then Haupt.offline()
-        For Each f As Form In Haupt.MdiChildren
-            f.Close()
-        Next
-        Haupt.tastendialog = False
-        Haupt.o_projektliste.Clear()
-        Dim p As New obdavio_project("Aussen", "default")
-        Haupt.o_projektliste.Add(p, p.s_name)
-        Return p
-    End Function
-
-    ''' <summary>
     ''' A device of the bus search (family, type code, firmware) made by Geraet_identifizieren and
     ''' opened through display.
     ''' </summary>
@@ -125,7 +106,7 @@ Public Class OutdoorTests
     <Fact>
     Public Sub Klingeltaste_speichert_Seriennummer_und_Bezeichnung()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Aussen")
                    Dim pak As PakDevice = Erkannt(p, "2"c, "400")
                    Dim s As Short = Taste_belegen(pak.myfenster, 4711, "Haus A")
                    Assert.Equal(8, s)
@@ -133,7 +114,7 @@ Public Class OutdoorTests
                    Assert.Equal("Haus A", pak.myklingeltastenbezeichnungen("Klingeltaste Nr. 1"))
                    For Each mach As Func(Of obdavio_device, obdavio_device) In New Func(Of obdavio_device, obdavio_device)() {
                            Function(r) New PesDevice(r), Function(r) New PukDevice(r), Function(r) New TcuDevice(r), Function(r) New PdsDevice(r, 0)}
-                       p = Projekt()
+                       p = Leeres_Projekt("Aussen")
                        Dim g As obdavio_device = Gewaehlt(p, mach)
                        Dim f As Object = g.myfenster
                        If TypeOf f Is dialog_pes_basis Then CType(f, dialog_pes_basis).cbox_pes.SelectedIndex = 0
@@ -160,7 +141,7 @@ Public Class OutdoorTests
     Public Sub Stationstaste_speichert_Funktion_und_Seriennummer()
         UI.Run(Sub()
                    For Each geraet As String() In New String()() {New String() {"807", "3"}, New String() {"815", "3"}, New String() {"830", "2"}, New String() {"809", "4"}}
-                       Dim g As ecoos = Erkannt(Projekt(), "1"c, geraet(0), "10")
+                       Dim g As ecoos = Erkannt(Leeres_Projekt("Aussen"), "1"c, geraet(0), "10")
                        Klicken(Stationstaste(g.myfenster, CShort(geraet(1))))
                        Dim t As dialog_ecoos_taste = Offen(Of dialog_ecoos_taste)()
                        Assert.Equal(0, t.ComboBox1.SelectedIndex)
@@ -184,7 +165,7 @@ Public Class OutdoorTests
         UI.Run(Sub()
                    ' Sky 2221, skyline 3012 and CAI2000 have both buttons on their dialogs.
                    For Each kennung As String In New String() {"815", "830", "809"}
-                       Dim g As ecoos = Erkannt(Projekt(), "1"c, kennung, "10")
+                       Dim g As ecoos = Erkannt(Leeres_Projekt("Aussen"), "1"c, kennung, "10")
                        Dim knopf As Button = If(TypeOf g.myfenster Is dialog_cai2000, CType(g.myfenster, dialog_cai2000).Fvm1000Button, CType(g.myfenster, dialog_sky).Fvm1000Button)
                        Assert.True(knopf.Visible)
                        knopf.PerformClick()
@@ -205,7 +186,7 @@ Public Class OutdoorTests
                        Assert.False(Haupt.tastendialog)
                    Next
                    ' Skyline 3011 has the older picture memory dialog behind its key 3.
-                   Dim sl As skyline = Erkannt(Projekt(), "1"c, "820", "10")
+                   Dim sl As skyline = Erkannt(Leeres_Projekt("Aussen"), "1"c, "820", "10")
                    Klicken(Stationstaste(sl.myfenster, 3))
                    Dim a As dialog_bildspeichertaste = Offen(Of dialog_bildspeichertaste)()
                    a.cbox_verz_bildspeicher.SelectedIndex = 7
@@ -219,7 +200,7 @@ Public Class OutdoorTests
     <Fact>
     Public Sub Projektdatei_haelt_Einstellungen_Tastenzahl_und_Bezeichnungen()
         UI.Run(Sub()
-                   Dim p As obdavio_project = Projekt()
+                   Dim p As obdavio_project = Leeres_Projekt("Aussen")
                    Dim pak As PakDevice = Erkannt(p, "2"c, "400")
                    CType(pak.myfenster, dialog_pak).cbox_pak.SelectedIndex = 2
                    Taste_belegen(pak.myfenster, 4711, "Haus A")
@@ -230,7 +211,7 @@ Public Class OutdoorTests
                    Haupt.UpdateTree(False)
                    Dim gelesen As obdavio_project = Gespeichert_und_gelesen(p)
                    ' The copies open offline with what was set, from their own memory image.
-                   Projekt()
+                   Leeres_Projekt("Aussen")
                    Dim pak2 As PakDevice = gelesen.geraeteliste("10000")
                    pak2.display(gelesen)
                    Assert.Equal(2, CType(pak2.myfenster, dialog_pak).cbox_pak.SelectedIndex)
@@ -245,42 +226,15 @@ Public Class OutdoorTests
                End Sub)
     End Sub
 
-    Private Shared Function Warten(ByVal bedingung As Func(Of Boolean), ByVal sekunden As Integer) As Boolean
-        Dim ende As Date = Now.AddSeconds(sekunden)
-        Do Until bedingung()
-            If Now > ende Then Return False
-            System.Windows.Forms.Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Return True
-    End Function
-
     ''' <summary>
     ''' form_main online on the stand-in (COM1 in the test folder, tests/bus.sh) with one project
     ''' holding the bus device sn of this family, identified by the program.
     ''' </summary>
     Private Function Online(ByVal sn As String, ByVal familie As String) As obdavio_project
-        Haupt.fixcomport = "COM1"
-        If Not Haupt.Visible Then Haupt.Show()
-        If Not Haupt.SP_Bus.IsOpen Then Haupt.online(True)
-        Assert.True(Warten(Function() Haupt.s_psisn <> 0, 5))
-        Haupt.o_projektliste.Clear()
-        Dim p As New obdavio_project("Online", "default")
-        Haupt.o_projektliste.Add(p, p.s_name)
+        Dim p As obdavio_project = OnlineTests.Hauptfenster().o_projektliste(1)
         p.geraeteliste.Add(New obdavio_device(sn, familie, familie), sn)
         Haupt.UpdateTree(True)
         Return p
-    End Function
-
-    ''' <summary>
-    ''' A page as the stand-in keeps it after a write (busgeraete.txt.store): 512 hex digits, or "".
-    ''' </summary>
-    Private Shared Function Gespeichert(ByVal familie As String, ByVal sn As String, ByVal seite As String) As String
-        If Not IO.File.Exists("busgeraete.txt.store") Then Return ""
-        For Each zeile As String In IO.File.ReadAllLines("busgeraete.txt.store")
-            If zeile.StartsWith(familie & " " & sn & " " & seite & " ") Then Return zeile.Split(" "c)(3)
-        Next
-        Return ""
     End Function
 
     <Fact>
@@ -298,7 +252,7 @@ Public Class OutdoorTests
                    Haupt.TreeView1.SelectedNode = Haupt.TreeView1.Nodes(0).Nodes(0).Nodes(0).Nodes(0)
                    Haupt.AktualisierenToolStripMenuItem.PerformClick()
                    Assert.Equal("g"c, g.o_stoarage.Status)
-                   Assert.Equal("0000005000009000", Gespeichert("1", "10001", "00").Substring(0, 16))
+                   Assert.Equal("0000005000009000", OnlineTests.Gespeichert("1", "10001", "00").Substring(0, 16))
                    g.o_stoarage.c_eepromvalues(0)("6").value = 0
                    Assert.True(g.o_stoarage.load_from_device())
                    Assert.Equal(&H90, CInt(g.o_stoarage.get_byte(0, "6")))
@@ -310,7 +264,7 @@ Public Class OutdoorTests
     <Fact>
     Public Sub PAK_oeffnet_offline_und_haelt_die_AS_Adresse()
         UI.Run(Sub()
-                   Dim g As PakDevice = Erkannt(Projekt(), "2"c, "400")
+                   Dim g As PakDevice = Erkannt(Leeres_Projekt("Aussen"), "2"c, "400")
                    Assert.Equal(256, g.o_stoarage.c_eepromvalues(0).Count)
                    Dim d As dialog_pak = g.myfenster
                    Assert.Equal(0, d.cbox_as.SelectedIndex)
@@ -324,7 +278,7 @@ Public Class OutdoorTests
     <Fact>
     Public Sub PES_oeffnet_offline_und_haelt_die_Tastenzahl()
         UI.Run(Sub()
-                   Dim g As PesDevice = Gewaehlt(Projekt(), Function(r) New PesDevice(r))
+                   Dim g As PesDevice = Gewaehlt(Leeres_Projekt("Aussen"), Function(r) New PesDevice(r))
                    Dim d As dialog_pes = g.myfenster
                    ' The default marker AA 55 with byte 124 = 4 means no buttons yet.
                    Assert.Equal(0, g.tasten)
@@ -338,7 +292,7 @@ Public Class OutdoorTests
     <Fact>
     Public Sub PDS_oeffnet_offline_und_haelt_den_Rufton()
         UI.Run(Sub()
-                   Dim g As PdsDevice = Erkannt(Projekt(), "2"c, "420", "A40")
+                   Dim g As PdsDevice = Erkannt(Leeres_Projekt("Aussen"), "2"c, "420", "A40")
                    Dim d As dialog_pds = g.myfenster
                    Assert.Equal(0, d.cbox_rufton.SelectedIndex)
                    d.cbox_rufton.SelectedIndex = 3
@@ -349,7 +303,7 @@ Public Class OutdoorTests
     <Fact>
     Public Sub PUK_DSP_oeffnet_offline_und_haelt_die_Lautstaerke()
         UI.Run(Sub()
-                   Dim g As PukDevice = Erkannt(Projekt(), "2"c, "4E0")
+                   Dim g As PukDevice = Erkannt(Leeres_Projekt("Aussen"), "2"c, "4E0")
                    Dim d As dialog_puk = g.myfenster
                    Assert.True(d.P_dsp_regler.Visible)
                    d.TrackBar_audio.Value = 5
@@ -361,7 +315,7 @@ Public Class OutdoorTests
     <Fact>
     Public Sub TCU2_oeffnet_offline_und_haelt_die_Sprechzeit()
         UI.Run(Sub()
-                   Dim g As TcuDevice = Gewaehlt(Projekt(), Function(r) New TcuDevice(r))
+                   Dim g As TcuDevice = Gewaehlt(Leeres_Projekt("Aussen"), Function(r) New TcuDevice(r))
                    Dim d As dialog_tcu = g.myfenster
                    Assert.Equal(0, d.cbox_sprechzeit.SelectedIndex)
                    d.cbox_sprechzeit.SelectedIndex = 7
@@ -372,7 +326,7 @@ Public Class OutdoorTests
     <Fact>
     Public Sub Ecoos_oeffnet_offline_und_haelt_den_Rufton()
         UI.Run(Sub()
-                   Dim g As ecoos = Erkannt(Projekt(), "1"c, "807", "10")
+                   Dim g As ecoos = Erkannt(Leeres_Projekt("Aussen"), "1"c, "807", "10")
                    Assert.Equal("IVW2211 (Ecoos):", g.name)
                    Assert.Equal(64, g.o_stoarage.c_eepromvalues(0).Count)
                    Dim d As dialog_sky = g.myfenster
@@ -384,7 +338,7 @@ Public Class OutdoorTests
     <Fact>
     Public Sub CAI2000_oeffnet_offline_und_haelt_die_Gruppe()
         UI.Run(Sub()
-                   Dim g As Cai2000Device = Erkannt(Projekt(), "1"c, "809", "10")
+                   Dim g As Cai2000Device = Erkannt(Leeres_Projekt("Aussen"), "1"c, "809", "10")
                    Assert.Equal(256, g.o_stoarage.c_eepromvalues(3).Count)
                    Dim d As dialog_cai2000 = g.myfenster
                    d.cb_gruppe2.SelectedIndex = 9
@@ -395,7 +349,7 @@ Public Class OutdoorTests
     <Fact>
     Public Sub Sky_oeffnet_offline_und_haelt_einen_Internruf()
         UI.Run(Sub()
-                   Dim g As SkyDevice = Erkannt(Projekt(), "1"c, "815", "10")
+                   Dim g As SkyDevice = Erkannt(Leeres_Projekt("Aussen"), "1"c, "815", "10")
                    Assert.Equal("IVW2221 (Sky):", g.name)
                    Dim d As dialog_sky = g.myfenster
                    d.IrCountBox.SelectedIndex = 4
@@ -406,7 +360,7 @@ Public Class OutdoorTests
     <Fact>
     Public Sub Skyline_oeffnet_offline_und_haelt_die_Betriebs_LED()
         UI.Run(Sub()
-                   Dim g As skyline = Erkannt(Projekt(), "1"c, "830", "10")
+                   Dim g As skyline = Erkannt(Leeres_Projekt("Aussen"), "1"c, "830", "10")
                    Dim d As dialog_skyline = g.myfenster
                    Assert.True(d.cb_betriebsled.Visible)
                    d.cb_betriebsled.Checked = True

@@ -75,6 +75,27 @@ Public Module UI
     End Function
 
     ''' <summary>
+    ''' form_main offline, as the demo path opens it, with its device windows closed and one new,
+    ''' empty project of that name.
+    ''' </summary>
+    Public Function Leeres_Projekt(ByVal name As String) As obdavio_project
+        Dim f As form_main = CymeLin.My.MyProject.Forms.form_main
+        If Not f.Visible Then
+            f.demo = True
+            f.Show()
+        End If
+        If f.SP_Bus.IsOpen Then f.offline()
+        For Each fenster As Form In f.MdiChildren
+            fenster.Close()
+        Next
+        f.tastendialog = False
+        f.o_projektliste.Clear()
+        Dim p As New obdavio_project(name, "default")
+        f.o_projektliste.Add(p, p.s_name)
+        Return p
+    End Function
+
+    ''' <summary>
     ''' Saves the project into a new file with form_main's menu and reads the file back as the program
     ''' opens a project.
     ''' </summary>
