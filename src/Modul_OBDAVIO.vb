@@ -483,7 +483,7 @@ Module Modul_OBDAVIO
                         eab.erkannt = True
                     Case "020"
                         device.i_treenode = 2
-                        Dim vsv As New dummy(device, "TKVST1REG:")
+                        Dim vsv As New Fbi6110Device(device)
                         project.geraeteliste.Remove(sn)
                         project.geraeteliste.Add(vsv, sn)
                         vsv.erkannt = True
@@ -684,7 +684,7 @@ Module Modul_OBDAVIO
     Public Const _FBI6100 As String = "FBI6100"
     Public Const _FBI6101 As String = "FBI6101"
     ''' <summary>
-    ''' Holds "TKVST1REG", the same text as the name given to the dummy model for family "7", code
+    ''' Holds "TKVST1REG", the same text as the name of the Fbi6110Device made for family "7", code
     ''' "020", minus the colon.
     ''' </summary>
     Public Const _FBI6110 As String = "TKVST1REG"

@@ -84,6 +84,11 @@ Public Class dialog_device_selection
                 tp.geraeteliste.Remove(skey)
                 tp.geraeteliste.Add(i, skey)
                 the_device = i
+            Case "TC20L"
+                Dim i As New Tc20lDevice(the_device)
+                tp.geraeteliste.Remove(skey)
+                tp.geraeteliste.Add(i, skey)
+                the_device = i
             Case "VMH"
                 Dim i As New VmxDevice(the_device, 0)
                 tp.geraeteliste.Remove(skey)
@@ -214,6 +219,7 @@ Public Class dialog_device_selection
                     ListBox1.Items.Add("TKSVSTG600REG")
                 End If
             Case "5"
+                ListBox1.Items.Add("TC20L")
                 ListBox1.Items.Add("TC20Lx")
             Case "6"
                 If My.Settings.obdavio Then

@@ -91,6 +91,8 @@ Public Class dialog_pds
         Next
         h_tasten = anzahl * 38 + 4
         myowner.tasten = cbox_pes.SelectedIndex
+        ' Same coding that PdsDevice.show_me reads back from firmware 2624: byte 124 = key count.
+        myowner.o_stoarage.set_byte(0, 124, anzahl, True)
     End Sub
 
     Protected Overrides Sub trennlinien_zeichnen(ByVal g As Graphics, ByVal i As Short)

@@ -11,6 +11,7 @@ bus_preload="$bus_wurzel/stubs/ptyioctl.so"
   # Devices for OnlineTests.vb (format: stubs/busstub/devices.txt). 4661..4664 start from
   # bvs30_test.eep, a BVS30 page 0 whose bytes differ from the default file. 12001 is an AMI11200
   # (category 4, which the search tests don't count) for trying dialog_ami11200 online.
+  # 14004 is a TKVST1REG (family 7, code 020) for OnlineTests.vb.
   # 11001.. for ModuleTests.vb: a TCU3 (key 1;5 in the key test), a DCS with modules of 2 and 1 keys, an AMI1010x.
   # 7001 (a PAK, DeviceTypeTests.vb) starts from pak_test.eep: AS 21, bit 7 of byte 4, byte 255 = 5A.
   cat > busgeraete.txt <<'EOF'
@@ -24,6 +25,7 @@ PSI 74565 21 00
 6699 1 420 1 204 0
 14001 6 880 1 105 0 0:fvu14.txt
 14002 7 400 1 105 0
+14004 7 020 1 105 0
 14003 B 180 1 105 0-8 0:tleser14.txt keys=12345678,00ABCDEF
 12001 B D04 1 100 0 "0:OBDAVIO Geraete/AMI/AMI11200/ami11200.eep"
 11001 2 C02 1 123 0-2 taste:1;5

@@ -5,7 +5,7 @@ Imports System.Linq
 Imports System.Net.Sockets
 
 ''' <summary>
-''' FVU1401 controller, camera picture and key readers (issue 14), online against the stand-ins:
+''' FVU1401 controller, camera picture and key readers, online against the stand-ins:
 ''' the bus stand-in (devices 14001 FVU1401, 14002 FBI4500, 14003 key reader with keys, see
 ''' tests/bus.sh), the camera stand-in stubs/camstub on 127.0.0.1:18014 and a socat pair COM14 /
 ''' leser14 for the key reader on its own port.

@@ -119,7 +119,7 @@ Public Class DeviceTypeTests
                                    i += 1
                                Loop While i < typen.Count
                            Next
-                           Assert.Equal(40, p.geraeteliste.Count)
+                           Assert.Equal(41, p.geraeteliste.Count)
                        Finally
                            System.Windows.Forms.Application.DoEvents()
                            meldungen.Stop()

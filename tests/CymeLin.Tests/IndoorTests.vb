@@ -1,7 +1,7 @@
 Imports CymeLin.My
 
 ''' <summary>
-''' Indoor and video indoor stations (issue 9): each type made as the program makes it, opened
+''' Indoor and video indoor stations: each type made as the program makes it, opened
 ''' offline with its default state through display(), one setting changed through its control.
 ''' </summary>
 Public Class IndoorTests
@@ -123,6 +123,19 @@ Public Class IndoorTests
                    Dim d As dialog_caixxxx = Oeffnen(Of dialog_caixxxx)(g, p)
                    d.cbox_ertruf.SelectedIndex = 2
                    Assert.Equal("0010", g.o_stoarage.get_bits(0, 9, 7, 4))
+                   ' A CAI1100 (key module in slot 1): its keys lie inside the panel and open their dialog.
+                   Dim cai As obdavio_device = Erkannt(p, "1", "208")
+                   cai.o_stoarage.sides = 1
+                   cai.s_name = "CAI1100:"
+                   Dim d2 As dialog_caixxxx = Oeffnen(Of dialog_caixxxx)(cai, p)
+                   For Each k As Control In CType(Tasten(d2, "immtasten")(0), Collection)
+                       Assert.True(k.Right <= d2.Panel1.Width And k.Bottom <= d2.Panel1.Height, k.Name)
+                   Next
+                   Dim t As dialog_imm_taste = Taste(Of dialog_imm_taste)(CType(CType(Tasten(d2, "immtasten")(0)(10), Control).Controls(0), Control))
+                   t.cbox_funktion.SelectedIndex = 1
+                   t.sn_feld.Text = "4321"
+                   t.OK_Button.PerformClick()
+                   Assert.Equal(4321, Bin2Dec(cai.o_stoarage.get_bits(1, 104, 3, 20)))
                End Sub)
     End Sub
 
@@ -361,6 +374,7 @@ Public Class IndoorTests
                            uebrige(uebrige.Count - 1).standard()
                            uebrige(uebrige.Count - 1).o_stoarage.set_byte(0, "9", &H5A)
                        Next
+                       Oeffnen(Of dialog_tc20l)(Gewaehlt(p, Function(alt) New Tc20lDevice(alt)), p).cbox_intruf.SelectedIndex = 7
                        Dim gelesen As obdavio_project = Gespeichert_und_gelesen(p)
                        Leeres_Projekt("Innen")
                        Assert.Equal(5, Oeffnen(Of dialog_ish3030)(gelesen.geraeteliste("9100"), gelesen).cbox_intruf.SelectedIndex)
@@ -370,6 +384,7 @@ Public Class IndoorTests
                        Assert.Equal("TC20P", d.l_typ.Text)
                        Assert.Equal(6, d.cbox_asruf.SelectedIndex)
                        Assert.Equal(2, Oeffnen(Of dialog_belsavex_is)(gelesen.geraeteliste("9103"), gelesen).cbox_video_anzahl.SelectedIndex)
+                       Assert.Equal(7, Oeffnen(Of dialog_tc20l)(gelesen.geraeteliste("9111"), gelesen).cbox_intruf.SelectedIndex)
                        For Each g As obdavio_device In uebrige
                            Assert.IsType(g.GetType(), gelesen.geraeteliste(g.serialnumber))
                            Assert.Equal(&H5A, CInt(gelesen.geraeteliste(g.serialnumber).o_stoarage.get_byte(0, "9")))

@@ -188,6 +188,30 @@ Public Class OnlineTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A TKVST1REG (family 7, code 020) is identified as an Fbi6110Device, read and opened in
+    ''' dialog_fbi6110, which keeps the Bezeichnung entered.
+    ''' </summary>
+    <Fact>
+    Public Sub TKVST1REG_wird_gelesen_und_im_eigenen_Dialog_bezeichnet()
+        UI.Run(Sub()
+                   Dim f As form_main = Hauptfenster()
+                   Dim p As obdavio_project = f.o_projektliste(1)
+                   p.geraeteliste.Add(New obdavio_device("14004", "7", "7"), "14004")
+                   f.UpdateTree(True)
+                   Dim g As Fbi6110Device = Geraet(f, "14004")
+                   g.display(p)
+                   Assert.Equal(8, g.o_stoarage.c_eepromvalues(0).Count)
+                   Dim d As dialog_fbi6110 = g.myfenster
+                   d.tb_bezeichnung.Text = "Verteiler"
+                   GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d.tb_bezeichnung, New Object() {EventArgs.Empty})
+                   d.Close()
+                   g.display(p)
+                   Assert.Equal("Verteiler", CType(g.myfenster, dialog_fbi6110).tb_bezeichnung.Text)
+                   Schliessen(f)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub Einstellung_aendern_aktualisieren_und_vollstaendig_uebertragen()
         UI.Run(Sub()

@@ -289,14 +289,23 @@ Public Class OutdoorTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A PDS from firmware 2624 keeps its key count in byte 124, and opens again with that count.
+    ''' </summary>
     <Fact>
-    Public Sub PDS_oeffnet_offline_und_haelt_den_Rufton()
+    Public Sub PDS_oeffnet_offline_und_haelt_Rufton_und_Tastenzahl()
         UI.Run(Sub()
-                   Dim g As PdsDevice = Erkannt(Leeres_Projekt("Aussen"), "2"c, "420", "A40")
+                   Dim p As obdavio_project = Leeres_Projekt("Aussen")
+                   Dim g As PdsDevice = Erkannt(p, "2"c, "420", "A40")
                    Dim d As dialog_pds = g.myfenster
                    Assert.Equal(0, d.cbox_rufton.SelectedIndex)
                    d.cbox_rufton.SelectedIndex = 3
                    Assert.Equal("100", g.o_stoarage.get_bits(0, "3", 2, 3))
+                   d.cbox_pes.SelectedIndex = 2
+                   Assert.Equal(3, g.o_stoarage.get_byte(0, "124"))
+                   d.Close()
+                   g.display(p)
+                   Assert.Equal(2, CType(g.myfenster, dialog_pds).cbox_pes.SelectedIndex)
                End Sub)
     End Sub
 
