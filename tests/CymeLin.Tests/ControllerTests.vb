@@ -12,7 +12,7 @@ Imports System.Net.Sockets
 ''' </summary>
 Public Class ControllerTests
 
-    Private Shared Function Geraet(ByVal f As form_main, ByVal sn As String, ByVal familie As String) As obdavio_device
+    Friend Shared Function Geraet(ByVal f As form_main, ByVal sn As String, ByVal familie As String) As obdavio_device
         Dim p As obdavio_project = f.o_projektliste(1)
         p.geraeteliste.Add(New obdavio_device(sn, familie, familie), sn)
         f.UpdateTree(True)

@@ -64,7 +64,7 @@ Public Class IndoorTests
         Return t.GetField(feld, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d)
     End Function
 
-    Private Shared Sub Verlassen(ByVal feld As Control)
+    Friend Shared Sub Verlassen(ByVal feld As Control)
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(feld, New Object() {EventArgs.Empty})
     End Sub
 

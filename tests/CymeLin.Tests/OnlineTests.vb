@@ -197,14 +197,12 @@ Public Class OnlineTests
         UI.Run(Sub()
                    Dim f As form_main = Hauptfenster()
                    Dim p As obdavio_project = f.o_projektliste(1)
-                   p.geraeteliste.Add(New obdavio_device("14004", "7", "7"), "14004")
-                   f.UpdateTree(True)
-                   Dim g As Fbi6110Device = Geraet(f, "14004")
+                   Dim g As Fbi6110Device = ControllerTests.Geraet(f, "14004", "7")
                    g.display(p)
                    Assert.Equal(8, g.o_stoarage.c_eepromvalues(0).Count)
                    Dim d As dialog_fbi6110 = g.myfenster
                    d.tb_bezeichnung.Text = "Verteiler"
-                   GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d.tb_bezeichnung, New Object() {EventArgs.Empty})
+                   IndoorTests.Verlassen(d.tb_bezeichnung)
                    d.Close()
                    g.display(p)
                    Assert.Equal("Verteiler", CType(g.myfenster, dialog_fbi6110).tb_bezeichnung.Text)
