@@ -91,8 +91,9 @@ Public Class dialog_pds
         Next
         h_tasten = anzahl * 38 + 4
         myowner.tasten = cbox_pes.SelectedIndex
-        ' Same coding that PdsDevice.show_me reads back from firmware 2624: byte 124 = key count.
-        myowner.o_stoarage.set_byte(0, 124, anzahl, True)
+        ' Same coding that PdsDevice.show_me reads back from firmware 2624: byte 124 = key count for
+        ' 1 to 3 keys, (keys + 2) * 2 for more, as dialog_pes writes it.
+        myowner.o_stoarage.set_byte(0, 124, If(anzahl <= 3, anzahl, (anzahl + 2) * 2), True)
     End Sub
 
     Protected Overrides Sub trennlinien_zeichnen(ByVal g As Graphics, ByVal i As Short)

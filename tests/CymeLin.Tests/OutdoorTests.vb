@@ -305,7 +305,11 @@ Public Class OutdoorTests
                    Assert.Equal(3, g.o_stoarage.get_byte(0, "124"))
                    d.Close()
                    g.display(p)
-                   Assert.Equal(2, CType(g.myfenster, dialog_pds).cbox_pes.SelectedIndex)
+                   d = g.myfenster
+                   Assert.Equal(2, d.cbox_pes.SelectedIndex)
+                   ' 4 keys and more in the coding of dialog_pes, which show_me opens for them.
+                   d.cbox_pes.SelectedIndex = 3
+                   Assert.Equal(12, g.o_stoarage.get_byte(0, "124"))
                End Sub)
     End Sub
 
