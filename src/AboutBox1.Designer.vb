@@ -34,10 +34,10 @@ Partial Class AboutBox1
         Me.ok.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
-        Me.ok.Location = New System.Drawing.Point(450, 431)
+        Me.ok.Location = New System.Drawing.Point(450, 162)
         Me.ok.Margin = New System.Windows.Forms.Padding(10)
         Me.ok.Name = "ok"
-        Me.ok.Size = New System.Drawing.Size(121, 0)
+        Me.ok.Size = New System.Drawing.Size(121, 23)
         Me.ok.TabIndex = 1
         Me.ok.Text = "Schließen"
         Me.ok.UseVisualStyleBackColor = True
