@@ -75,19 +75,20 @@
                 form_main.werkszustand_laden = True
             End If
             If Not Me.o_stoarage2.selected And form_main.werkszustand_laden Then
-                Me.standard()
+                Me.o_stoarage2.c_eepromvalues(0).Clear()
+                Me.o_stoarage2.load_standard(Application.StartupPath + "\OBDAVIO Geraete\BELSAVEX_IS\belsavex_isv_s80.eep", "leer", "leer", "leer", "leer", "leer", "leer", "leer", "leer", "leer")
                 Me.o_stoarage2.alles_unveraendert()
                 form_main.werkszustand_laden = True
             End If
         End If
 
         If Not Me.o_stoarage.selected Then
-            ' A failed read returns False before the window is shown or stored in myfenster.
-            If Not Me.o_stoarage.load_from_device Then Return False
+            ' A failed read disposes the window and returns False before it is shown or stored in myfenster.
+            If Not Me.o_stoarage.load_from_device Then fenster.Dispose() : Return False
         End If
         If Me.videokonfiguration Then
             If Not Me.o_stoarage2.selected Then
-                If Not Me.o_stoarage2.load_from_device Then Return False
+                If Not Me.o_stoarage2.load_from_device Then fenster.Dispose() : Return False
             End If
         End If
         fenster.Show()
@@ -137,22 +138,23 @@
                     End If
                     bb(f - 1) = temp.value
                 End If
-
-                If mybyteadded Then
-                    b(0) = b(0) Xor bb(0)
-                    b(1) = b(1) Xor bb(1)
-                    b(2) = b(2) Xor bb(2)
-                    b(3) = b(3) Xor bb(3)
-                End If
-                bb(0) = 0
-                bb(1) = 0
-                bb(2) = 0
-                bb(3) = 0
             Next
+
+            If mybyteadded Then
+                b(0) = b(0) Xor bb(0)
+                b(1) = b(1) Xor bb(1)
+                b(2) = b(2) Xor bb(2)
+                b(3) = b(3) Xor bb(3)
+            End If
+            bb(0) = 0
+            bb(1) = 0
+            bb(2) = 0
+            bb(3) = 0
             i += 4
         End While
 
         'Block1-9
+        If Me.videokonfiguration Then
         i = 0
         s = 0
         Do
@@ -166,23 +168,25 @@
                         End If
                         bb(f - 1) = temp.value
                     End If
-
-                    If mybyteadded Then
-                        b(0) = b(0) Xor bb(0)
-                        b(1) = b(1) Xor bb(1)
-                        b(2) = b(2) Xor bb(2)
-                        b(3) = b(3) Xor bb(3)
-                    End If
-                    bb(0) = 0
-                    bb(1) = 0
-                    bb(2) = 0
-                    bb(3) = 0
                 Next
+
+                If mybyteadded Then
+                    b(0) = b(0) Xor bb(0)
+                    b(1) = b(1) Xor bb(1)
+                    b(2) = b(2) Xor bb(2)
+                    b(3) = b(3) Xor bb(3)
+                End If
+                bb(0) = 0
+                bb(1) = 0
+                bb(2) = 0
+                bb(3) = 0
                 i += 4
             Else
                 s += 1
+                i = 0
             End If
         Loop While s <= 9
+        End If
 
 
         For i = 0 To 3
