@@ -60,7 +60,7 @@ Public Class dialog_tcp3
         cbox_as.InitializeItems(0, 63, "", -1, False)
         ' The address is the 7-bit field in bits 6 to 0 of byte 0, and the list index equals its
         ' value. A stored 0 leaves the list without a selection.
-        If Bin2Dec(myowner.o_stoarage.get_bits(0, "0", 6, 7)) <> 0 Then cbox_as.SelectedIndex = Bin2Dec(myowner.o_stoarage.get_bits(0, "0", 6, 7))
+        If Bin2Dec(myowner.o_stoarage.get_bits(0, "0", 6, 7)) <> 0 AndAlso Bin2Dec(myowner.o_stoarage.get_bits(0, "0", 6, 7)) < 64 Then cbox_as.SelectedIndex = Bin2Dec(myowner.o_stoarage.get_bits(0, "0", 6, 7))
         cb_as_sperre.Checked = myowner.o_stoarage.get_bit(0, "0", 7)
         cbox_as.Enabled = cb_as_sperre.Checked
         ' Byte 18 holds door-ready time in the high nibble and talk time in the low nibble. Byte 1
@@ -168,9 +168,10 @@ Public Class dialog_tcp3
             cb_SchaltdauerS1.Items.Add(CStr(i - 1) + Module_MultiLanguage.set_string(372, " Sec."))
             cb_SchaltdauerS2.Items.Add(CStr(i - 1) + Module_MultiLanguage.set_string(372, " Sec."))
         Next
-        ' This extra entry gives S1 sixteen entries, indices 0 to 15, one for every value of its
-        ' 4-bit field.
+        ' These extra entries give S1 and S2 sixteen entries each, indices 0 to 15, one for every
+        ' value of their 4-bit fields.
         cb_SchaltdauerS1.Items.Add(Module_MultiLanguage.set_string(373, "15 Sec."))
+        cb_SchaltdauerS2.Items.Add(Module_MultiLanguage.set_string(373, "15 Sec."))
 
     End Sub
 
@@ -255,10 +256,8 @@ Public Class dialog_tcp3
     ''' </summary>
     Protected Sub cb_geraetepar5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_geraetepar5.CheckedChanged
 
-        ' Besides bit 4, this also writes bit 3 of byte 20 to the same value. That is the bit
-        ' cb_geraetepar4 shows, and that check box is not updated here.
+        ' Only bit 4 of byte 20 is written here. Bit 3 belongs to cb_geraetepar4.
         myowner.o_stoarage.set_bit(0, 20, 4, cb_geraetepar5.Checked)
-        myowner.o_stoarage.set_bit(0, 20, 3, cb_geraetepar5.Checked)
     End Sub
 
     ''' <summary>
