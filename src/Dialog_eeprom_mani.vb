@@ -6,11 +6,24 @@ Public Class dialog_eeprom_mani
 
     ''' <summary>
     ''' Writes every field of every page, not only the visible one. Each text is parsed as hex, so
-    ''' an empty or non-hex field makes CInt throw.
+    ''' an empty or non-hex field stops the save and gets the focus before anything is written.
     ''' </summary>
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Dim feld As eepromfeld
+        For Each feld In eepromfelder
+            Try
+                Dim pruefwert As Integer = CInt("&h" & feld.Text)
+            Catch ex As InvalidCastException
+                cbox_seite.SelectedIndex = feld.myside
+                feld.Focus()
+                Exit Sub
+            Catch ex As OverflowException
+                cbox_seite.SelectedIndex = feld.myside
+                feld.Focus()
+                Exit Sub
+            End Try
+        Next
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
         For Each feld In eepromfelder
             myowner.o_stoarage.set_byte(feld.myside, CStr(feld.mybyte), CInt("&h" & feld.Text), False)
         Next
