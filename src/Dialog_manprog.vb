@@ -45,6 +45,7 @@ Public Class Dialog_manprog
     End Sub
 
     Private Sub Dialog_manprog_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Timer1.Enabled = False
         ' Reset so a reused form starts again at step 0.
         ProgressBar1.Value = 0
     End Sub
