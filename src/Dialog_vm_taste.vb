@@ -54,6 +54,18 @@ Public Class dialog_vm_taste
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Dim serial As Integer = 0
+        If MyClass.index >= 1 AndAlso MyClass.index <= 3 AndAlso MyClass.Seriennummer1.Text <> "" Then
+            Try
+                serial = CInt(MyClass.Seriennummer1.Text)
+            Catch ex As InvalidCastException
+                MyClass.Seriennummer1.Focus()
+                Exit Sub
+            Catch ex As OverflowException
+                MyClass.Seriennummer1.Focus()
+                Exit Sub
+            End Try
+        End If
         MyClass.DialogResult = System.Windows.Forms.DialogResult.OK
         Dim mysel_item As combo_item = CType(Me.ComboBox1.SelectedItem, combo_item)
         Select Case MyClass.index
@@ -62,13 +74,13 @@ Public Class dialog_vm_taste
                 MyClass.myowner.myowner.o_stoarage.set_bits(0, 13, 3, mysel_item.value, 2)
                 ' The serial is written even when its field is hidden; it then still holds the
                 ' value read in Load. The text must parse as an integer.
-                MyClass.myowner.myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(CInt(MyClass.Seriennummer1.Text)), 20)
+                MyClass.myowner.myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(serial), 20)
             Case 2
                 MyClass.myowner.myowner.o_stoarage.set_bits(0, 14, 1, mysel_item.value, 2)
-                MyClass.myowner.myowner.o_stoarage.set_bits(0, 3, 3, Dec2Bin(CInt(MyClass.Seriennummer1.Text)), 20)
+                MyClass.myowner.myowner.o_stoarage.set_bits(0, 3, 3, Dec2Bin(serial), 20)
             Case 3
                 MyClass.myowner.myowner.o_stoarage.set_bits(0, 13, 1, mysel_item.value, 2)
-                MyClass.myowner.myowner.o_stoarage.set_bits(0, 6, 3, Dec2Bin(CInt(MyClass.Seriennummer1.Text)), 20)
+                MyClass.myowner.myowner.o_stoarage.set_bits(0, 6, 3, Dec2Bin(serial), 20)
                 MyClass.myowner.anpassen()
         End Select
         MyClass.mybutton.addtooltip()
