@@ -54,6 +54,7 @@ Public Class klingeltaste
         Canvas = Me.CreateGraphics
         Canvas.FillEllipse(Brushes.DarkGray, 0, 0, mywindow.f * 15, mywindow.f * 15)
         Canvas.FillPie(Brushes.Gray, 0, 0, mywindow.f * 15, mywindow.f * 15, -45, 200)
+        Canvas.Dispose()
 
         mywindow.Panel1.Controls.Add(Me)
     End Sub
@@ -90,8 +91,10 @@ Public Class klingeltaste
         ' The global flag allows one button dialog at a time; clicks while it is set do nothing.
         If form_main.tastendialog = False Then
             form_main.tastendialog = True
+            Canvas = Me.CreateGraphics
             Canvas.FillEllipse(Brushes.DarkGray, 0, 0, mywindow.f * 15, mywindow.f * 15)
             Canvas.FillPie(Brushes.Gray, 0, 0, mywindow.f * 15, mywindow.f * 15, -45, 200)
+            Canvas.Dispose()
             Dim form As New dialog_pes_klingel(Me)
             form.Text = myname
             form.speicher = mywindow.myowner.o_stoarage
@@ -101,9 +104,17 @@ Public Class klingeltaste
         End If
     End Sub
     Private Sub drawme(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
-        Canvas.Clear(Color.White)
-        Canvas.DrawEllipse(mywindow.mypen, 0, 0, mywindow.f * 15, mywindow.f * 15)
-        Canvas.FillPie(Brushes.LightGray, 0, 0, mywindow.f * 15, mywindow.f * 15, -45, 200)
+        e.Graphics.Clear(Color.White)
+        e.Graphics.DrawEllipse(mywindow.mypen, 0, 0, mywindow.f * 15, mywindow.f * 15)
+        e.Graphics.FillPie(Brushes.LightGray, 0, 0, mywindow.f * 15, mywindow.f * 15, -45, 200)
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso Canvas IsNot Nothing Then
+            Canvas.Dispose()
+            Canvas = Nothing
+        End If
+        MyBase.Dispose(disposing)
     End Sub
 End Class
 <Serializable()> _
