@@ -65,21 +65,25 @@ Public Class dialog_fis1100
    End Sub
 
    Private Sub tb_sn_kanal1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_sn_kanal1.Leave
-      ' Four zero digits are prepended for the 24-bit write. Empty or non-numeric text makes CLng
-      ' throw.
-      myowner.o_stoarage.set_bits(0, &H8, 7, "0000" & Dec2Bin(CLng(tb_sn_kanal1.Text)), 24)
+      ' Four zero digits are prepended for the 24-bit write. Empty text is written as 0, and
+      ' non-numeric text is not written.
+      Dim v As Long
+      If tb_sn_kanal1.Text = "" OrElse Long.TryParse(tb_sn_kanal1.Text, v) Then myowner.o_stoarage.set_bits(0, &H8, 7, "0000" & Dec2Bin(v), 24)
    End Sub
 
    Private Sub tb_sn_kanal2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_sn_kanal2.Leave
-      myowner.o_stoarage.set_bits(0, &HB, 7, "0000" & Dec2Bin(CLng(tb_sn_kanal2.Text)), 24)
+      Dim v As Long
+      If tb_sn_kanal2.Text = "" OrElse Long.TryParse(tb_sn_kanal2.Text, v) Then myowner.o_stoarage.set_bits(0, &HB, 7, "0000" & Dec2Bin(v), 24)
    End Sub
 
    Private Sub tb_sn_kanal3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_sn_kanal3.Leave
-      myowner.o_stoarage.set_bits(0, &HE, 7, "0000" & Dec2Bin(CLng(tb_sn_kanal3.Text)), 24)
+      Dim v As Long
+      If tb_sn_kanal3.Text = "" OrElse Long.TryParse(tb_sn_kanal3.Text, v) Then myowner.o_stoarage.set_bits(0, &HE, 7, "0000" & Dec2Bin(v), 24)
    End Sub
 
    Private Sub tb_sn_kanal4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_sn_kanal4.Leave
-      myowner.o_stoarage.set_bits(0, &H11, 7, "0000" & Dec2Bin(CLng(tb_sn_kanal4.Text)), 24)
+      Dim v As Long
+      If tb_sn_kanal4.Text = "" OrElse Long.TryParse(tb_sn_kanal4.Text, v) Then myowner.o_stoarage.set_bits(0, &H11, 7, "0000" & Dec2Bin(v), 24)
    End Sub
 
    Private Sub dialog_fis1100_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
