@@ -159,6 +159,7 @@ Public Class Form_Fortschritt
                             ' Blocks not marked in use are filled with "FF" without a bus read and
                             ' without the cancel check below.
                             If check_array(side, y * 4) = True Then
+                                If y = 0 Then myeeprom.c_eepromvalues(side) = New Collection
                                 If myeeprom.c_eepromvalues(side).Contains(CStr(4 * y)) Then
                                     myeeprom.c_eepromvalues(side).Remove(CStr(4 * y))
                                 End If
@@ -212,7 +213,7 @@ Public Class Form_Fortschritt
                     Loop
                     ' Collection x is emptied once per page, after the first request and before
                     ' its answer is stored.
-                    If y = 0 Then myeeprom.c_eepromvalues(x).Clear()
+                    If y = 0 Then myeeprom.c_eepromvalues(x) = New Collection
 
                     Dim wait As Short = 0
                     ' "%8" is polled every 200 ms for at most 20 rounds, about 4 s, and the UI
@@ -271,7 +272,7 @@ Public Class Form_Fortschritt
                         y = y - 1
                         actcell = 1
                     ElseIf form_main.s_QBuf = "error" Then
-                        If empty_side = False Then
+                        If empty_side = False AndAlso y > 0 Then
                             y = y - 1
                             empty_side = True
                         End If
@@ -405,7 +406,7 @@ next_y:
                                 Exit Do
                         End Select
                     Loop
-                    If y = 0 Then myeeprom.c_eepromvalues(x).Clear()
+                    If y = 0 Then myeeprom.c_eepromvalues(x) = New Collection
 
                     Dim wait As Short = 0
                     Do While form_main.s_QBuf = "%8"
