@@ -150,8 +150,16 @@ Partial Public Class form_main
         If o_projektliste.Count = 0 Then
             MessageBox.Show(set_string(479, "Bitte zunächst ein Projekt anlegen!"))
         Else
-            ' A project node must be selected, since its Tag is cast straight to obdavio_project.
-            akt_project = CType(TreeView1.SelectedNode.Tag, obdavio_project)
+            ' The selected node is walked up to its project node, whose Tag is the obdavio_project.
+            Dim projekt_node As TreeNode = TreeView1.SelectedNode
+            While projekt_node IsNot Nothing AndAlso projekt_node.Level > 1
+                projekt_node = projekt_node.Parent
+            End While
+            If projekt_node Is Nothing OrElse projekt_node.Level <> 1 Then
+                MessageBox.Show(set_string(1061, "Bitte ein Projekt im Gerätebaum markieren!"))
+                Exit Sub
+            End If
+            akt_project = CType(projekt_node.Tag, obdavio_project)
             ' The search state is reset before each search.
             iSRCStep = 0
             s_geraeteart = "0"
