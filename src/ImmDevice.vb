@@ -68,6 +68,7 @@
         If Me.o_stoarage.selected = False Then
             Me.o_stoarage.sides_are_continual = False
             Me.o_stoarage.sides = 0
+            form_main.b_QOk = False
             SerialPort_senden(" 5800") ' Welche Module gibt es über mir noch?
             Threading.Thread.Sleep(250)
 
