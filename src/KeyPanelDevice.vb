@@ -32,7 +32,10 @@ Public Class KeyPanelDevice
         If Not Me.o_stoarage.selected Then
             ' A failed hardware read returns False before the window is shown or stored in
             ' myfenster.
-            If Not Me.o_stoarage.load_from_device Then Return False
+            If Not Me.o_stoarage.load_from_device Then
+                fenster.Dispose()
+                Return False
+            End If
         End If
 
         fenster.Show()
