@@ -87,7 +87,7 @@ Module Modul_SP
                     ' time since lastdevicetime reaches 1.
                     If (Now - .lastdevicetime).Seconds >= 1 Then
                         ' With s_all the order is 0, 1, 2, 5, 6, 4, 9, A, B, 7. s_all is cleared
-                        ' when 7 starts, so that pass ends through the non-all branch.
+                        ' when 7 ends, and the pass ends there.
                         If s_all Then
                             Select Case s_art
                                 Case "0"
@@ -128,7 +128,10 @@ Module Modul_SP
                                     iSRCStep = 0
                                     .s_geraeteart = "7"
                                     geraete_suchen("7")
+                                Case "7"
                                     s_all = False
+                                    form_main.SearchOut = False
+                                    .UpdateTree(True)
                             End Select
                         Else
                             ' Without s_all only these types chain on. Any other type ends the
@@ -212,6 +215,7 @@ Module Modul_SP
                     form_main.b_QOk = False
                     Thread.Sleep(280)
                     If seite <> Tausender Then
+                        form_main.b_QOk = False
                         SerialPort_senden(" 8" & "1" & Right("0" & Hex(seite), 2))
                         Thread.Sleep(280)
                     End If
