@@ -20,11 +20,11 @@ Module Start_Up_Modul
                 Else
 
                     Dim Datei_Read As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-                    Dim stream_read = New System.IO.FileStream(bspDateipfad, System.IO.FileMode.Open)
                     Dim projekt As obdavio_project
 
-                    projekt = CType(Datei_Read.Deserialize(stream_read), obdavio_project)
-                    stream_read.Close()
+                    Using stream_read As New System.IO.FileStream(bspDateipfad, System.IO.FileMode.Open)
+                        projekt = CType(Datei_Read.Deserialize(stream_read), obdavio_project)
+                    End Using
 
                     form_main.o_projektliste.Add(projekt, projekt.s_name)
                     form_main.UpdateTree(False)
@@ -32,7 +32,7 @@ Module Start_Up_Modul
                 End If
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
         End If
