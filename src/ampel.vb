@@ -77,8 +77,6 @@ Public Class ampel
         DrawLight(TrafficLightStatus.statusYellow, grfGraphics)
         DrawLight(TrafficLightStatus.statusRed, grfGraphics)
 
-        grfGraphics.Dispose()
-
     End Sub
 
     Private Sub DrawLight(ByVal LightToDraw As TrafficLightStatus, ByVal grfGraphics As Graphics)
