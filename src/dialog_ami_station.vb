@@ -61,6 +61,9 @@ Public Class dialog_ami_station
 
         myowner.spalten = CInt(teile(0))
         myowner.zeilen = CInt(teile(1))
+        For k As Integer = Panel1.Controls.Count - 1 To 0 Step -1
+            Panel1.Controls(k).Dispose()
+        Next
         Panel1.Controls.Clear()
         draw_ami()
     End Sub
@@ -81,6 +84,7 @@ Public Class dialog_ami_station
         mygraphic = Panel1.CreateGraphics
         mygraphic.Clear(BackColor)
         mygraphic.FillRectangle(Brushes.LightGray, 0, 0, m, n)    ' Malt die Frontplatte
+        mygraphic.Dispose()
 
         ' The icons are rebuilt only while the panel is empty. Each icon adds itself to Panel1 in
         ' its constructor, so later Paint calls redraw only the plate. A plate size change clears
@@ -199,6 +203,7 @@ Public Class dialog_ami_station
                 Canvas.Clear(Color.Black)
                 Dim x As New Bitmap(myamimodul.mybild)
                 Canvas.DrawImage(x, 0, 0, Me.Height, Me.Width)
+                x.Dispose()
                 ' Every paint writes the slot position, station address and plate size back into
                 ' the module, so the model follows what is shown.
                 If GridColumn <> myamimodul.x_position Then myamimodul.x_position = CByte(GridColumn)
@@ -231,7 +236,12 @@ Public Class dialog_ami_station
             If MouseIsDown AndAlso myamimodul IsNot Nothing Then
                 ' DoDragDrop blocks until the drop ends. On a drop, QueryContinueDrag frees this
                 ' slot, so a move leaves the source empty and it is repainted as black.
-                DoDragDrop(myamimodul, DragDropEffects.Move)
+                Dim gezogen As ami_modul = myamimodul
+                If DoDragDrop(myamimodul, DragDropEffects.Move) = DragDropEffects.None AndAlso myamimodul Is Nothing Then
+                    myamimodul = gezogen
+                    addtooltip()
+                    mycontexmenu.Items.Add(mycontexloeschen)
+                End If
                 drawme()
             End If
             ' Reset here so that one press starts at most one drag.
@@ -267,6 +277,7 @@ Public Class dialog_ami_station
 
             ' Only ami_modul devices are placed. Anything else leaves the slot unchanged.
             If TypeOf (bla) Is ami_modul Then
+                If myamimodul IsNot Nothing AndAlso myamimodul IsNot bla Then free()
                 myamimodul = bla
                 addtooltip()
                 ' The delete entry exists only while the slot holds a module. free removes it
@@ -276,6 +287,16 @@ Public Class dialog_ami_station
             End If
 
             OnLeave(e)
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then
+                If Canvas IsNot Nothing Then Canvas.Dispose()
+                toolTip1.Dispose()
+                mycontexloeschen.Dispose()
+                mycontexmenu.Dispose()
+            End If
+            MyBase.Dispose(disposing)
         End Sub
 
         Private Sub InitializeComponent()
