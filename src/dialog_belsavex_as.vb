@@ -178,7 +178,7 @@ Public Class dialog_belsavex_as
                     ' Slot i sits 22 pixels below slot i - 1, starting at y 64 under the line
                     ' drawn at 62. Each slot owns six bytes from byte 8, so slot 3 gets y 108 and
                     ' byte 20.
-                    Dim myklingeltaste As New klingeltaste_belsavex_as(ScaleFactor * 77, ScaleFactor * (64 + (i - 1) * 22), 8 + (i - 1) * 6, Me, ersterpos, i)
+                    Dim myklingeltaste As New klingeltaste_belsavex_as(77, 64 + (i - 1) * 22, 8 + (i - 1) * 6, Me, ersterpos, i)
                     myklingeltaste.myname = set_string(387, "Klingeltaste Nr. ") & i
                     klingeltasten.Add(myklingeltaste)
                     ' Skips the slots this key covers; with Next the loop resumes at slot i +
@@ -191,7 +191,7 @@ Public Class dialog_belsavex_as
                 For i = 1 To 8
                     Dim ersterpos As Short = mystring.IndexOf("0") + 1
                     mystring = mystring.Substring(ersterpos)
-                    Dim myklingeltaste As New klingeltaste_belsavex_as(ScaleFactor * 77, ScaleFactor * (64 + (i - 1) * 22), 8 + (i - 1) * 6, Me, ersterpos, i)
+                    Dim myklingeltaste As New klingeltaste_belsavex_as(77, 64 + (i - 1) * 22, 8 + (i - 1) * 6, Me, ersterpos, i)
                     myklingeltaste.myname = set_string(387, "Klingeltaste Nr. ") & i
                     klingeltasten.Add(myklingeltaste)
                     i += ersterpos - 1
@@ -217,6 +217,7 @@ Public Class dialog_belsavex_as
         Next
         g.FillRectangle(Brushes.Black, ScaleFactor * 77, ScaleFactor * 21, ScaleFactor * 26, ScaleFactor * 20)
         g.DrawLine(mypen, 0, ScaleFactor * 62, ScaleFactor * 105, ScaleFactor * 62)
+        g.Dispose()
     End Sub
 
     ''' <summary>
@@ -387,6 +388,8 @@ Public Class dialog_belsavex_as
                             ' covers exactly the old key's bits, and Xor clears them. Example:
                             ' myindex 2, layout 4 gives 7 << 1 = 0000 1110.
                             mymaske = 1 << myindex - 1  '//0000 0001
+                        Case 3
+                            mymaske = 3 << myindex - 1  '//0000 0011
                         Case 4
                             mymaske = 7 << myindex - 1  '//0000 0111
                     End Select
