@@ -16,9 +16,10 @@ Public Class dialog_belsavex_as_klingel
 
         Select Case cbox_funktion1.SelectedIndex
             Case 0
-                If tb_seriennr1.Text = "" Then
-                    ' Store 0 for an empty box so CInt does not fail. The 0 also shows up in the
-                    ' field.
+                Dim seriennr1 As Integer
+                If Not Integer.TryParse(tb_seriennr1.Text, seriennr1) Then
+                    ' Store 0 for an empty or non-numeric box so CInt does not fail. The 0 also
+                    ' shows up in the field.
                     tb_seriennr1.Text = 0
                 End If
                 speicher.set_bits(0, startbyte, 7, "0000", 4)
@@ -29,7 +30,7 @@ Public Class dialog_belsavex_as_klingel
                 ' wenn funktion klingeln sind auch 2 Geräten programmierbar
                 Select Case cbox_funktion2.SelectedIndex
                     Case 0
-                        If tb_seriennr2.Text = "" Then
+                        If Not Integer.TryParse(tb_seriennr2.Text, seriennr1) Then
                             tb_seriennr2.Text = 0
                         End If
                         speicher.set_bits(0, startbyte + 3, 7, "0000", 4)
