@@ -271,6 +271,7 @@ Public Class dialog_belsavex_is
 
             g.FillRectangle(Brushes.White, PenScale * 20, PenScale * 14, PenScale * 40, PenScale * 52)
         End If
+        g.Dispose()
 
 
         'fügt Tasten hinzu
