@@ -20,7 +20,9 @@ Public Class dialog_bildspeichertaste
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         ' The selected list index is stored directly as the byte, so index n means n × 0.5 s.
-        myowner.o_stoarage.set_byte(0, CStr(28), CByte(cbox_verz_bildspeicher.SelectedIndex), True)
+        If cbox_verz_bildspeicher.SelectedIndex >= 0 Then
+            myowner.o_stoarage.set_byte(0, CStr(28), CByte(cbox_verz_bildspeicher.SelectedIndex), True)
+        End If
         ' Only bit 3 of byte 23 is stored: set means video storage, clear means image storage.
         myowner.o_stoarage.set_bit(0, CStr(23), 3, r_video.Checked)
         ' Rebuilds the key's tooltip from the values just written.
