@@ -456,6 +456,16 @@ Public Class dialog_bre
         tb_sn8_el.Text = 0
         tb_sn9_el.Text = 0
         tb_sn10_el.Text = 0
+        tb_sn1_el_Leave(tb_sn1_el, EventArgs.Empty)
+        tb_sn2_el_Leave(tb_sn2_el, EventArgs.Empty)
+        tb_sn3_el_Leave(tb_sn3_el, EventArgs.Empty)
+        tb_sn4_el_Leave(tb_sn4_el, EventArgs.Empty)
+        tb_sn5_el_Leave(tb_sn5_el, EventArgs.Empty)
+        tb_sn6_el_Leave(tb_sn6_el, EventArgs.Empty)
+        tb_sn7_el_Leave(tb_sn7_el, EventArgs.Empty)
+        tb_sn8_el_Leave(tb_sn8_el, EventArgs.Empty)
+        tb_sn9_el_Leave(tb_sn9_el, EventArgs.Empty)
+        tb_sn10_el_Leave(tb_sn10_el, EventArgs.Empty)
     End Sub
 
     Private Sub tb_sfk_sn1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_sfk_sn1.Leave
