@@ -247,10 +247,10 @@ Public Class dialog_bvs30
     End Sub
 
     Private Sub Seriennummer_AF_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Seriennummer_AF.TextChanged
-        If (Seriennummer_AF.Text.Length > 0) Then
+        Dim i As Integer
+        If (Seriennummer_AF.Text.Length > 0 AndAlso Integer.TryParse(Seriennummer_AF.Text, i)) Then
             ' Only the label text changes here; storage is written in Seriennummer_AF_Leave.
             ' Example: 100 shows "(100,101,102,103)".
-            Dim i As Integer = CInt(Seriennummer_AF.Text)
             f2_tueruf.Text = set_string(823, "Türrufe mit SN (") & i & set_string(402, ",") & (i + 1) & set_string(402, ",") & (i + 2) & set_string(402, ",") & (i + 3) & set_string(824, ")")
             f2_internruf.Text = set_string(825, "Internrufe mit SN (") & i & set_string(402, ",") & (i + 1) & set_string(402, ",") & (i + 2) & set_string(402, ",") & (i + 3) & set_string(824, ")")
         End If
@@ -356,10 +356,11 @@ Public Class dialog_bvs30
     End Sub
 
     Private Sub Seriennummer_AF_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Seriennummer_AF.Leave
-        If (Seriennummer_AF.Text.Length > 0) Then
+        Dim sn As Integer
+        If (Seriennummer_AF.Text.Length > 0 AndAlso Integer.TryParse(Seriennummer_AF.Text, sn) AndAlso sn >= 0 AndAlso sn <= 1048575) Then
             ' Writes happen only on Leave and only for non-empty text. Clearing the field leaves
             ' the old stored serial number in place.
-            myowner.o_stoarage.set_bits(0, 5, 3, Dec2Bin(CInt(Seriennummer_AF.Text)), 20)
+            myowner.o_stoarage.set_bits(0, 5, 3, Dec2Bin(sn), 20)
         End If
     End Sub
 
