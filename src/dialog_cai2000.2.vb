@@ -257,6 +257,7 @@ Partial Public Class dialog_cai2000
         Panel1.BackgroundImage = My.Resources.cai2000
         Dim g As Graphics
         g = Panel1.CreateGraphics
+        g.Dispose()
         ' The buttons are created once and later calls reuse the list. Keys 1 to 4 sit 32 units
         ' apart at x 40, 72, 104 and 136, y 150. Keys 5 and 6 sit at x 40 and 72, y 172.
         If vmtasten.Count = 0 Then
