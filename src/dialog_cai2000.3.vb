@@ -80,6 +80,14 @@ Partial Public Class dialog_cai2000
             AddHandler mypanel.Click, AddressOf myClick
         End Sub
 
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing AndAlso _graphics IsNot Nothing Then
+                _graphics.Dispose()
+                _graphics = Nothing
+            End If
+            MyBase.Dispose(disposing)
+        End Sub
+
         Private Sub myClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
             If form_main.tastendialog = False Then
                 ' The border shows while the message box is open and is cleared once it closes.
