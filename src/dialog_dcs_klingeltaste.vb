@@ -15,8 +15,9 @@ Public Class dialog_dcs_klingeltaste
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Select Case cbox_funktion1.SelectedIndex
             Case 0 'Türruf
-                ' An empty box is written as serial 0, so CInt does not throw on "".
-                If tb_seriennr1.Text = "" Then
+                ' An empty or non-numeric box is written as serial 0, so CInt does not throw on it.
+                Dim sn As Integer
+                If Not Integer.TryParse(tb_seriennr1.Text, sn) Then
                     tb_seriennr1.Text = 0
                 End If
                 ' Each slot starts with a 4-bit code in bits 7..4 of its first byte. A door call
@@ -27,7 +28,7 @@ Public Class dialog_dcs_klingeltaste
 
                 Select Case cbox_funktion2.SelectedIndex
                     Case 0
-                        If tb_seriennr2.Text = "" Then
+                        If Not Integer.TryParse(tb_seriennr2.Text, sn) Then
                             tb_seriennr2.Text = 0
                         End If
                         speicher.set_bits(0, startbyte + 3, 7, "0000", 4)
