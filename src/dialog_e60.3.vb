@@ -202,7 +202,7 @@ Partial Public Class dialog_e60
 
         ' Type 2 gets a dark square of 53 units at 7,7.
         If myowner.typ = 2 Then     'E51G Blende
-            g.FillRectangle(Brushes.DarkGray, PenScale * 7, PenScale * 7, PenScale * 53, PenScale * 53)
+            g.FillRectangle(Brushes.DarkGray, PenScale * 7 + st, PenScale * 7 + st, PenScale * 53, PenScale * 53)
         End If
         ' 18 by 18 dots, each 2 units, on a 3 unit pitch. The first dot is at 7 units and the last
         ' ends at 4+54+2 = 60 units from the face edge.
@@ -211,6 +211,7 @@ Partial Public Class dialog_e60
                 g.FillRectangle(Brushes.Black, PenScale * 4 + PenScale * i * 3 + st, PenScale * 4 + PenScale * m * 3 + st, PenScale * 2, PenScale * 2)
             Next
         Next
+        g.Dispose()
         'Tasten übermalen
         If e60tasten.Count = 0 Then
             ' The buttons are created only once, because draw_is runs again on every paint. Left
@@ -409,7 +410,6 @@ Partial Public Class dialog_e60
             Me.Cursor = Cursors.Hand
             mywindow.Panel1.Controls.Add(Me)
             addtooltip()
-            _canvas = Me.CreateGraphics
             mywindow.Panel1.Controls.Add(Me)
             AddHandler Paint, AddressOf drawme
             AddHandler Click, AddressOf myClick
@@ -511,6 +511,7 @@ Partial Public Class dialog_e60
                 mybrush = Brushes.LightGray
             End If
 
+            _canvas = e.Graphics
             ' Cleared to white first, so the strip between the 24 by 30 face and the 25 by 31
             ' control is white.
             _canvas.Clear(Color.White)
