@@ -150,6 +150,9 @@ Partial Public Class dialog_e60
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing AndAlso mypen IsNot Nothing Then
+                mypen.Dispose()
+            End If
         Finally
             MyBase.Dispose(disposing)
         End Try
