@@ -100,11 +100,11 @@ Public Class dialog_eintrag
             mygridview.SelectedRows(0).Cells(3).Value = myeintrag.TelNr
             mygridview.SelectedRows(0).Cells(4).Value = tb_anr.Text
             mygridview.Sort(mygridview.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
-            ' Errors anywhere in this block are swallowed. Focus then returns to the name for the
+            ' Errors anywhere in this block are shown to the user. Focus then returns to the name for the
             ' next entry.
             myeintrag.mywindow.eintrag_hinzufuegen()
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         tb_name.Focus()
 
