@@ -279,6 +279,10 @@ Public Class dialog_fba4100
                 Next i
 
             End If
+        ElseIf tb_display2.TextLength = 0 And tb_display3.TextLength = 0 And tb_display4.TextLength = 0 Then
+            For i = 0 To 63
+                myowner.o_stoarage.set_byte(0, CStr(32 + i), 255, True)
+            Next i
         End If
     End Sub
 
