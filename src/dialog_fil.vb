@@ -185,6 +185,11 @@ Public Class dialog_fil
         ' The text is padded to six hex digits and cut to the last six. For example, "A1B" becomes
         ' "000A1B", which gives bytes &H00, &H0A and &H1B.
         tb_mastercode.Text = Modul_OBDAVIO.Right("000000" + tb_mastercode.Text, 6)
+        Dim parsed As Integer
+        If Not Integer.TryParse(tb_mastercode.Text, System.Globalization.NumberStyles.AllowHexSpecifier, Nothing, parsed) Then
+            tb_mastercode.Text = myowner.o_stoarage.get_byte_hex(0, 24) + myowner.o_stoarage.get_byte_hex(0, 25) + myowner.o_stoarage.get_byte_hex(0, 26)
+            Exit Sub
+        End If
         Dim first As Byte = CInt("&h" + tb_mastercode.Text.Substring(0, 2))
         Dim second As Byte = CInt("&h" + tb_mastercode.Text.Substring(2, 2))
         Dim third As Byte = CInt("&h" + tb_mastercode.Text.Substring(4, 2))
