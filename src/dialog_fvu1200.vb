@@ -1,6 +1,10 @@
 Public Class dialog_fvu1200
     Public myowner As FvuDevice
     Private Sub dialog_tc20x_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        If myowner.bezeichung <> tb_bezeichnung.Text Then
+            myowner.bezeichung = tb_bezeichnung.Text
+            form_main.UpdateTree(False)
+        End If
         myowner.is_visible = False
     End Sub
 
