@@ -16,6 +16,8 @@ Public Class dialog_imm0050_taste
     End Sub
 
    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+      ' An empty field is stored as 0, as the seriennummer box itself stores it.
+      Dim serial As Integer = If(Me.Seriennummer1.Text = "", 0, CInt(Me.Seriennummer1.Text))
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Select Case Me.ComboBox1.SelectedIndex
             Case 0
@@ -27,8 +29,8 @@ Public Class dialog_imm0050_taste
         End Select
 
       ' The serial is written as 20 bits starting at byte mybyte + 1, even when the field is
-      ' hidden. CInt throws on empty or non-numeric text.
-      myowner.myowner.o_stoarage.set_bits(5, CStr(mybyte + 1), 3, Dec2Bin(CInt(Me.Seriennummer1.Text)), 20)
+      ' hidden.
+      myowner.myowner.o_stoarage.set_bits(5, CStr(mybyte + 1), 3, Dec2Bin(serial), 20)
 
 
       mybutton.addtooltip()
