@@ -117,7 +117,7 @@ Partial Class dialog_optionen
         Me.TkisvConfigCheckBox.TabIndex = 3
         Me.TkisvConfigCheckBox.Text = "Erweiterte TKISV-Konfiguration"
         Me.TkisvConfigCheckBox.UseVisualStyleBackColor = True
-        Me.TkisvConfigCheckBox.Visible = False
+        Me.TkisvConfigCheckBox.Visible = Global.CymeLin.My.MySettings.Default.belsavex
         '
         'cb_updates
         '
