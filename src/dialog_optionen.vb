@@ -43,6 +43,14 @@ Public Class dialog_optionen
         Me.Close()
     End Sub
 
+    Private Sub dialog_optionen_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Closing the window any way other than OK undoes the group choices like Cancel does.
+        If Me.DialogResult <> Windows.Forms.DialogResult.OK Then
+            My.Settings.obdavio = b_obdavio
+            My.Settings.belsavex = b_belsavex
+        End If
+    End Sub
+
     Private Sub dialog_optionen_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         b_obdavio = My.Settings.obdavio
         b_belsavex = My.Settings.belsavex
