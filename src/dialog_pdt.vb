@@ -82,6 +82,7 @@ Public Class dialog_pdt
         g.DrawLine(Me.mypen, Scale * 25, Scale * l_y, Scale * 107, Scale * l_y)  'markierung oben 
         l_y += h_tasten
         g.DrawRectangle(Me.mypen, 0, Scale * l_y, Scale * 132, Scale * 5)
+        g.Dispose()
 
 
     End Sub
@@ -211,8 +212,8 @@ Public Class dialog_pdt
 
     End Sub
 
-    Private Sub dialog_pet_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave
-        ' If progmod is still on when the dialog is left, the off command is sent.
+    Private Sub dialog_pet_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave, Me.FormClosing
+        ' If progmod is still on when the dialog is left or closed, the off command is sent.
         If form_main.SP_Bus.IsOpen And Me.progmod Then
             Me.b_progmod_Click(sender, e)
         End If
