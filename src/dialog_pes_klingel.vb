@@ -35,6 +35,12 @@ Public Class dialog_pes_klingel
                     Me.tb_seriennr1.Text = 0
                 End If
 
+                If Not IsNumeric(Me.tb_seriennr1.Text) OrElse (Me.cbox_funktion2.SelectedIndex = 0 AndAlso Me.tb_seriennr2.Text <> "" AndAlso Not IsNumeric(Me.tb_seriennr2.Text)) Then
+                    Me.DialogResult = System.Windows.Forms.DialogResult.None
+                    Me.tb_seriennr1.Focus()
+                    Exit Sub
+                End If
+
                 Me.speicher.set_bits(Me.myside, startbyte, 7, "0000", 4)
                 ' 20 bits hold values from 0 to 1048575.
                 Me.speicher.set_bits(Me.myside, startbyte, 3, CymeLin.Modul_OBDAVIO.Dec2Bin(CInt(Me.tb_seriennr1.Text)), 20)
@@ -59,6 +65,11 @@ Public Class dialog_pes_klingel
                 ' "keine Funktion".
                 Me.speicher.set_bits(Me.myside, startbyte + 3, 7, "1111", 4)
             Case 2 ' Steuerfunktion:
+                If Me.Steuerfunktion1.Text <> "" AndAlso Not IsNumeric(Me.Steuerfunktion1.Text) Then
+                    Me.DialogResult = System.Windows.Forms.DialogResult.None
+                    Me.Steuerfunktion1.Focus()
+                    Exit Sub
+                End If
                 Me.speicher.set_bits(Me.myside, startbyte, 7, "0010", 4)
                 If Me.Steuerfunktion1.Text = "" Then Me.Steuerfunktion1.Text = 0
                 ' 8 bits hold function numbers from 0 to 255.
