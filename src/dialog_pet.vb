@@ -97,6 +97,7 @@ Public Class dialog_pet
         ' The bottom cap starts at 5 + rows*18, for example 113 for 6 rows, and ends at 118, the
         ' unscaled panel height.
         mygraphic.DrawRectangle(mypen, 0, ScaleFactor * highcalc, ScaleFactor * 132, ScaleFactor * 5)
+        mygraphic.Dispose()
 
 
     End Sub
@@ -125,7 +126,7 @@ Public Class dialog_pet
         speicherklingel(6, 0) = 36
         speicherklingel(6, 1) = 96
 
-        speicherklingel(7, 0) = 120
+        speicherklingel(7, 0) = 42
         speicherklingel(7, 1) = 102
 
         speicherklingel(8, 0) = 48
@@ -263,10 +264,10 @@ Public Class dialog_pet
     End Sub
 
     ''' <summary>
-    ''' Leaving with programming mode still on switches it off through the click handler. This only
+    ''' Leaving or closing with programming mode still on switches it off through the click handler. This only
     ''' happens while the bus is open, so no offline message appears.
     ''' </summary>
-    Private Sub dialog_pet_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave
+    Private Sub dialog_pet_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave, Me.FormClosing
         If form_main.SP_Bus.IsOpen Then
             If progmod Then 'Wenn Programmiermodus noch aktiv ist -> Klick auf Button
                 b_progmod_Click(sender, e)
