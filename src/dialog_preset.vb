@@ -105,6 +105,7 @@ Public Class dialog_preset
     Private Sub dialog_preset_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Resetting the index makes a later Show without a new index open in menu mode.
         index = 99
+        mymjpegdecoder.StopStream()
     End Sub
 
     Private Sub B_fbi6110_Click(sender As Object, e As EventArgs) Handles B_fbi6110.Click
