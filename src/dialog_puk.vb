@@ -386,6 +386,7 @@ Public Class dialog_puk
             g.DrawLine(Me.mypen, 30 * Scale, (i2 + (i * 5)) * Scale, 100 * Scale, (i2 + (i * 5)) * Scale)
         Next
         g.DrawLine(Me.mypen, 30 * Scale, (videomodul + 85) * Scale, 100 * Scale, (videomodul + 85) * Scale)
+        g.Dispose()
     End Sub
 
     Private Sub dialog_puk_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
@@ -462,10 +463,8 @@ Public Class dialog_puk
     End Sub
 
     Private Sub cb_geraetepar5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cb_geraetepar5.CheckedChanged
-        ' Bit 3, the bit behind cb_geraetepar4, is set to the same value. cb_geraetepar4 shows
-        ' this only when the dialog is loaded again.
+        ' Only bit 4 of byte 4 is written here. Bit 3 belongs to cb_geraetepar4.
         myowner.o_stoarage.set_bit(0, 4, 4, Me.cb_geraetepar5.Checked)
-        myowner.o_stoarage.set_bit(0, 4, 3, Me.cb_geraetepar5.Checked)
     End Sub
 
     Private Sub cb_geraetepar6_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cb_geraetepar6.CheckedChanged
