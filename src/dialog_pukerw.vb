@@ -94,6 +94,7 @@ Public Class dialog_pukerw
 
         ' The inner frame grows by the same offset as the outer housing.
         g.DrawRectangle(mypen, Scale * 30, Scale * 85, Scale * 70, Scale * 90 + offset)
+        g.Dispose()
 
 
     End Sub
@@ -236,7 +237,7 @@ Public Class dialog_pukerw
         End If
     End Sub
 
-    Private Sub dialog_pet_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Leave
+    Private Sub dialog_pet_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Leave, Me.FormClosing
         ' Falls der Feldbus online ist den Programmiermodus verlassen
 
         If form_main.SP_Bus.IsOpen And progmod Then
