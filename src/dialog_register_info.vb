@@ -62,14 +62,15 @@ Public Class dialog_register_info
         End If
 
         LinkLabel1.AutoSize = True
-        ' Read the position before appending, so the label lands where the appended text starts.
+        ' Note the start index before appending, so the label lands where the appended text starts.
         ' TextBox1.Text must already be final here.
-        LinkLabel1.Location = TextBox1.GetPositionFromCharIndex(TextBox1.TextLength)
-        ' The label becomes a child of the text box, so the position above is relative to the box,
-        ' not the form.
-        TextBox1.Controls.Add(LinkLabel1)
+        Dim linkStart As Integer = TextBox1.TextLength
         ' This copy of the link text holds the label's space in the text, with the label drawn
         ' over it. The trailing spaces add room after it.
         TextBox1.AppendText(LinkLabel1.Text & "   ")
+        LinkLabel1.Location = TextBox1.GetPositionFromCharIndex(linkStart)
+        ' The label becomes a child of the text box, so the position above is relative to the box,
+        ' not the form.
+        TextBox1.Controls.Add(LinkLabel1)
     End Sub
 End Class
