@@ -63,7 +63,12 @@ Public Class dialog_send_sms
 
             ' An empty serial field is sent as 0.
             If (tb_sn_device.TextLength() < 1) Then tb_sn_device.Text = CStr(0)
-            loc_sms_data(k) += CInt(tb_sn_device.Text)
+            Dim sn As UInteger
+            If (Not UInteger.TryParse(tb_sn_device.Text, sn) OrElse sn > &HFFFFFUI) Then
+                Me.Cursor = System.Windows.Forms.Cursors.Default
+                Exit Sub
+            End If
+            loc_sms_data(k) += sn
             loc_sms_data(k) <<= 8 'send_byte frei
 
         ElseIf (rb_alle.Checked) Then
