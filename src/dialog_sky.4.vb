@@ -285,6 +285,7 @@ Partial Public Class dialog_sky
         g.FillPie(Brushes.DarkBlue, Me.Scale * 12, Me.Scale * 85, Me.Scale * 13, Me.Scale * 13, 0.0F, 390.0F)
 
         g.FillRectangle(Brushes.Black, Me.Scale * 11, Me.Scale * 20, Me.Scale * 65, Me.Scale * 50)
+        g.Dispose()
 
         ' draw_sky runs on every paint, so the three keys are created only on the first call, at x
         ' = 55, 73 and 91 units and y = 90.
@@ -328,7 +329,12 @@ Partial Public Class dialog_sky
         If Me.sn_parallel.Text = "" Then
             Me.sn_parallel.Text = "0"
         End If
-        Me.myowner.o_stoarage.set_bits(0, &H9, 3, Dec2Bin(CInt(Me.sn_parallel.Text)), 20)
+        Dim value As Integer
+        If Not Integer.TryParse(Me.sn_parallel.Text, value) OrElse value < 0 OrElse value > &HFFFFF Then
+            Me.sn_parallel.Text = Bin2Dec(Me.myowner.o_stoarage.get_bits(0, &H9, 3, 20))
+            Exit Sub
+        End If
+        Me.myowner.o_stoarage.set_bits(0, &H9, 3, Dec2Bin(value), 20)
     End Sub
 
     Private Sub lautspr2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lautspr2.Click
