@@ -73,6 +73,7 @@ Public Class dialog_skyline
 
         gr.DrawLine(pipi, Scale * (20), Scale * (149), Scale * (60), Scale * (189))
         gr.DrawLine(pipi, Scale * (20), Scale * 189, Scale * (60), Scale * 149)
+        pipi.Dispose()
 
         gr.FillEllipse(System.Drawing.Brushes.Gray, Scale * (20 + 5), Scale * (149 + 5), Scale * (30), Scale * (30))
 
@@ -97,6 +98,8 @@ Public Class dialog_skyline
             Next y
 
         End If
+
+        gr.Dispose()
 
 
     End Sub
@@ -294,6 +297,13 @@ Public Class dialog_skyline
             g.FillEllipse(brush, 0, 0, mywindow.Scale * 16, mywindow.Scale * 16)
             g.DrawEllipse(pen, 0, 0, mywindow.Scale * 16, mywindow.Scale * 16)
 
+        End Sub
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing AndAlso g IsNot Nothing Then
+                g.Dispose()
+                g = Nothing
+            End If
+            MyBase.Dispose(disposing)
         End Sub
     End Class
 
