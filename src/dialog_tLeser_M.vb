@@ -548,6 +548,7 @@ Public Class dialog_tLeser_M
         Dim tmp As String
 
         tmp = Modul_OBDAVIO.Right("000000" & tb_mastercode.Text, 6)
+        If Not System.Text.RegularExpressions.Regex.IsMatch(tmp, "^[0-9A-Fa-f]{6}$") Then Exit Sub
 
         myowner.o_stoarage.set_byte(0, 24, CInt("&H" & tmp.Substring(0, 2)), True)
         myowner.o_stoarage.set_byte(0, 25, CInt("&H" & tmp.Substring(2, 2)), True)
@@ -558,7 +559,7 @@ Public Class dialog_tLeser_M
 
     Private Sub cb_sabotagealarm_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_sabotagealarm.CheckedChanged
         ' The sabotage control function field is usable only while the alarm is on.
-        tb_sfk_sabotage.Enabled = cb_sabotagealarm.Checked
+        tb_sfk_sabotage.Enabled = cb_sabotagealarm.Checked And Not cb_extern.Checked
         myowner.o_stoarage.set_bit(0, "6", 5, cb_sabotagealarm.Checked)
     End Sub
 
