@@ -29,8 +29,8 @@ Public Class dialog_tastenpruefmodus
                         ' "CC". For example " 6801A2CC" gives tastenprotokoll "1A2".
                         If Len(myreceivedasi) = 9 Then
                             If myreceivedasi.Substring(1).StartsWith("680") And myreceivedasi.EndsWith("CC") Then
-                                gettastenprotokoll = True
                                 tastenprotokoll = myreceivedasi.Substring(4, 3)
+                                Threading.Volatile.Write(gettastenprotokoll, True)
                                 ' Any bytes still waiting in the buffer are left unread.
                                 Exit Sub
                             End If
