@@ -123,6 +123,7 @@ Public Class dialog_tc20l
             grafix.DrawLine(mypen, ScaleFactor * 19, ScaleFactor * (120 + i * 12), ScaleFactor * 71, ScaleFactor * (120 + i * 12))
             grafix.DrawLine(mypen, ScaleFactor * 19, ScaleFactor * (125 + i * 12), ScaleFactor * 71, ScaleFactor * (125 + i * 12))
         Next
+        grafix.Dispose()
 
     End Sub
 
@@ -152,9 +153,13 @@ Public Class dialog_tc20l
     End Sub
 
     Private Sub sn_parallel_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sn_parallel_1.Leave
-        ' An empty box is stored as 0, because CInt cannot convert an empty string.
+        ' An empty box is stored as 0. Text that is no number of the 20-bit field (0 to 1048575)
+        ' is not stored.
         If sn_parallel_1.Text = "" Then sn_parallel_1.Text = "0"
-        myowner.o_stoarage.set_bits(0, 3, 3, Dec2Bin(CInt(sn_parallel_1.Text)), 20)
+        Dim wert As Integer
+        If Integer.TryParse(sn_parallel_1.Text, wert) AndAlso wert >= 0 AndAlso wert <= 1048575 Then
+            myowner.o_stoarage.set_bits(0, 3, 3, Dec2Bin(wert), 20)
+        End If
     End Sub
 
 
@@ -204,6 +209,9 @@ Public Class dialog_tc20l
 
     Private Sub sn_parallel_2_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sn_parallel_2.Leave
         If sn_parallel_2.Text = "" Then sn_parallel_2.Text = "0"
-        myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(CInt(sn_parallel_2.Text)), 20)
+        Dim wert As Integer
+        If Integer.TryParse(sn_parallel_2.Text, wert) AndAlso wert >= 0 AndAlso wert <= 1048575 Then
+            myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(wert), 20)
+        End If
     End Sub
 End Class
