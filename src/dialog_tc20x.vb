@@ -261,6 +261,14 @@ Public Class dialog_tc20x
             g.FillRectangle(Brushes.LightGray, 0, 0, mywindow.ScaleFactor * 17, mywindow.ScaleFactor * 5)
             g.DrawRectangle(Pens.Black, 0, 0, mywindow.ScaleFactor * 17, mywindow.ScaleFactor * 5)
         End Sub
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing AndAlso g IsNot Nothing Then
+                g.Dispose()
+                g = Nothing
+            End If
+            MyBase.Dispose(disposing)
+        End Sub
     End Class
 
     Private Sub draw_tc20x()
@@ -309,6 +317,7 @@ Public Class dialog_tc20x
         Lichtsymbol(g, 78, 135, ScaleFactor, mypen)  ' Lichttaste
         Schluesselsymbol(g, 78, 122, ScaleFactor, mypen) ' Türöffnertaste
         Lautsprechersymbol(g, 79, 146, ScaleFactor, mypen) ' Sprechtaste
+        g.Dispose()
     End Sub
 
     ''' <summary>
@@ -349,7 +358,10 @@ Public Class dialog_tc20x
         ' Runs when the box is left. An empty box is stored as 0. The field is
         ' 20 bits wide, so it holds 0 to 1048575.
         If sn_parallel.Text = "" Then sn_parallel.Text = "0"
-        myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(CInt(sn_parallel.Text)), 20)
+        Dim wert As Integer
+        If Integer.TryParse(sn_parallel.Text, wert) AndAlso wert >= 0 AndAlso wert <= 1048575 Then
+            myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(wert), 20)
+        End If
     End Sub
 
     Private Sub lautspr1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lautspr1.Click
