@@ -192,6 +192,7 @@ Public Class dialog_tcke
             g.DrawLine(mypen, Scale * (4 + i * 5), Scale * 36, Scale * 19, Scale * (24 + i * 4))
 
         Next
+        g.Dispose()
 
     End Sub
 
@@ -284,8 +285,8 @@ Public Class dialog_tcke
         End If
     End Sub
 
-    Private Sub dialog_pet_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave
-        ' Leaving the form while programming mode is on switches it off through the same toggle.
+    Private Sub dialog_pet_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave, MyBase.FormClosing
+        ' Leaving or closing the form while programming mode is on switches it off through the same toggle.
         If (form_main.SP_Bus.IsOpen And progmod) Then
             b_progmod_Click(sender, e)
         End If
