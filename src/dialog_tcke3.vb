@@ -104,6 +104,7 @@ Public Class dialog_tcke3
         For i_x = 0 To 7
             g.DrawLine(mypen, ScaleFactor * (4 + i_x * 5), ScaleFactor * 1, ScaleFactor * (4 + i_x * 5), ScaleFactor * 21)
         Next
+        g.Dispose()
     End Sub
 
     ''' <summary>
@@ -180,6 +181,7 @@ Public Class dialog_tcke3
             Dim myg = Me.CreateGraphics
             myg.FillEllipse(Brushes.DarkGray, 0, 0, f * 14, f * 14)
             myg.FillPie(Brushes.Gray, 0, 0, f * 14, f * 14, -45, 200)
+            myg.Dispose()
             mywindow.Panel1.Controls.Add(Me)
         End Sub
         Public Overrides Sub opendialog()
