@@ -235,6 +235,8 @@ Public Class dialog_tkasi
             Next
         Next
 
+        mypanel.Dispose()
+
         ' Keys are created only when none exist, so repeated paints do not add duplicate controls.
         ' A layout change clears the collection first.
         If klingeltasten.Count = 0 Then
@@ -465,6 +467,7 @@ Public Class dialog_tkasi
             myname = CStr(l_position + 1) & set_string(1301, ". Taste")
             AddHandler Click, AddressOf Me.myClick
             AddHandler Paint, AddressOf Me.drawme
+            Canvas.Dispose()
             Canvas = Me.CreateGraphics
             mywindow.Panel1.Controls.Add(Me)
 
