@@ -119,15 +119,21 @@ Public Class dialog_tre2
         myowner.o_stoarage.set_bits(0, 4, 5, Dec2Bin(cb_as.SelectedIndex), 6)
     End Sub
     Private Sub tb_steuerf_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_steuerf.TextChanged
-        myowner.o_stoarage.set_byte(0, 5, CByte(tb_steuerf.Text), True)
+        Dim wert As Byte
+        If Byte.TryParse(tb_steuerf.Text, wert) Then
+            myowner.o_stoarage.set_byte(0, 5, wert, True)
+        End If
     End Sub
     Private Sub tb_sn_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_sn.TextChanged
         ' An empty field is stored as 0. Setting Text raises this handler once more with "0", and
-        ' CInt can convert that.
+        ' that parses as a number.
         If tb_sn.Text = "" Then
             tb_sn.Text = "0"
         End If
-        myowner.o_stoarage.set_bits(0, 1, 3, Dec2Bin(CInt(tb_sn.Text)), 20)
+        Dim sn As Integer
+        If Integer.TryParse(tb_sn.Text, sn) Then
+            myowner.o_stoarage.set_bits(0, 1, 3, Dec2Bin(sn), 20)
+        End If
     End Sub
     Private Sub cbox_internruf_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_internruf.CheckedChanged
         myowner.o_stoarage.set_bit(0, 6, 0, cbox_internruf.Checked)
