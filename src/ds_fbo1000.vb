@@ -120,8 +120,8 @@ Public Class ds_fbo1000
         cboxAPortSchaltzeit.Visible = Not cb_TueroeffnerAutomatik.Checked
         tb_Telefonnummer.Visible = Not cb_TueroeffnerAutomatik.Checked
 
-        cbox_Nachfolger.Enabled = Not cb_TueroeffnerAutomatik.Checked
-        cbox_Nachtziel.Enabled = Not cb_TueroeffnerAutomatik.Checked
+        cbox_Nachfolger.Enabled = Not cb_TueroeffnerAutomatik.Checked AndAlso myowner.FboType <> 4
+        cbox_Nachtziel.Enabled = Not cb_TueroeffnerAutomatik.Checked AndAlso myowner.FboType <> 4
         cbox_Rufzeit.Enabled = Not cb_TueroeffnerAutomatik.Checked
 
     End Sub
