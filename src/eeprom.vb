@@ -85,6 +85,7 @@ Imports System.IO
                 Next
             End If
         Loop
+        sr.Close()
         ' lenght1 is the byte count of page 0. lenght2 ends as the count of the last file that was
         ' loaded, because j is only reset when a file is given.
         lenght1 = j
@@ -102,6 +103,7 @@ Imports System.IO
                     Next
                 End If
             Loop
+            sr.Close()
         End If
         lenght2 = j
         If myfile3 <> "leer" Then
@@ -118,6 +120,7 @@ Imports System.IO
                     Next
                 End If
             Loop
+            sr.Close()
         End If
         If myfile4 <> "leer" Then
             j = 0
@@ -133,6 +136,7 @@ Imports System.IO
                     Next
                 End If
             Loop
+            sr.Close()
         End If
         If myfile5 <> "leer" Then
             j = 0
@@ -148,6 +152,7 @@ Imports System.IO
                     Next
                 End If
             Loop
+            sr.Close()
         End If
         If myfile6 <> "leer" Then
             j = 0
@@ -163,6 +168,7 @@ Imports System.IO
                     Next
                 End If
             Loop
+            sr.Close()
         End If
         If myfile7 <> "leer" Then
             j = 0
@@ -178,6 +184,7 @@ Imports System.IO
                     Next
                 End If
             Loop
+            sr.Close()
         End If
         If myfile8 <> "leer" Then
             j = 0
@@ -193,6 +200,7 @@ Imports System.IO
                     Next
                 End If
             Loop
+            sr.Close()
         End If
         If myfile9 <> "leer" Then
             j = 0
@@ -208,6 +216,7 @@ Imports System.IO
                     Next
                 End If
             Loop
+            sr.Close()
         End If
         If myfile10 <> "leer" Then
             j = 0
@@ -223,6 +232,7 @@ Imports System.IO
                     Next
                 End If
             Loop
+            sr.Close()
         End If
         lenght2 = j
         ' For these three device types the loaded image is not marked as changed. For all others
@@ -255,6 +265,7 @@ Imports System.IO
                 Next
             End If
         Loop
+        sr.Close()
     End Sub
 
     Public Function get_byte(ByVal l_i_side As Int16, ByVal l_s_adresse As String) As Byte
@@ -327,15 +338,14 @@ Imports System.IO
 
         l_i_start = 0 - (l_i_start - 7)
 
-        If l_i_laenge > 8 Then
-            ' With more than 8 bits, this byte gives the bits from the start index down to bit 0,
+        If l_i_laenge > 8 - l_i_start Then
+            ' With more bits than remain in this byte, this byte gives the bits from the start index down to bit 0,
             ' and the rest is read from bit 7 of the next address. Example: start 3 with length 10
             ' takes 4 bits here and asks for 10 - 8 + 4 = 6 bits from address + 1. The next
             ' address is CInt + 1, so the address must be decimal text.
             Return bitfolge.Substring(l_i_start) + get_bits(l_i_side, CInt(l_s_adresse) + 1, 7, l_i_laenge - 8 + l_i_start)
         Else
-            ' With 8 bits or fewer, the bits must fit in this byte: l_i_laenge may be at most
-            ' l_i_start + 1, otherwise Substring throws.
+            ' Otherwise the bits fit in this byte and are taken from here alone.
             Return bitfolge.Substring(l_i_start, l_i_laenge)
         End If
 
@@ -512,8 +522,8 @@ Imports System.IO
                             MessageBox.Show(set_string(446, "Fehler beim Beschreiben"))
                             Exit Sub
                         End If
-                        me2.grundzustand = False
                     Loop
+                    me2.grundzustand = False
                     Form_Fortschritt.ProgressBar1.Visible = True
                 End If
             End If
