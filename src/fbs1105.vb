@@ -23,6 +23,7 @@ Public Class fbs1105
         ' return False and never show the window.
         If o_stoarage.selected = False Then
             If o_stoarage.load_from_device = False Then
+                fenster.Dispose()
                 Return False
             End If
         End If
