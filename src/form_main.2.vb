@@ -112,6 +112,9 @@ Partial Public Class form_main
                     fehler = True
                     SP_Bus.Close()
                 Catch ex As Exception
+                    If SP_Bus.IsOpen Then
+                        SP_Bus.Close()
+                    End If
                     If portnummer = 255 Then
                         fehler = True
                     End If
@@ -343,8 +346,15 @@ Partial Public Class form_main
             Dim datei As Object = dialog.FileName
             formatter = New BinaryFormatter()
             stream = New FileStream(CStr(datei), FileMode.Open)
-            Dim projekt As obdavio_project = CType(formatter.Deserialize(stream), obdavio_project)
-            stream.Close()
+            Dim projekt As obdavio_project = Nothing
+            Try
+                projekt = CType(formatter.Deserialize(stream), obdavio_project)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
+            Finally
+                stream.Close()
+            End Try
             If o_projektliste.Contains(projekt.s_name) Then
                 MessageBox.Show(Module_MultiLanguage.set_string(470, "Gleichnamiges Projekt bereits geöffnet"))
                 Exit Sub
