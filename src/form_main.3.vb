@@ -248,9 +248,9 @@ Partial Public Class form_main
         ' Start the drag-and-drop operation with a DragDropEffects.Move effect.
         Try
 
-            ' Only device nodes (level 3) can be dragged. The empty Catch covers the case where no
-            ' node is selected yet.
-            If TreeView1.SelectedNode.Level = 3 Then
+            ' Only device nodes (level 3) can be dragged. The empty Catch ignores any error from
+            ' starting the drag.
+            If CType(e.Item, TreeNode).Level = 3 Then
                 DoDragDrop(e.Item, DragDropEffects.Move)
             End If
         Catch
@@ -284,6 +284,10 @@ Partial Public Class form_main
         Dim pt As Point = drgTree.PointToClient(ptd)
 
         Dim targetnode As TreeNode = drpTree.GetNodeAt(pt)
+        If targetnode Is Nothing Then
+            e.Effect = DragDropEffects.None
+            Exit Sub
+        End If
 
         ' übergebene nd in zeiger reinschreiben
         If Not drpTree.SelectedNode Is targetnode Then
@@ -753,6 +757,8 @@ Partial Public Class form_main
                     Exit Sub
             End Select
         End If
+
+        If e.Cancel Then Exit Sub
 
         If SP_Bus.IsOpen Then SP_Bus.Close()
 
