@@ -38,13 +38,13 @@ Partial Public Class form_main
             End If
 
 
-            ' b_test ends up holding the video setting of the last BelsavexDevice in the list.
+            ' b_test is set when any BelsavexDevice in the list has a video configuration.
             If My.Settings.erwtkisv = True Then
                 b_test = False
                 For Each device In myproject.geraeteliste
                     If device.ToString.Contains("BelsavexDevice") Then
                         Dim isv As BelsavexDevice = device
-                        b_test = isv.videokonfiguration
+                        If isv.videokonfiguration Then b_test = True
                     End If
                 Next
                 If b_test Then
