@@ -41,6 +41,7 @@ Public Class rufton_cb
     End Property
     Public Sub init()
         Items.Clear()
+        anzahlitems = 13
         If belsavex Then
             'BELSAVEX
             Items.Add(set_string(1068, "Klingelton 1"))
@@ -85,6 +86,7 @@ Public Class rufton_cb
     End Sub
     Public Sub initecoos()
         Items.Clear()
+        anzahlitems = 13
         'OBDAVIO
         Items.Add(set_string(139, "Alphaton 1"))
         Items.Add(set_string(140, "Alphaton 2"))
@@ -115,11 +117,12 @@ Public Class rufton_cb
         Items.Add(set_string(149, "Alphaton dreifach"))
         ringtonedirectory = "\OBDAVIO Geraete\IVH3222\Ruftoene\RT"
         ' play() limits non-belsavex indices to anzahlitems. Only this method changes it from 13, and
-        ' no other init sets it back.
+        ' the other init methods set it back.
         anzahlitems = 7
     End Sub
     Public Sub initsky()
         Items.Clear()
+        anzahlitems = 13
         'OBDAVIO
         Items.Add(set_string(1068, "Klingelton 1"))
         Items.Add(set_string(1069, "Klingelton 2"))
@@ -138,6 +141,7 @@ Public Class rufton_cb
     End Sub
     Public Sub initish3030()
         Items.Clear()
+        anzahlitems = 13
         'OBDAVIO
         Items.Add(set_string(1068, "Klingelton 1"))
         Items.Add(set_string(1069, "Klingelton 2"))
