@@ -76,11 +76,12 @@ Public Class seriennummer
 
     Private Sub seriennummer_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.TextChanged
         Dim z As Int32
-        ' An empty field is stored as 0.
+        ' An empty field is stored as 0. Text that is no number (pasted, or the hex mastercode that
+        ' dialog_fil and dialog_tLeser_M show in such a box) is not stored.
         If Me.Text = "" Then
             z = 0
-        Else
-            z = CInt(Me.Text)
+        ElseIf Not Integer.TryParse(Me.Text, z) Then
+            Exit Sub
         End If
         If isloaded Then
             myeeprom.set_bits(myside, myaddress, 3, Dec2Bin(z), 20)
@@ -89,12 +90,12 @@ Public Class seriennummer
 
     Public Sub store()
         If isloaded Then
-            myeeprom.set_bits(myside, myaddress, 3, Dec2Bin(CInt(Text)), 20)
+            myeeprom.set_bits(myside, myaddress, 3, Dec2Bin(If(Text = "", 0, CInt(Text))), 20)
         End If
     End Sub
 
     Public Function get_hex() As String
         ' Five hex digits, e.g. 1000000 gives "F4240".
-        Return (Modul_OBDAVIO.Right("00000" & Hex(Text), 5))
+        Return (Modul_OBDAVIO.Right("00000" & Hex(If(Text = "", "0", Text)), 5))
     End Function
 End Class
