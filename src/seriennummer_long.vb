@@ -111,7 +111,7 @@ Public Class seriennummer_long
 
     Public Sub store()
         If isloaded Then
-            myeeprom.set_bits(myside, myaddress, 3, Dec2Bin(CInt(Text)), 20)
+            seriennummer_TextChanged(Me, EventArgs.Empty)
         End If
     End Sub
 
