@@ -124,7 +124,17 @@ Partial Public Class dialog_sky
 
         End Sub
 
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing AndAlso _graphics IsNot Nothing Then
+                _graphics.Dispose()
+                _graphics = Nothing
+            End If
+            MyBase.Dispose(disposing)
+        End Sub
+
         Public Sub drawme(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+
+            Dim _graphics As Graphics = e.Graphics
 
             _graphics.Clear(Color.LightGray)
 
