@@ -30,9 +30,9 @@ Public Class dialog_e60_taste
             myowner.myowner.o_stoarage.set_bit(0, 13, 2, False)
             myowner.myowner.o_stoarage.set_bits(0, 13, 5, Dec2Bin(ComboBox1.SelectedIndex - 1), 2)
 
-            ' Written for every choice except Lichtschalten, even while the field is hidden. CInt
-            ' throws on empty or non-numeric text.
-            myowner.myowner.o_stoarage.set_bits(0, 3, 3, Dec2Bin(CInt(Seriennummer1.Text)), 20)
+            ' Written for every choice except Lichtschalten, even while the field is hidden. An
+            ' empty field is stored as 0.
+            myowner.myowner.o_stoarage.set_bits(0, 3, 3, Dec2Bin(If(Seriennummer1.Text = "", 0, CInt(Seriennummer1.Text))), 20)
 
         End If
 

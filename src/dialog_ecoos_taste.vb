@@ -59,7 +59,7 @@ Public Class dialog_ecoos_taste
         myowner.o_stoarage.set_bits(0, 13, 7, bin, 4)
         ' The serial number is stored as 20 bits in the same field that the Load handler reads
         ' back.
-        myowner.o_stoarage.set_bits(0, 3, 3, Dec2Bin(CInt(Seriennummer1.Text)), 20)
+        myowner.o_stoarage.set_bits(0, 3, 3, Dec2Bin(If(Seriennummer1.Text = "", 0, CInt(Seriennummer1.Text))), 20)
         Select Case myowner.s_name.Replace(":", "")
             Case "IVW2210 (Ecoos)", "IVW2211 (Ecoos)", "IVW2212 (Ecoos)", "IVW2210-GFA (Ecoos)"
                 myecoosbutton.addtooltip()

@@ -51,7 +51,7 @@ Public Class dialog_imm_taste
                 ' Kommunikation Innensprechstelle
                 speicher.set_bits(side, CStr(startbyte), 7, "0001", 4)
                 ' Die Seriennummer speichern
-                speicher.set_bits(side, CStr(startbyte), 3, Dec2Bin(CLng(sn_feld.Text)), 20)
+                speicher.set_bits(side, CStr(startbyte), 3, Dec2Bin(If(sn_feld.Text = "", 0, CLng(sn_feld.Text))), 20)
                 ' Lautstärke speichern
                 speicher.set_bit(side, CStr(startbyte + 3), 0, cb_1.Checked)
                 ' individualisierung des Tons speichern
@@ -64,20 +64,20 @@ Public Class dialog_imm_taste
                 '  Sensorfunktion
                 speicher.set_bits(side, CStr(startbyte), 7, "0011", 4)
                 ' Die Seriennummer speichern
-                speicher.set_bits(side, CStr(startbyte), 3, Dec2Bin(CLng(sn_feld.Text)), 20)
+                speicher.set_bits(side, CStr(startbyte), 3, Dec2Bin(If(sn_feld.Text = "", 0, CLng(sn_feld.Text))), 20)
                 ' Rauchalarm
                 speicher.set_bits(side, CStr(startbyte + 3), 7, "1101000000000010000001000000000100000011", 40)
             Case 3
                 ' Rufumleitung
                 speicher.set_bits(side, CStr(startbyte), 7, "0100", 4)
                 ' Die Seriennummer speichern
-                speicher.set_bits(side, CStr(startbyte), 3, Dec2Bin(CLng(sn_feld.Text)), 20)
+                speicher.set_bits(side, CStr(startbyte), 3, Dec2Bin(If(sn_feld.Text = "", 0, CLng(sn_feld.Text))), 20)
             Case 4
                 ' Steuerfunktion senden
                 ' Funktion
                 speicher.set_bits(side, CStr(startbyte), 7, "1010", 4)
                 ' Seriennummer
-                speicher.set_bits(side, CStr(startbyte), 3, Dec2Bin(CLng(sn_feld.Text)), 20)
+                speicher.set_bits(side, CStr(startbyte), 3, Dec2Bin(If(sn_feld.Text = "", 0, CLng(sn_feld.Text))), 20)
                 ' Byte + 3 is cleared first so that only bits 0 and 1 set below stay in it for
                 ' this function.
                 speicher.set_bits(side, CStr(startbyte + 3), 7, "00000000", 8)
