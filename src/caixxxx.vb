@@ -25,6 +25,7 @@
             o_stoarage.sides_are_continual = False
             o_stoarage.sides = 0
 
+            form_main.b_QOk = False
             SerialPort_senden(" 5800")
             Threading.Thread.Sleep(250)
             ' Module probing only runs if the first command was acknowledged.
