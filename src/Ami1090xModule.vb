@@ -92,6 +92,7 @@ Public Class Ami1090xModule
         ' shown or kept.
         If Not o_stoarage.selected Then
             If Not o_stoarage.load_from_device Then
+                myfenster.Dispose()
                 Return False
             End If
         End If

@@ -76,7 +76,7 @@
         set_mdi_client(dialog)
         If Not o_stoarage.selected Then
             ' If loading fails, the dialog is never shown and myfenster keeps its old value.
-            If Not o_stoarage.load_from_device() Then Return False
+            If Not o_stoarage.load_from_device() Then dialog.Dispose() : Return False
         End If
         dialog.Show()
         myfenster = dialog

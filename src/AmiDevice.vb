@@ -77,7 +77,7 @@ Public Class AmiDevice
         Call set_mdi_client(c)
         If o_stoarage.selected = False Then
             ' When loading fails, no window opens and myfenster stays unchanged.
-            If o_stoarage.load_from_device = False Then Return False
+            If o_stoarage.load_from_device = False Then c.Dispose() : Return False
         End If
         c.Show()
         myfenster = c

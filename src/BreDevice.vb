@@ -32,6 +32,7 @@
         ' before the window opens.
         If o_stoarage.selected = False Then
             If o_stoarage.load_from_device() = False Then
+                o_dia.Dispose()
                 Return False
             End If
         End If

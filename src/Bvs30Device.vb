@@ -20,6 +20,7 @@
         If o_stoarage.selected = False Then
             ' If reading from the device fails, the window is not shown and False is returned.
             If o_stoarage.load_from_device = False Then
+                dlg.Dispose()
                 Return False
             End If
         End If

@@ -18,6 +18,7 @@
             ' With nothing selected, the configuration is read from the device first. If that read
             ' fails, the window is never shown and False is returned.
             If o_stoarage.load_from_device = False Then
+                settings.Dispose()
                 Return False
             End If
         End If

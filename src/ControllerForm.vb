@@ -34,6 +34,7 @@ Public Class ControllerForm
         ' Without a loaded memory image the dialog is not shown.
         If Not o_stoarage.selected Then
             If Not o_stoarage.load_from_device Then
+                dialog.Dispose()
                 Return False
             End If
         End If

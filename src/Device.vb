@@ -26,6 +26,7 @@ Public Class Device
         ' the dialog is never shown and False is returned.
         If o_stoarage.selected = False Then
             If o_stoarage.load_from_device() = False Then
+                daskanns.Dispose()
                 Return False
             End If
         End If

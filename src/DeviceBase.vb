@@ -39,7 +39,7 @@ Public Class DeviceBase
 
         ' If the data cannot be loaded from the device, return False and never show the dialog.
         If Not Me.o_stoarage.selected Then
-            If Not Me.o_stoarage.load_from_device Then Return False
+            If Not Me.o_stoarage.load_from_device Then newdialog.Dispose() : Return False
         End If
         newdialog.Show()
         myfenster = newdialog

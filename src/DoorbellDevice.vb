@@ -40,6 +40,7 @@ Public Class DoorbellDevice
         ' the window is never shown.
         If o_stoarage.selected = False Then
             If o_stoarage.load_from_device = False Then
+                myfenster.Dispose()
                 Return False
             End If
         End If

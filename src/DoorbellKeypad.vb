@@ -23,6 +23,7 @@ Public Class DoorbellKeypad
         If o_stoarage.selected = False Then
             ' If loading fails, the window is never shown and False is returned.
             If o_stoarage.load_from_device = False Then
+                myfenster.Dispose()
                 Return False
             End If
         End If

@@ -28,7 +28,7 @@ Public Class fba4100
         If o_stoarage.selected = False Then 'Wenn die EEPs nicht im Speicher sind dann versuchen alles auszulesen:
             ' If reading from the device fails, the form is never shown and the function returns
             ' False.
-            If o_stoarage.load_from_device() = False Then Exit Function
+            If o_stoarage.load_from_device() = False Then myform.Dispose() : Exit Function
         End If
         myform.Show()
         myfenster = myform 'Den Formhandle abspeichern um das Fenster später gezielt schliessen zu können. 

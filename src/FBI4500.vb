@@ -21,6 +21,7 @@ Public Class fbi4500
         ' is returned and the dialog is never shown.
         If Not (Me.o_stoarage.selected) Then
             If Not (Me.o_stoarage.load_from_device()) Then
+                dialog.Dispose()
                 Return False
             End If
         End If

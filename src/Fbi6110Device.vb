@@ -22,6 +22,7 @@ Public Class Fbi6110Device
         ' without showing the dialog.
         If Not o_stoarage.selected Then
             If Not o_stoarage.load_from_device = True Then 'Daten des betreffenden Geräts aus dem Flash kopieren
+                dialog.Dispose()
                 Return False
             End If
         End If

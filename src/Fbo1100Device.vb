@@ -104,7 +104,7 @@
         If o_stoarage.selected = False Then
             ' If the device read fails, the window is not shown and myfenster keeps its previous
             ' value.
-            If o_stoarage.load_from_device = False Then Return False
+            If o_stoarage.load_from_device = False Then mypic.Dispose() : Return False
 
         End If
         mypic.Show()

@@ -163,6 +163,7 @@ Public Class PesDevice
             ' If the memory cannot be read from the device, the window is not shown and False is
             ' returned.
             If o_stoarage.load_from_device() = False Then
+                form.Dispose()
                 Return False
             End If
         End If

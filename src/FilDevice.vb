@@ -29,7 +29,7 @@ Public Class FilDevice
       set_mdi_client(dia)
       If o_stoarage.selected = False Then
          ' If reading from the device fails, the dialog is neither shown nor kept as myfenster.
-         If o_stoarage.load_from_device() = False Then Return False
+         If o_stoarage.load_from_device() = False Then dia.Dispose() : Return False
       End If
       dia.Show()
 

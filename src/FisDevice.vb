@@ -118,7 +118,7 @@ Public Class FisDevice
       dia.myowner = Me
       set_mdi_client(dia)
       If o_stoarage.selected = False Then
-         If o_stoarage.load_from_device() = False Then Return False
+         If o_stoarage.load_from_device() = False Then dia.Dispose() : Return False
       End If
       dia.Show()
 

@@ -41,6 +41,7 @@ Imports System.Xml.Serialization
         If Not o_stoarage.selected Then
             ' If the device read fails, nothing is shown and False is returned.
             If Not o_stoarage.load_from_device() Then
+                form.Dispose()
                 Return False
             End If
         End If

@@ -137,7 +137,7 @@
             End If
 
             ' If loading fails, the dialog is never shown and myfenster stays unchanged.
-            If Me.o_stoarage.load_from_device = False Then Return False
+            If Me.o_stoarage.load_from_device = False Then s.Dispose() : Return False
         End If
 
         s.Show()

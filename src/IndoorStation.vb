@@ -27,6 +27,7 @@
         ' False.
         If o_stoarage.selected = False Then
             If o_stoarage.load_from_device = False Then
+                dia.Dispose()
                 Return False
             End If
         End If
@@ -34,6 +35,7 @@
         ' no window is shown for it.
         If o_stoarage.get_byte_hex(0, 0).StartsWith("5") Then
             MessageBox.Show("dieser Typ Innenstation kann nicht modifiziert werden")
+            dia.Dispose()
             Return False
         End If
         dia.Show()

@@ -62,11 +62,13 @@ Public Class Ish3030Device
         ' Data is read from the device only when no storage is selected yet; a failed read aborts
         ' before the window is shown.
         If Not o_stoarage.selected AndAlso Not o_stoarage.load_from_device() Then
+            dialog.Dispose()
             Return False
         End If
         ' Stations whose first byte in hex starts with "5" are refused.
         If o_stoarage.get_byte_hex(0, CStr(0)).StartsWith("5") Then
             MessageBox.Show("dieser Typ Innenstation kann nicht modifiziert werden")
+            dialog.Dispose()
             Return False
         End If
         dialog.Show()

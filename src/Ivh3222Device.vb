@@ -29,6 +29,7 @@ Public Class Ivh3222Device
             ' Reads the device memory only if nothing is selected yet; on a failed read, returns
             ' False without showing the window.
             If Not o_stoarage.load_from_device Then
+                myfenster.Dispose()
                 Return False
             End If
         End If

@@ -33,6 +33,7 @@ Public Class PakDevice
         Me.set_mdi_client(dialog)
         If (Not Me.o_stoarage.selected) Then
             If (Not Me.o_stoarage.load_from_device) Then
+                dialog.Dispose()
                 Return False
             End If
         End If

@@ -47,6 +47,7 @@ Public Class SwitchDevice
         ' set.
         If o_stoarage.selected = False Then
             If o_stoarage.load_from_device = False Then
+                hilfsfenster.Dispose()
                 Exit Function
             End If
         End If

@@ -42,6 +42,7 @@ Public Class tc40
         Else
 
             If o_stoarage.load_from_device = False Then
+                temp.Dispose()
                 Return False
             End If
         End If

@@ -24,6 +24,7 @@ Public Class TKLW
         ' hidden and False is returned.
         If Me.o_stoarage.selected = False Then
             If Me.o_stoarage.load_from_device() = False Then
+                tk.Dispose()
                 Return False
             End If
         End If

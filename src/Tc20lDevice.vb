@@ -24,6 +24,7 @@ Public Class Tc20lDevice
         ' is returned and the dialog is never shown.
         If o_stoarage.selected = False Then
             If o_stoarage.load_from_device() = False Then
+                dialog.Dispose()
                 Return False
             End If
         End If

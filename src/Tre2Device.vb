@@ -30,6 +30,7 @@
         ' the window hidden and returns False.
         If MyClass.o_stoarage.selected = False Then
             If MyClass.o_stoarage.load_from_device = False Then
+                dia_fenster.Dispose()
                 Return False
             End If
         End If

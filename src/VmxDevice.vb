@@ -32,6 +32,7 @@ Public Class VmxDevice : Inherits obdavio_device
         If o_stoarage.selected = False Then
             ' If loading fails, the dialog is not shown and False is returned.
             If o_stoarage.load_from_device() = False Then
+                myuserconrol.Dispose()
                 Return False
             End If
         End If

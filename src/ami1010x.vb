@@ -28,6 +28,7 @@ Public Class ami1010x
         ' Without a loaded memory image the dialog is not shown.
         If Not o_stoarage.selected Then
             If Not o_stoarage.load_from_device Then
+                dialog.Dispose()
                 Return False
             End If
         End If

@@ -30,6 +30,7 @@ Public Class ami10410
         ' False is returned and the dialog is never shown.
         If Not Me.o_stoarage.selected Then
             If Not MyBase.o_stoarage.load_from_device Then
+                dialog.Dispose()
                 Return False
             End If
         End If

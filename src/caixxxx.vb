@@ -60,7 +60,7 @@
                     s_name = "CAI2200:"
             End Select
 
-            If o_stoarage.load_from_device = False Then Return False
+            If o_stoarage.load_from_device = False Then newdialog.Dispose() : Return False
         End If
         newdialog.Show()
         myfenster = newdialog

@@ -37,6 +37,7 @@ Imports System.Xml.Serialization
         ' is not shown.
         If Not MyBase.o_stoarage.selected Then
             If Not MyBase.o_stoarage.load_from_device Then
+                box.Dispose()
                 Return False
             End If
         End If

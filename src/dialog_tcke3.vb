@@ -286,6 +286,7 @@ Public Class TcuDevice2 : Inherits CymeLin.ami_modul
         If o_stoarage.selected = False Then
             If o_stoarage.load_from_device() = False Then
                 '' anhalten und kein dialog öffnen.
+                mydialog.Dispose()
                 Return False
             End If
         End If

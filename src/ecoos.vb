@@ -41,7 +41,7 @@ Option Explicit On
         Me.set_mdi_client(fenster)
         ' A failed device load returns False before the window is shown.
         If Not o_stoarage.selected Then
-            If Not o_stoarage.load_from_device Then Return False
+            If Not o_stoarage.load_from_device Then fenster.Dispose() : Return False
         End If
         fenster.Show()
         myfenster = fenster

@@ -43,7 +43,7 @@ Public Class ipakl
 
         ' If the load fails, the window is never shown and myfenster keeps its old value.
         If Not o_stoarage.selected Then
-            If Not o_stoarage.load_from_device Then Return (False)
+            If Not o_stoarage.load_from_device Then fenster.Dispose() : Return (False)
         End If
 
         fenster.Show()

@@ -204,6 +204,7 @@ End Class
         ' form is never shown.
         If Not o_stoarage.selected Then
             If Not o_stoarage.load_from_device() Then
+                l_form.Dispose()
                 Return False
             End If
         End If

@@ -40,6 +40,7 @@
         ' leaves the form unshown.
         If Not Me.o_stoarage.selected Then
             If Not Me.o_stoarage.load_from_device Then
+                tempform.Dispose()
                 Exit Function
             End If
         End If

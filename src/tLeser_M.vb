@@ -50,7 +50,7 @@ Imports MjpegProcessor
 		set_mdi_client(fenster)
 		' If loading from the device fails, the window is never shown and show_me returns False.
 		If Not o_stoarage.selected Then
-			If Not o_stoarage.load_from_device Then Return False
+			If Not o_stoarage.load_from_device Then fenster.Dispose() : Return False
 		End If
 		fenster.Show()
 		myfenster = fenster

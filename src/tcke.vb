@@ -52,6 +52,7 @@ Public Class TcuDevice
         If o_stoarage.selected = False Then
             If o_stoarage.load_from_device = False Then
 
+                f1.Dispose()
                 Return False
             End If
         End If

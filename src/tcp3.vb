@@ -24,6 +24,7 @@
         ' If loading fails, the dialog is created but never shown.
         If o_stoarage.selected = False Then
             If o_stoarage.load_from_device = False Then
+                mydialog.Dispose()
                 Return (False)
             End If
         End If
