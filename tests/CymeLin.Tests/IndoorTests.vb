@@ -497,4 +497,112 @@ Public Class IndoorTests
             MySettings.Default.erwtkisv = erw
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Factory state for the second store of a TKISV whose first store is already loaded keeps the
+    ''' first store's values.
+    ''' </summary>
+    <Fact>
+    Public Sub TKISV_Werkszustand_des_zweiten_Speichers_laesst_den_ersten_stehen()
+        Dim erw As Boolean = MySettings.Default.erwtkisv
+        Try
+            UI.Run(Sub()
+                       MySettings.Default.erwtkisv = True
+                       Dim p As obdavio_project = Leeres_Projekt("Innen")
+                       Dim g As BelsavexDevice = Erkannt(p, "1", "420", "204")
+                       g.o_stoarage.load_standard(System.Windows.Forms.Application.StartupPath & "\OBDAVIO Geraete\BELSAVEX_IS\belsavex_is.eep")
+                       g.o_stoarage.set_byte(0, 21, 5, True)
+                       Haupt.werkszustand_laden = True
+                       Oeffnen(Of dialog_belsavex_is)(g, p)
+                       Assert.Equal(5, CInt(g.o_stoarage.get_byte(0, 21)))
+                       Assert.Equal(2328, g.o_stoarage2.c_eepromvalues(0).Count)
+                   End Sub)
+        Finally
+            MySettings.Default.erwtkisv = erw
+            Haupt.werkszustand_laden = False
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A FIL whose mastercode holds a hex letter opens, and its settings are still stored.
+    ''' </summary>
+    <Fact>
+    Public Sub FIL1101_Mastercode_mit_Hexziffern()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
+                   Dim g As obdavio_device = Erkannt(p, "5", "102")
+                   g.standard()
+                   g.o_stoarage.set_byte(0, 24, &H1A, False)
+                   Dim fehler As Exception = Nothing
+                   Dim h As New Threading.ThreadExceptionEventHandler(Sub(s, e) fehler = e.Exception)
+                   AddHandler System.Windows.Forms.Application.ThreadException, h
+                   Try
+                       g.display(p)
+                   Finally
+                       RemoveHandler System.Windows.Forms.Application.ThreadException, h
+                   End Try
+                   Assert.Null(fehler)
+                   Assert.False(g.o_stoarage.resistent)
+                   Dim d As dialog_fil = g.myfenster
+                   d.cb_gruppe1.SelectedIndex = 17
+                   Assert.Equal(17, CInt(g.o_stoarage.get_byte(0, 32)))
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A key of the IMM0050 module with an emptied serial box stores serial 0.
+    ''' </summary>
+    <Fact>
+    Public Sub IMM_Modul5_Taste_mit_leerer_Seriennummer()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
+                   Dim g As obdavio_device = Erkannt(p, "0", "B00")
+                   g.o_stoarage.sides = 15
+                   Dim d As dialog_imm = Oeffnen(Of dialog_imm)(g, p)
+                   Dim t5 As dialog_imm0050_taste = Taste(Of dialog_imm0050_taste)(CType(Tasten(d, "immtasten")(4)(1), Control))
+                   t5.ComboBox1.SelectedIndex = 1
+                   t5.Seriennummer1.Text = ""
+                   t5.OK_Button.PerformClick()
+                   Assert.False(t5.Visible)
+                   Assert.Equal("10", g.o_stoarage.get_bits(5, 16, 1, 2))
+                   Assert.Equal(0, Bin2Dec(g.o_stoarage.get_bits(5, 17, 3, 20)))
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' "Alle Geräte-EEPROMs auslesen" asks about the factory state when any TKISV of the project is in
+    ''' video configuration, also when the last one in the list is not.
+    ''' </summary>
+    <Fact>
+    Public Sub Alle_auslesen_fragt_nach_dem_Werkszustand_auch_wenn_der_letzte_TKISV_kein_Video_hat()
+        Dim erw As Boolean = MySettings.Default.erwtkisv
+        Try
+            UI.Run(Sub()
+                       MySettings.Default.erwtkisv = True
+                       Dim f As form_main = OnlineTests.Hauptfenster()
+                       Dim p As obdavio_project = f.o_projektliste(1)
+                       p.geraeteliste.Add(New obdavio_device("9006", "1", "1"), "9006")
+                       f.UpdateTree(True)
+                       MySettings.Default.erwtkisv = False
+                       p.geraeteliste.Add(New obdavio_device("6699", "1", "1"), "6699")
+                       f.UpdateTree(True)
+                       MySettings.Default.erwtkisv = True
+                       Assert.True(CType(p.geraeteliste("9006"), BelsavexDevice).videokonfiguration)
+                       Assert.False(CType(p.geraeteliste("6699"), BelsavexDevice).videokonfiguration)
+                       Dim gefragt As Boolean = False
+                       Meldung.Beantworten(DialogResult.Yes)
+                       UI.Wenn(Function()
+                                   If Not MyProject.Forms.dialog_werkszustand.Visible Then Return False
+                                   gefragt = True
+                                   Return UI.Klick(MyProject.Forms.dialog_werkszustand.b_weiter)
+                               End Function)
+                       f.AlleGeräteEEPROMsAuslesenToolStripMenuItem.PerformClick()
+                       Assert.True(gefragt)
+                       Assert.False(f.werkszustand_laden)
+                       OnlineTests.Schliessen(f)
+                   End Sub)
+        Finally
+            MySettings.Default.erwtkisv = erw
+        End Try
+    End Sub
 End Class

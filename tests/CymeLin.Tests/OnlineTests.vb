@@ -383,4 +383,45 @@ Public Class OnlineTests
                    Schliessen(f)
                End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Cancelling a read puts back the image the device had before, with its edits.
+    ''' </summary>
+    <Fact>
+    Public Sub Abbrechen_beim_Auslesen_behaelt_das_alte_Abbild()
+        UI.Run(Sub()
+                   Dim f As form_main = Hauptfenster("4661")
+                   Dim g As Bvs30Device = Geraet(f, "4661")
+                   Assert.True(g.o_stoarage.load_from_device())
+                   g.o_stoarage.set_byte(0, "3", 12, True)
+                   Dim abgebrochen As Boolean = False, ende As Date = Now.AddSeconds(30)
+                   UI.Wenn(Function()
+                               If Now > ende Then Return True
+                               Dim fo As Form_Fortschritt = MyProject.Forms.Form_Fortschritt
+                               If Not fo.Visible OrElse fo.ProgressBar1.Value < 2 Then Return False
+                               abgebrochen = UI.Klick(fo.b_abbrechen)
+                               Return abgebrochen
+                           End Function)
+                   Assert.False(g.o_stoarage.load_from_device())
+                   Assert.True(abgebrochen)
+                   Assert.Equal(12, CInt(g.o_stoarage.get_byte(0, "3")))
+                   Assert.Equal(24, g.o_stoarage.c_eepromvalues(0).Count)
+                   Schliessen(f)
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The device search started with a category node selected searches in that node's project.
+    ''' </summary>
+    <Fact>
+    Public Sub Suche_aller_Geraete_von_einer_Kategorie_aus_sucht_im_Projekt()
+        UI.Run(Sub()
+                   Dim f As form_main = Hauptfenster()
+                   f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes(0).Nodes(3)
+                   f.GeräteSuchenToolStripMenuItem.PerformClick()
+                   Assert.True(Warten(Function() Not f.SearchOut, 60))
+                   Assert.Equal(6, f.TreeView1.Nodes(0).Nodes(0).Nodes(3).Nodes.Count)
+                   Schliessen(f)
+               End Sub)
+    End Sub
 End Class

@@ -380,4 +380,18 @@ Public Class OutdoorTests
                    Assert.True(g.o_stoarage.get_bit(0, "23", 2))
                End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Manual programming closed offline stops its step timer, so nothing is sent after the close.
+    ''' </summary>
+    <Fact>
+    Public Sub Manuelles_Programmieren_stoppt_den_Takt_beim_Schliessen()
+        UI.Run(Sub()
+                   Leeres_Projekt("Aussen")
+                   Meldung.Beantworten(DialogResult.OK)
+                   MyProject.Forms.Dialog_manprog.etagenruf = "1012342"
+                   MyProject.Forms.Dialog_manprog.ShowDialog()
+                   Assert.False(MyProject.Forms.Dialog_manprog.Timer1.Enabled)
+               End Sub)
+    End Sub
 End Class

@@ -230,4 +230,24 @@ Public Class ProjectTests
                    Assert.True(fenster.IsDisposed)
                End Sub)
     End Sub
+
+    ''' <summary>
+    ''' A device dragged over empty space in the tree can't be dropped there, and stays selected.
+    ''' </summary>
+    <Fact>
+    Public Sub Geraet_ueber_leere_Flaeche_ziehen_laesst_die_Auswahl()
+        UI.Run(Sub()
+                   Hauptfenster()
+                   Projekt_anlegen("Haus")
+                   Bvs30_hinzufuegen(CType(Haupt.o_projektliste("Haus"), obdavio_project))
+                   Dim knoten As TreeNode = Haupt.TreeView1.Nodes(0).Nodes(0).Nodes(3).Nodes(0)
+                   Haupt.TreeView1.SelectedNode = knoten
+                   Dim leer As Drawing.Point = Haupt.TreeView1.PointToScreen(New Drawing.Point(5, Haupt.TreeView1.ClientSize.Height - 3))
+                   Assert.Null(Haupt.TreeView1.GetNodeAt(Haupt.TreeView1.PointToClient(leer)))
+                   Dim ueber As New DragEventArgs(New DataObject(knoten), 0, leer.X, leer.Y, DragDropEffects.Move, DragDropEffects.Move)
+                   GetType(form_main).GetMethod("TreeView1_DragOver", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Haupt, New Object() {Haupt.TreeView1, ueber})
+                   Assert.Equal(DragDropEffects.None, ueber.Effect)
+                   Assert.Same(knoten, Haupt.TreeView1.SelectedNode)
+               End Sub)
+    End Sub
 End Class
