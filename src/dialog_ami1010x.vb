@@ -31,8 +31,9 @@ Public Class dialog_ami1010x
 
         myowner.o_stoarage.resistent = True
         cbox_as.InitializeItems(0, 63, "", -1, False)
-        ' A stored address of 0 is falsy, so the selection stays as InitializeItems left it.
-        If Bin2Dec(myowner.o_stoarage.get_bits(0, "0", 6, 7)) Then
+        ' A stored address of 0, or one beyond the list's 0 to 63, leaves the selection as
+        ' InitializeItems left it.
+        If Bin2Dec(myowner.o_stoarage.get_bits(0, "0", 6, 7)) <> 0 AndAlso Bin2Dec(myowner.o_stoarage.get_bits(0, "0", 6, 7)) < 64 Then
             cbox_as.SelectedIndex = Bin2Dec(myowner.o_stoarage.get_bits(0, "0", 6, 7))
         End If
 
