@@ -251,11 +251,15 @@ Partial Public Class dialog_e60
     End Sub
 
     Private Sub sn_parallel_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sn_parallel.Leave
-        ' An empty box is stored as 0. Text that is not a number makes CInt throw.
+        ' An empty box is stored as 0. Text that is no number of the 20-bit field (0 to 1048575)
+        ' is not stored.
         If sn_parallel.Text = "" Then
             sn_parallel.Text = "0"
         End If
-        myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(CInt(sn_parallel.Text)), 20)
+        Dim wert As Integer
+        If Integer.TryParse(sn_parallel.Text, wert) AndAlso wert >= 0 AndAlso wert <= 1048575 Then
+            myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(wert), 20)
+        End If
     End Sub
 
     Private Sub lautspr2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lautspr2.Click

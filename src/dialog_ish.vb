@@ -180,7 +180,10 @@ Public Class dialog_ish
     Private Sub sn_parallel_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sn_parallel.Leave
         'Funktion: ändert Parallele Seriennummer
         If sn_parallel.Text = "" Then sn_parallel.Text = "0"
-        myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(CInt(sn_parallel.Text)), 20)
+        Dim wert As Integer
+        If Integer.TryParse(sn_parallel.Text, wert) AndAlso wert >= 0 AndAlso wert <= 1048575 Then
+            myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(wert), 20)
+        End If
     End Sub
 
     Private Sub Panel2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lautspr2.Click

@@ -158,7 +158,10 @@ Public MustInherit Class dialog_vmx_basis
 
     Private Sub sn_parallel_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles sn_parallel.Leave
         If sn_parallel.Text = "" Then sn_parallel.Text = "0"
-        geraet.o_stoarage.set_bits(0, 9, 3, Dec2Bin(CInt(sn_parallel.Text)), 20)
+        Dim wert As Integer
+        If Integer.TryParse(sn_parallel.Text, wert) AndAlso wert >= 0 AndAlso wert <= 1048575 Then
+            geraet.o_stoarage.set_bits(0, 9, 3, Dec2Bin(wert), 20)
+        End If
     End Sub
 
     Private Sub cbox_asruf_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_asruf.SelectedIndexChanged
