@@ -605,4 +605,53 @@ Public Class IndoorTests
             MySettings.Default.erwtkisv = erw
         End Try
     End Sub
+
+    ''' <summary>
+    ''' A VMH key whose serial box was emptied takes a function without serial and stores serial 0.
+    ''' </summary>
+    <Fact>
+    Public Sub VMH_Taste_1_geleerte_Seriennummer()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
+                   Dim g As obdavio_device = Erkannt(p, "0", "C01")
+                   Dim d As dialog_vmx = Oeffnen(Of dialog_vmx)(g, p)
+                   Dim t As dialog_vm_taste = Taste(Of dialog_vm_taste)(CType(Tasten(d, "tasten")(1), Control))
+                   t.Seriennummer1.Text = ""
+                   t.ComboBox1.SelectedIndex = 2
+                   t.OK_Button.PerformClick()
+                   Assert.Equal("10", g.o_stoarage.get_bits(0, 13, 3, 2))
+                   Assert.Equal(0, Bin2Dec(g.o_stoarage.get_bits(0, 9, 3, 20)))
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Parallel serial numbers beyond the 20-bit field are not stored over the ones that were.
+    ''' </summary>
+    <Fact>
+    Public Sub TC20x_zu_grosse_Parallelseriennummer_ueberschreibt_nichts()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
+                   Dim g As obdavio_device = Gewaehlt(p, Function(alt) New Device(alt))
+                   Dim d As dialog_tc20x = Oeffnen(Of dialog_tc20x)(g, p)
+                   d.sn_parallel.Text = "54321"
+                   Verlassen(d.sn_parallel)
+                   d.sn_parallel.Text = "2000000"
+                   Verlassen(d.sn_parallel)
+                   Assert.Equal(54321, Bin2Dec(g.o_stoarage.get_bits(0, 9, 3, 20)))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TC20L_falsche_Parallelseriennummer_ueberschreibt_nichts()
+        UI.Run(Sub()
+                   Dim p As obdavio_project = Leeres_Projekt("Innen")
+                   Dim d As dialog_tc20l = Oeffnen(Of dialog_tc20l)(Gewaehlt(p, Function(alt) New Tc20lDevice(alt)), p)
+                   Dim g As obdavio_device = d.myowner
+                   d.sn_parallel_2.Text = "54321"
+                   Verlassen(d.sn_parallel_2)
+                   d.sn_parallel_2.Text = "2000000"
+                   Verlassen(d.sn_parallel_2)
+                   Assert.Equal(54321, Bin2Dec(g.o_stoarage.get_bits(0, 9, 3, 20)))
+               End Sub)
+    End Sub
 End Class

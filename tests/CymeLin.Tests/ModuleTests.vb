@@ -88,6 +88,15 @@ Public Class ModuleTests
                    Dim d As dialog_tcp3 = g.myfenster
                    d.cb_gruppe1.SelectedIndex = 5
                    Assert.Equal("000101", g.o_stoarage.get_bits(0, 3, 5, 6))
+                   ' S2 has a list entry for every value of its 4-bit field, as S1 has.
+                   Assert.Equal(16, d.cb_SchaltdauerS2.Items.Count)
+                   d.cb_SchaltdauerS2.SelectedIndex = 15
+                   Assert.Equal("1111", g.o_stoarage.get_bits(0, 1, 3, 4))
+                   ' Bit 3 of byte 20 belongs to cb_geraetepar4 alone.
+                   d.cb_geraetepar4.Checked = True
+                   d.cb_geraetepar5.Checked = True
+                   d.cb_geraetepar5.Checked = False
+                   Assert.True(g.o_stoarage.get_bit(0, 20, 3))
                    d.b_taste1.PerformClick()
                    Dim taste As dialog_tcp_taste = System.Windows.Forms.Application.OpenForms.OfType(Of dialog_tcp_taste)().Single()
                    Assert.Equal(0, taste.cbox_funktion1.SelectedIndex)
@@ -201,6 +210,42 @@ Public Class ModuleTests
                    Dim station As ami11400 = Geraet(p, "11109", "6", "D06")
                    station.display(p)
                    Assert.Same(modul, CType(station.mymodule("1x1"), dialog_ami_station.amimodulicon).myamimodul)
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' "Seriennummern löschen" of a BRE clears the stored serial numbers, not only the boxes.
+    ''' </summary>
+    <Fact>
+    Public Sub Bre_Seriennummern_loeschen_leert_den_Speicher()
+        Offline(Sub(p)
+                   Dim g As BreDevice = Geraet(p, "11112", "6", "300")
+                   g.display(p)
+                   Dim d As dialog_bre = g.myfenster
+                   CType(d.Tab_Etagen.Parent, TabControl).SelectedTab = d.Tab_Etagen
+                   d.tb_sn2_el.Text = "4711"
+                   IndoorTests.Verlassen(d.tb_sn2_el)
+                   Assert.Equal(4711, Bin2Dec(g.o_stoarage.get_bits(0, 35, 3, 20)))
+                   d.b_snloeschen.PerformClick()
+                   Assert.Equal(0, Bin2Dec(g.o_stoarage.get_bits(0, 35, 3, 20)))
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' An FBA4100 display text deleted to nothing is stored as no text and stays empty when reopened.
+    ''' </summary>
+    <Fact>
+    Public Sub Fba4100_geleerter_Displaytext_bleibt_leer()
+        Offline(Sub(p)
+                   Dim g As fba4100 = Geraet(p, "11113", "6", "700")
+                   g.display(p)
+                   Dim d As dialog_fba4100 = g.myfenster
+                   d.tb_display1.Text = "A"
+                   d.tb_display1.Text = ""
+                   Assert.Equal(255, CInt(g.o_stoarage.get_byte(0, "32")))
+                   d.Close()
+                   g.display(p)
+                   Assert.Equal("", CType(g.myfenster, dialog_fba4100).tb_display1.Text)
                End Sub)
     End Sub
 End Class

@@ -424,4 +424,36 @@ Public Class OnlineTests
                    Schliessen(f)
                End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Programming mode switched on in the extension dialogs is switched off on the bus when the
+    ''' program closes.
+    ''' </summary>
+    <Fact>
+    Public Sub Programmiermodus_der_Erweiterungen_geht_beim_Beenden_aus()
+        UI.Run(Sub()
+                   Dim f As form_main = Hauptfenster("4660")
+                   Dim g As obdavio_device = Geraet(f, "4660")
+                   Dim puk As New pukerw(g)
+                   g.childs.Add(puk)
+                   puk.show_me()
+                   Dim pdt As New PdtExtension(g)
+                   g.childs.Add(pdt)
+                   pdt.show_me()
+                   Dim pet As New PetDevice(g)
+                   g.childs.Add(pet)
+                   pet.show_me()
+                   Dim tk As New tcke(g)
+                   g.childs.Add(tk)
+                   tk.show_me()
+                   Dim vorher As Integer = Empfangen().Length
+                   CType(puk.myfenster, dialog_pukerw).b_progmod.PerformClick()
+                   CType(pdt.myfenster, dialog_pdt).b_progmod.PerformClick()
+                   CType(pet.myfenster, dialog_pet).b_progmod.PerformClick()
+                   CType(tk.myfenster, dialog_tcke).b_progmod.PerformClick()
+                   Assert.True(Warten(Function() System.Text.RegularExpressions.Regex.Matches(Empfangen().Substring(vorher), "<-  5041").Count = 4, 2))
+                   Schliessen(f)
+                   Assert.True(Warten(Function() System.Text.RegularExpressions.Regex.Matches(Empfangen().Substring(vorher), "<-  5040").Count = 4, 2))
+               End Sub)
+    End Sub
 End Class

@@ -394,4 +394,40 @@ Public Class OutdoorTests
                    Assert.False(MyProject.Forms.Dialog_manprog.Timer1.Enabled)
                End Sub)
     End Sub
+
+    ''' <summary>
+    ''' A picture memory key whose delay box holds no list entry still stores its memory type.
+    ''' </summary>
+    <Fact>
+    Public Sub Bildspeichertaste_ohne_Verzoegerungswahl_speichert_die_Speicherart()
+        UI.Run(Sub()
+                   Dim sl As skyline = Erkannt(Leeres_Projekt("Aussen"), "1"c, "820", "10")
+                   Klicken(Stationstaste(sl.myfenster, 3))
+                   Dim a As dialog_bildspeichertaste = Offen(Of dialog_bildspeichertaste)()
+                   Dim vorher As Byte = sl.o_stoarage.get_byte(0, "28")
+                   ' The delay box is editable: typed text leaves it without a selected entry.
+                   a.cbox_verz_bildspeicher.SelectedIndex = -1
+                   a.r_video.Checked = True
+                   a.OK_Button.PerformClick()
+                   Assert.Equal(vorher, sl.o_stoarage.get_byte(0, "28"))
+                   Assert.True(sl.o_stoarage.get_bit(0, "23", 3))
+                   Assert.False(Haupt.tastendialog)
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A parallel serial number beyond the 20-bit field is not stored over the one that was.
+    ''' </summary>
+    <Fact>
+    Public Sub Sky_zu_grosse_Parallelseriennummer_ueberschreibt_nichts()
+        UI.Run(Sub()
+                   Dim g As SkyDevice = Erkannt(Leeres_Projekt("Aussen"), "1"c, "815", "10")
+                   Dim d As dialog_sky = g.myfenster
+                   d.sn_parallel.Text = "54321"
+                   IndoorTests.Verlassen(d.sn_parallel)
+                   d.sn_parallel.Text = "2000000"
+                   IndoorTests.Verlassen(d.sn_parallel)
+                   Assert.Equal(54321, Bin2Dec(g.o_stoarage.get_bits(0, 9, 3, 20)))
+               End Sub)
+    End Sub
 End Class
