@@ -39,6 +39,7 @@ Public Class dialog_pak
             Canvas = Me.CreateGraphics
             Canvas.FillEllipse(Brushes.DarkGray, 0, 0, mywindow.f * 15, mywindow.f * 15)
             Canvas.FillPie(Brushes.Gray, 0, 0, mywindow.f * 15, mywindow.f * 15, -45, 200)
+            Canvas.Dispose()
             mywindow.Panel1.Controls.Add(Me)
         End Sub
 
@@ -46,8 +47,10 @@ Public Class dialog_pak
             ' dialog_pak_klingel clears form_main.tastendialog again when it closes.
             If form_main.tastendialog = False Then
                 form_main.tastendialog = True
+                Canvas = Me.CreateGraphics
                 Canvas.FillEllipse(Brushes.DarkGray, 0, 0, mywindow.f * 15, mywindow.f * 15)
                 Canvas.FillPie(Brushes.Gray, 0, 0, mywindow.f * 15, mywindow.f * 15, -45, 200)
+                Canvas.Dispose()
                 Dim form As New dialog_pak_klingel(Me)
                 form.Text = myname
                 form.speicher = mywindow.myowner.o_stoarage
@@ -58,9 +61,9 @@ Public Class dialog_pak
         End Sub
 
         Private Sub drawme(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
-            Canvas.Clear(Color.White)
-            Canvas.DrawEllipse(mywindow.mypen, 0, 0, mywindow.f * 15, mywindow.f * 15)
-            Canvas.FillPie(Brushes.LightGray, 0, 0, mywindow.f * 15, mywindow.f * 15, -45, 200)
+            e.Graphics.Clear(Color.White)
+            e.Graphics.DrawEllipse(mywindow.mypen, 0, 0, mywindow.f * 15, mywindow.f * 15)
+            e.Graphics.FillPie(Brushes.LightGray, 0, 0, mywindow.f * 15, mywindow.f * 15, -45, 200)
         End Sub
     End Class
 

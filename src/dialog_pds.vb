@@ -46,14 +46,17 @@ Public Class dialog_pds
             Canvas = Me.CreateGraphics
             Canvas.FillEllipse(Brushes.DarkGray, 0, 0, mywindow.f * 15, mywindow.f * 15)
             Canvas.FillPie(Brushes.Gray, 0, 0, mywindow.f * 15, mywindow.f * 15, -45, 200)
+            Canvas.Dispose()
             mywindow.Panel1.Controls.Add(Me)
         End Sub
 
         Private Sub myClick(ByVal sender As Object, ByVal e As System.EventArgs)
             If form_main.tastendialog = False Then
                 form_main.tastendialog = True
+                Canvas = Me.CreateGraphics
                 Canvas.FillEllipse(Brushes.DarkGray, 0, 0, mywindow.f * 15, mywindow.f * 15)
                 Canvas.FillPie(Brushes.Gray, 0, 0, mywindow.f * 15, mywindow.f * 15, -45, 200)
+                Canvas.Dispose()
                 Dim form As New dialog_pes_klingel(Me)
                 form.Text = myname
                 form.speicher = mywindow.myowner.o_stoarage
@@ -64,9 +67,9 @@ Public Class dialog_pds
         End Sub
 
         Private Sub drawme(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
-            Canvas.Clear(Color.White)
-            Canvas.DrawEllipse(mywindow.mypen, 0, 0, mywindow.f * 15, mywindow.f * 15)
-            Canvas.FillPie(Brushes.LightGray, 0, 0, mywindow.f * 15, mywindow.f * 15, -45, 200)
+            e.Graphics.Clear(Color.White)
+            e.Graphics.DrawEllipse(mywindow.mypen, 0, 0, mywindow.f * 15, mywindow.f * 15)
+            e.Graphics.FillPie(Brushes.LightGray, 0, 0, mywindow.f * 15, mywindow.f * 15, -45, 200)
         End Sub
     End Class
 
