@@ -654,4 +654,34 @@ Public Class IndoorTests
                    Assert.Equal(54321, Bin2Dec(g.o_stoarage.get_bits(0, 9, 3, 20)))
                End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Text too wide for the first line of a TKISV label flows onto the next lines in order, before
+    ''' what they held.
+    ''' </summary>
+    <Fact>
+    Public Sub TKISV_Beschriftung_Zeilenumbruch_behaelt_zweite_Zeile()
+        Dim erw As Boolean = MySettings.Default.erwtkisv
+        Try
+            UI.Run(Sub()
+                       MySettings.Default.erwtkisv = True
+                       Dim p As obdavio_project = Leeres_Projekt("Innen")
+                       Dim g As BelsavexDevice = Erkannt(p, "1", "420", "204")
+                       Dim d As dialog_belsavex_is = Oeffnen(Of dialog_belsavex_is)(g, p)
+                       d.cbox_video_anzahl.SelectedIndex = 1
+                       Dim f As TKISV_data_field = CType(d.Tab_Videostationen.Controls("data_video_1"), TKISV_Video_data_field).TkisV_data_field1
+                       f.TextBox2.Text = "XYZ"
+                       f.TextBox1.Text = "ABCDEFGHIJKLMN"
+                       Assert.Equal("ABCDEFGHIJKLMNXYZ", f.TextBox1.Text & f.TextBox2.Text & f.TextBox3.Text)
+                       f.restore_text()
+                       Dim gespeichert As String = ""
+                       For b As Integer = 0 To 19
+                           gespeichert &= Chr(g.o_stoarage2.get_byte(0, 40 + b))
+                       Next
+                       Assert.Equal("ABCDEFGHIJKLMNXYZ", gespeichert.Replace(vbLf, "").Replace(Chr(0), ""))
+                   End Sub)
+        Finally
+            MySettings.Default.erwtkisv = erw
+        End Try
+    End Sub
 End Class

@@ -248,4 +248,48 @@ Public Class ModuleTests
                    Assert.Equal("", CType(g.myfenster, dialog_fba4100).tb_display1.Text)
                End Sub)
     End Sub
+
+    ''' <summary>
+    ''' A module dropped onto an occupied slot of an AMI station frees the module that was there.
+    ''' </summary>
+    <Fact>
+    Public Sub Ami_station_Modul_auf_belegten_Platz_gibt_den_alten_frei()
+        Offline(Sub(p)
+                   Dim alt As Ami1090xModule = Geraet(p, "11111", "2", "D00")
+                   alt.standard()
+                   alt.x_position = 1
+                   alt.y_position = 1
+                   Dim neu As Ami1090xModule = Geraet(p, "11112", "2", "D00")
+                   neu.standard()
+                   Dim station As ami11400 = Geraet(p, "11109", "6", "D06")
+                   station.display(p)
+                   Dim platz As dialog_ami_station.amimodulicon = CType(station.mymodule("1x1"), dialog_ami_station.amimodulicon)
+                   GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(platz, New Object() {New DragEventArgs(New DataObject(neu), 0, 0, 0, DragDropEffects.Move, DragDropEffects.Move)})
+                   Assert.Same(neu, platz.myamimodul)
+                   Assert.Equal(1, CInt(neu.x_position))
+                   ' The replaced module no longer claims the slot, in its stored bytes either.
+                   Assert.Equal(0, CInt(alt.x_position))
+                   Assert.Equal(0, CInt(alt.y_position))
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A key of the keypad stored over three slots, changed to one slot, frees the other two.
+    ''' </summary>
+    <Fact>
+    Public Sub Belsavex_as_dreifache_Taste_wird_einfach()
+        Offline(Sub(p)
+                   Dim g As DoorbellKeypad = Geraet(p, "11104", "2", "480")
+                   g.display(p)
+                   Dim d As dialog_belsavex_as = g.myfenster
+                   ' Bits 0 and 1 of byte 112 set: the first key covers three slots.
+                   g.o_stoarage.set_bits(0, 112, 2, "011", 3)
+                   d.paint_my_klingeltasten()
+                   Dim t As dialog_belsavex_as.klingeltaste_belsavex_as = d.klingeltasten(1)
+                   Assert.Equal(3, CInt(t.tastenlayout))
+                   t.tastenlayout = 1
+                   Assert.Equal("000", g.o_stoarage.get_bits(0, 112, 2, 3))
+                   Assert.Equal(1, CInt(CType(d.klingeltasten(2), dialog_belsavex_as.klingeltaste_belsavex_as).tastenlayout))
+               End Sub)
+    End Sub
 End Class
