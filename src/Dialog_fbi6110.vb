@@ -18,7 +18,7 @@ Public Class dialog_fbi6110
     End Sub
 
 
-    Private Sub dialog_dummy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_fbi6110_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Label1.Text = set_string(704, "Bezeichnung:")
         Label6.Text = set_string(695, "Bemerkung:")
 
@@ -37,7 +37,7 @@ Public Class dialog_fbi6110
         End If
     End Sub
 
-    Private Sub dialog_dummy_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub dialog_fbi6110_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         myowner.is_visible = False
     End Sub
 End Class

@@ -16,7 +16,7 @@ Public Class dialog_fvm1000
         form_main.UpdateTree(0)
     End Sub
 
-    Private Sub dialog_dummy_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub dialog_fvm1000_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         l_Bezeichnung.Text = set_string(704, "Bezeichnung:")
         l_Bemerkung.Text = set_string(695, "Bemerkung:")
         l_Betriebsmodus.Text = set_string(1272, "Betriebsmodus") + ":"
@@ -101,7 +101,7 @@ Public Class dialog_fvm1000
         End If
     End Sub
 
-    Private Sub dialog_dummy_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub dialog_fvm1000_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         myowner.is_visible = False
 
     End Sub

@@ -92,7 +92,7 @@ Public Class dialog_vm_taste
         MyClass.Close()
     End Sub
 
-    Private Sub dialog_tc_taste_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_vm_taste_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MyClass.Cancel_Button.Text = Module_MultiLanguage.set_string(8, "Abbrechen")
         MyClass.Label1.Text = Module_MultiLanguage.set_string(130, "Seriennummer: ")
         MyClass.OK_Button.Text = Module_MultiLanguage.set_string(7, "OK")

@@ -2,7 +2,7 @@ Public Class dialog_fis1100
 
    Public myowner As FisDevice
 
-   Private Sub dialog_tc20x_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+   Private Sub dialog_fis1100_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
       'Texte der Form tauschen
       cb_progsperre.Text = set_string(63, "Programmiersperre")
       Label1.Text = set_string(708, "Seriennummer E1:")

@@ -49,7 +49,7 @@ Public Class dialog_FunksensorPruefmode
 
     End Sub
 
-    Private Sub dialog_tastenpruefmodus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_FunksensorPruefmode_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SerialEmpfang.Pollen(SP_Testing, AddressOf SP_Testing_DataReceived)
         cancel_button.Text = set_string(8, "Abbrechen")
         ProgressBar1.Value = 0
@@ -81,7 +81,7 @@ Public Class dialog_FunksensorPruefmode
 
     End Sub
 
-    Private Sub dialog_tastenpruefmodus_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub dialog_FunksensorPruefmode_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If SP_Testing.IsOpen Then
             ' Sent on every close, with FFFFF in place of the serial number.
             SP_Testing.Write(Chr(1) & " 6FFFFFCC" & Chr(4))

@@ -16,7 +16,7 @@ Public Class dialog_ami1010x
     End Sub
 
 
-    Private Sub dialog_dummy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_ami1010x_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Label1.Text = set_string(704, "Bezeichnung:")
         Label3.Text = set_string(695, "Bemerkung:")
@@ -63,7 +63,7 @@ Public Class dialog_ami1010x
 
     End Sub
 
-    Private Sub dialog_dummy_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_ami1010x_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         myowner.is_visible = False
     End Sub
 

@@ -93,7 +93,7 @@ Public Class dialog_ami10410
         draw_ami1090x()
     End Sub
 
-    Private Sub dialog_ami1090x_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_ami10410_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.myowner.is_visible = False
     End Sub
 

@@ -92,7 +92,7 @@ Public Class dialog_ami1090x
 
         Panel1.Visible = True
     End Sub
-    Private Sub dialog_pak_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
 
     End Sub
 

@@ -74,7 +74,7 @@ Public Class dialog_ami_klingeltaste
         Me.Close()
     End Sub
 
-    Private Sub dialog_ami_klingel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_ami_klingeltaste_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Cancel_Button.Text = set_string(8, "Abbrechen")
         cbox_funktion1.Items.Item(0) = set_string(57, "Türruf")
         cbox_funktion1.Items.Item(1) = set_string(196, "Licht")
@@ -167,7 +167,7 @@ Public Class dialog_ami_klingeltaste
     ''' <summary>
     ''' Runs for both OK and Cancel and releases the owner's click state and the global dialog flag.
     ''' </summary>
-    Private Sub dialog_ami_klingel_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub dialog_ami_klingeltaste_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         myowner.isclicked = False
         myowner.Refresh()
         My.Forms.form_main.tastendialog = False

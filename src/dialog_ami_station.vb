@@ -47,7 +47,7 @@ Public Class dialog_ami_station
         tb_bemerkung.Text = myowner.bemerkung
     End Sub
 
-    Private Sub dialog_dummy_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub dialog_ami_station_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         myowner.is_visible = False
     End Sub
 

@@ -81,7 +81,7 @@ Public Class dialog_belsavex_as_klingel
         Me.Close()
     End Sub
 
-    Private Sub dialog_pes_klingel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_belsavex_as_klingel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Cancel_Button.Text = set_string(8, "Abbrechen")
         cbox_funktion1.Items(0) = set_string(57, "Türruf")
         cbox_funktion1.Items(1) = set_string(196, "Licht")
@@ -204,7 +204,7 @@ Public Class dialog_belsavex_as_klingel
     ''' Clear the owner's click state and the main form's dialog flag on every close path, so the
     ''' key dialog can open again.
     ''' </summary>
-    Private Sub dialog_pes_klingel_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub dialog_belsavex_as_klingel_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         myowner.isclicked = False
         myowner.Refresh()
         My.Forms.form_main.tastendialog = False

@@ -1,7 +1,7 @@
 Partial Public Class dialog_cai2000
     Inherits System.Windows.Forms.Form
 
-    Private Sub dialog_tc20x_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_cai2000_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Tells the owner the dialog is no longer shown.
         myowner.is_visible = False
     End Sub

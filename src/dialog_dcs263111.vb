@@ -23,7 +23,7 @@ Public Class dialog_dcs263111
 
     End Sub
  
-    Private Sub dialog_pds_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_dcs263111_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         Me.cb_as_sperre.Text = set_string(191, "AS-Sperre") 'AS-Sperre
@@ -150,7 +150,7 @@ Public Class dialog_dcs263111
             Me.l_hardware.Text = "Hardware: " & Me.myowner.hw_version
         End If
     End Sub
-    Private Sub dialog_pak_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_dcs263111_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         myowner.is_visible = False
     End Sub
 

@@ -73,7 +73,7 @@ Public Class dialog_dcs_klingeltaste
         Me.Close()
     End Sub
 
-    Private Sub dialog_ami_klingel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_dcs_klingeltaste_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'multilanguage
         Cancel_Button.Text = set_string(8, "Abbrechen")
@@ -170,7 +170,7 @@ Public Class dialog_dcs_klingeltaste
         End Select
     End Sub
 
-    Private Sub dialog_ami_klingel_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub dialog_dcs_klingeltaste_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' This runs on both OK and Cancel, so the owner's state is reset on every close.
         myowner.isclicked = False
         myowner.Refresh()

@@ -120,7 +120,7 @@ Public Class dialog_e60_taste
     ''' <summary>
     ''' Runs after both OK and Cancel, so the button and dialog flags are always cleared.
     ''' </summary>
-    Private Sub dialog_tc_taste_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_e60_taste_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         mybutton.isclicked = False
         myowner.Refresh()
         form_main.tastendialog = False

@@ -79,7 +79,7 @@ Public Class dialog_ecoos_taste
         Me.Close()
     End Sub
 
-    Private Sub dialog_e60_taste_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_ecoos_taste_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Cancel_Button.Text = set_string(8, "Abbrechen")
         cb_licht.Text = set_string(880, "Lichtschalten")
         Label1.Text = set_string(130, "Seriennummer: ")
@@ -148,7 +148,7 @@ Public Class dialog_ecoos_taste
     ''' <summary>
     ''' Runs after both OK and Cancel. It frees the button and the main form's dialog flag.
     ''' </summary>
-    Private Sub dialog_tc_taste_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_ecoos_taste_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Select Case myowner.s_name.Replace(":", "")
             Case "IVW2210 (Ecoos)", "IVW2211 (Ecoos)", "IVW2212 (Ecoos)", "IVW2210-GFA (Ecoos)"
                 myecoosbutton.isclicked = False

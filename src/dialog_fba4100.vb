@@ -3,12 +3,12 @@ Public Class dialog_fba4100
     ''' <summary>
     ''' Clears the owner's visibility flag whenever this dialog closes.
     ''' </summary>
-    Private Sub dialog_fbc2000_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub dialog_fba4100_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         myowner.is_visible = False
     End Sub
     Dim ondisplaychanging = False
 
-    Private Sub dialog_tc20x_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_fba4100_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         l_Bezeichnung.Text = set_string(111, "Bezeichnung:") 'Bezeichnung
 
         l_Bemerkung.Text = set_string(110, "Bemerkung:") 'Bemerkung

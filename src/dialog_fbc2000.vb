@@ -6,7 +6,7 @@ Public Class dialog_fbc2000
         myowner.is_visible = False
     End Sub
 
-    Private Sub dialog_tc20x_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub dialog_fbc2000_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Die Form mit multilagnugage füllen:
         '******************************
         l_Bezeichnung.Text = set_string(111, "Bezeichnung:")

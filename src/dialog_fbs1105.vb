@@ -2,11 +2,11 @@ Public Class dialog_fbs1105
     Public myowner As fbs1105
 
 
-    Private Sub dialog_tc20x_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_fbs1105_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         myowner.is_visible = False
     End Sub
 
-    Private Sub dialog_tc20x_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_fbs1105_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         l_Bezeichnung.Text = set_string(111, "Bezeichnung:")
         l_Bemerkung.Text = set_string(110, "Bemerkung:")
         l_Sensorprotokoll.Text = set_string(685, "Sensorprotokoll").Replace(":", "")

@@ -9,7 +9,7 @@ Public Class dialog_fil
     ''' profile index is set, because setting that index runs the handler over this collection.
     ''' </summary>
     Private my_ringtone_boxes As New Collection
-    Private Sub dialog_tc20x_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub dialog_fil_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         'Uebersetzung
         L_ParalleleSN1.Text = set_string(784, "Parallele Seriennummer 1: ")
         l_Bezeichnung.Text = set_string(111, "Bezeichnung:")

@@ -1,6 +1,6 @@
 Public Class dialog_fvu1200
     Public myowner As FvuDevice
-    Private Sub dialog_tc20x_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_fvu1200_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If myowner.bezeichung <> tb_bezeichnung.Text Then
             myowner.bezeichung = tb_bezeichnung.Text
             form_main.UpdateTree(False)
@@ -12,7 +12,7 @@ Public Class dialog_fvu1200
     ''' The SelectedIndex and Text assignments below fire their change handlers, which write the
     ''' same values back into storage.
     ''' </summary>
-    Private Sub dialog_tc20x_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_fvu1200_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Sprache einstellen
         l_as.Text = set_string(225, "AS-Adresse")
         l_sn.Text = set_string(59, "Seriennummer")

@@ -42,7 +42,7 @@ Public Class dialog_imm0050_taste
         Me.Close()
     End Sub
 
-    Private Sub dialog_e60_taste_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_imm0050_taste_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Cancel_Button.Text = set_string(8, "Abbrechen")
         Me.Label1.Text = set_string(130, "Seriennummer: ")
         Me.Label2.Text = set_string(161, "Funktion:")
@@ -107,7 +107,7 @@ Public Class dialog_imm0050_taste
       anpassen()
     End Sub
 
-    Private Sub dialog_tc_taste_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub dialog_imm0050_taste_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
       mybutton.isclicked = False
       myowner.Refresh()
       My.Forms.form_main.tastendialog = False

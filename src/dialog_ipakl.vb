@@ -3,11 +3,11 @@ Public Class dialog_ipakl
     ''' <summary>
     ''' Lets the owner know the dialog is no longer shown.
     ''' </summary>
-    Private Sub dialog_tc20x_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_ipakl_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.myowner.is_visible = False
     End Sub
 
-    Private Sub dialog_tc20x_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_ipakl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Beschriftungen initialisieren (mehrsprachig)
 

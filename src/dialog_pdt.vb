@@ -27,7 +27,7 @@ Public Class dialog_pdt
 
     End Sub
 
-    Private Sub dialog_pet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub dialog_pdt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         b_progmod.Text = set_string(713, "Programmiermodus an")
         cbox_pdt.Items(0) = set_string(714, "PDT03")
         cbox_pdt.Items(1) = set_string(715, "PDT04")
@@ -57,7 +57,7 @@ Public Class dialog_pdt
 
     End Sub
 
-    Private Sub dialog_pet_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_pdt_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.myowner.is_visible = False
     End Sub
 
@@ -126,7 +126,7 @@ Public Class dialog_pdt
         draw_pdt()
     End Sub
 
-    Private Sub dialog_pet_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         draw_pdt()
     End Sub
 
@@ -185,7 +185,7 @@ Public Class dialog_pdt
         End Sub
     End Class
 
-    Private Sub dialog_pet_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Me.Scroll
+    Private Sub dialog_pdt_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Me.Scroll
         draw_pdt()
     End Sub
 
@@ -212,7 +212,7 @@ Public Class dialog_pdt
 
     End Sub
 
-    Private Sub dialog_pet_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave, Me.FormClosing
+    Private Sub dialog_pdt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave, Me.FormClosing
         ' If progmod is still on when the dialog is left or closed, the off command is sent.
         If form_main.SP_Bus.IsOpen And Me.progmod Then
             Me.b_progmod_Click(sender, e)

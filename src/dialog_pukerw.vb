@@ -21,7 +21,7 @@ Public Class dialog_pukerw
        
     End Sub
 
-    Private Sub dialog_pet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub dialog_pukerw_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Captions come through set_string, with the German text as the fallback, so they replace
         ' the designer texts.
         b_progmod.Text = set_string(713, "Programmiermodus an")
@@ -62,7 +62,7 @@ Public Class dialog_pukerw
         draw_pdt()
     End Sub
 
-    Private Sub dialog_pet_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_pukerw_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         myowner.is_visible = False
     End Sub
 
@@ -144,7 +144,7 @@ Public Class dialog_pukerw
         draw_pdt()
     End Sub
 
-    Private Sub dialog_pet_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         draw_pdt()
     End Sub
 
@@ -210,7 +210,7 @@ Public Class dialog_pukerw
     ' Umschalten auf den Programmiermodus
     Dim h_tasten As Integer = 118
 
-    Private Sub dialog_pet_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles MyBase.Scroll
+    Private Sub dialog_pukerw_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles MyBase.Scroll
         draw_pdt()
     End Sub
 
@@ -237,7 +237,7 @@ Public Class dialog_pukerw
         End If
     End Sub
 
-    Private Sub dialog_pet_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Leave, Me.FormClosing
+    Private Sub dialog_pukerw_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Leave, Me.FormClosing
         ' Falls der Feldbus online ist den Programmiermodus verlassen
 
         If form_main.SP_Bus.IsOpen And progmod Then

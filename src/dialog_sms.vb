@@ -36,7 +36,7 @@ Public Class dialog_sms
         Me.Close()
     End Sub
 
-    Private Sub dialog_bildspeichertaste_neu_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub dialog_sms_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
 
 
         Me.Text = set_string(1305, "Kurzmitteilungen")
@@ -64,7 +64,7 @@ Public Class dialog_sms
 
     End Sub
 
-    Private Sub dialog_bildspeichertaste_neu_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_sms_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If Not Me.mycontrol Is Nothing Then
             mycontrol.isclicked = False
         End If

@@ -9,11 +9,11 @@ Public Class dialog_tLeser_M
     ''' <summary>
     ''' Clears the owner's visibility flag once the dialog is closed.
     ''' </summary>
-    Private Sub dialog_tc20x_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_tLeser_M_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         myowner.is_visible = False
     End Sub
 
-    Private Sub dialog_tc20x_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_tLeser_M_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         b_add.Text = "> > > " & set_string(405, "Hinzufügen")
         b_add_pkey.Text = set_string(754, "Schlüssel dem Projekt hinzufügen")
         b_delete.Text = "< < < " & set_string(751, "Entfernen")
@@ -377,7 +377,7 @@ Public Class dialog_tLeser_M
         End If
     End Sub
 
-    Private Sub dialog_ipakl_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint, TabGrundeinstellungen.Paint
+    Private Sub dialog_tLeser_M_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint, TabGrundeinstellungen.Paint
 
     End Sub
 
@@ -412,7 +412,7 @@ Public Class dialog_tLeser_M
         tb_sfk_sabotage.Enabled = Not cb_extern.Checked
     End Sub
 
-    Private Sub dialog_ipakl_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Enter
+    Private Sub dialog_tLeser_M_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Enter
         sortlist()
     End Sub
 

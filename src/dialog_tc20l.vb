@@ -6,11 +6,11 @@ Public Class dialog_tc20l
 
     Public ScaleFactor As Single = 1.8 'umrechnungsfaktor in Visualbasic units.
 
-    Private Sub dialog_tc20x_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_tc20l_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         myowner.is_visible = False
     End Sub
 
-    Private Sub dialog_tc20x_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub dialog_tc20l_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         gruppe_ttn.Text = set_string(779, "Alarmgruppe editieren")
         l_gruppe1.Text = set_string(782, "Gruppe I")
         l_gruppe2.Text = set_string(781, "Gruppe II")
@@ -127,7 +127,7 @@ Public Class dialog_tc20l
 
     End Sub
 
-    Private Sub dialog_tc20x_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         draw_tc20x()
     End Sub
 

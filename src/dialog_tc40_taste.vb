@@ -47,7 +47,7 @@ Public Class dialog_tc40_taste
     End Sub
 
 
-    Private Sub dialog_tc_taste_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_tc40_taste_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Cancel_Button.Text = set_string(8, "Abbrechen")
         Label1.Text = set_string(130, "Seriennummer: ")
@@ -98,7 +98,7 @@ Public Class dialog_tc40_taste
     ''' Runs after OK and Cancel alike, so the flag is always cleared and another button dialog can
     ''' open.
     ''' </summary>
-    Private Sub dialog_tc_taste_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_tc40_taste_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         myowner.Refresh()
         My.Forms.form_main.tastendialog = False
     End Sub

@@ -115,7 +115,7 @@ Public Class dialog_tcke
         ' The name is stored only on Leave; the tree is refreshed afterwards.
         form_main.UpdateTree(False)
     End Sub
-    Private Sub dialog_pet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_tcke_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         b_progmod.Text = set_string(713, "Programmiermodus an")
         HintLabel.Text = set_string(180, "Zur Programmierung Klicken Sie auf die zu programmierende Taste!!. Zur Übernahme mit der rechten Maustaste anklicken.")
         Label1.Text = set_string(718, "Bezeichnung: ")
@@ -133,7 +133,7 @@ Public Class dialog_tcke
         draw_pdt()
 
     End Sub
-    Private Sub dialog_pet_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub dialog_tcke_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         myowner.is_visible = False
     End Sub
     ''' <summary>
@@ -241,7 +241,7 @@ Public Class dialog_tcke
 
     End Sub
 
-    Private Sub dialog_pet_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         draw_pdt()
 
     End Sub
@@ -260,7 +260,7 @@ Public Class dialog_tcke
 
     Public myowner As tcke
 
-    Private Sub dialog_pet_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles MyBase.Scroll
+    Private Sub dialog_tcke_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles MyBase.Scroll
         draw_pdt()
 
     End Sub
@@ -285,7 +285,7 @@ Public Class dialog_tcke
         End If
     End Sub
 
-    Private Sub dialog_pet_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave, MyBase.FormClosing
+    Private Sub dialog_tcke_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave, MyBase.FormClosing
         ' Leaving or closing the form while programming mode is on switches it off through the same toggle.
         If (form_main.SP_Bus.IsOpen And progmod) Then
             b_progmod_Click(sender, e)

@@ -37,7 +37,7 @@ Public Class dialog_tcke3
         draw_tcke3()
     End Sub
 
-    Private Sub dialog_pet_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_tcke3_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         myowner.is_visible = False
     End Sub
 
@@ -148,11 +148,11 @@ Public Class dialog_tcke3
         speicherklingel(4, 12) = 186
     End Sub
 
-    Private Sub dialog_pet_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         draw_tcke3()
     End Sub
 
-    Private Sub dialog_pet_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles MyBase.Scroll
+    Private Sub dialog_tcke3_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles MyBase.Scroll
         draw_tcke3()
     End Sub
 

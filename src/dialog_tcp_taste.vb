@@ -44,7 +44,7 @@ Public Class dialog_tcp_taste
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel 'Formular wird geschlossen und abbrechen wird an den Aufruf const_device übergeben
         Me.Close() 'Formular schließen
     End Sub
-    Private Sub dialog_pak_klingel_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load 'Handles dasForm beim Öffnen
+    Private Sub dialog_tcp_taste_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load 'Handles dasForm beim Öffnen
         Cancel_Button.Text = set_string(8, "Abbrechen")
         cbox_funktion1.Items.Item(0) = set_string(57, "Türruf")
         cbox_funktion1.Items.Item(1) = set_string(196, "Licht")
@@ -108,7 +108,7 @@ Public Class dialog_tcp_taste
     ''' <summary>
     ''' The flag is cleared on every close, whether the dialog ended with OK or Cancel.
     ''' </summary>
-    Private Sub dialog_pak_klingel_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub dialog_tcp_taste_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         form_main.tastendialog = False
     End Sub
 End Class

@@ -151,7 +151,7 @@ Public Class dialog_tcu
         tb_bemerkung.Text = myowner.bemerkung
     End Sub
 
-    Private Sub dialog_pes_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_tcu_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         myowner.is_visible = False
     End Sub
 

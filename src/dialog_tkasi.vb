@@ -142,7 +142,7 @@ Public Class dialog_tkasi
 
     End Sub
 
-    Private Sub dialog_belsavex_as_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub dialog_tkasi_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         myowner.is_visible = False
     End Sub
 
@@ -275,7 +275,7 @@ Public Class dialog_tkasi
     End Sub
 
 
-    Private Sub dialog_belsavex_as_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         ' stationslaenge is 0 or 1, so the panel is drawn on every paint.
         If stationslaenge >= 0 Then
             draw_tkasi()

@@ -2,11 +2,11 @@ Imports System.Resources
 Public Class dialog_tklw
     Public myowner As TKLW
     Dim my_ringtone_boxes As New Collection
-    Private Sub dialog_fil_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub dialog_tklw_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         myowner.is_visible = False
     End Sub
 
-    Private Sub dialog_tc20x_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub dialog_tklw_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         L_ParalleleSN1.Text = set_string(784, "Parallele Seriennummer 1: ")
         l_Bezeichnung.Text = set_string(111, "Bezeichnung:")
         l_Bemerkung.Text = set_string(870, "Bemerkung :")

@@ -1,10 +1,10 @@
 Public Class dialog_tre2
     Public myowner As Tre2Device
-    Private Sub dialog_tc20x_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub dialog_tre2_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Tells the owning device that its dialog is no longer open.
         myowner.is_visible = False
     End Sub
-    Private Sub dialog_tc20x_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dialog_tre2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Ausloesebedingung.Text = set_string(934, "Auslösebedingung")
         cbox_etagenruf.Text = set_string(58, "Etagenruf")
         cbox_internruf.Text = set_string(56, "Internruf")

@@ -62,7 +62,7 @@ Public Class seriennummer_long
         isloaded = True
     End Sub
 
-    Private Sub seriennummer_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragDrop
+    Private Sub seriennummer_long_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragDrop
 
         Dim node As TreeNode = CType(e.Data.GetData("System.Windows.Forms.TreeNode"), TreeNode)
         Dim device As obdavio_device = node.Tag
@@ -79,13 +79,13 @@ Public Class seriennummer_long
 
     End Sub
 
-    Private Sub seriennummer_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragEnter
+    Private Sub seriennummer_long_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragEnter
         If e.Data.GetDataPresent("System.Windows.Forms.TreeNode", True) Then
             e.Effect = DragDropEffects.Move
         End If
     End Sub
 
-    Private Sub seriennummer_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.TextChanged
+    Private Sub seriennummer_long_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.TextChanged
         Dim y1, y2, y3, y4 As Byte
         If isloaded Then
             Dim z As ULong
@@ -111,7 +111,7 @@ Public Class seriennummer_long
 
     Public Sub store()
         If isloaded Then
-            seriennummer_TextChanged(Me, EventArgs.Empty)
+            seriennummer_long_TextChanged(Me, EventArgs.Empty)
         End If
     End Sub
 
