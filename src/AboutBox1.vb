@@ -62,11 +62,11 @@ Partial Public NotInheritable Class AboutBox1
 
     End Sub
 
-    Private Sub LabelVersion_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelVersion.Click
+    Private Sub LabelVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelVersion.Click
 
     End Sub
 
-    Private Sub LabelCopyright_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelCopyright.Click
+    Private Sub LabelCopyright_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelCopyright.Click
 
     End Sub
 
@@ -74,7 +74,7 @@ Partial Public NotInheritable Class AboutBox1
 
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles Link_Download.LinkClicked
+    Private Sub Link_Download_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles Link_Download.LinkClicked
         System.Diagnostics.Process.Start("http://www.hersteller.example/downloads/Software_Konfiguratoren.php")
     End Sub
 End Class

@@ -130,7 +130,7 @@ Public Class dialog_fvm1000
         myowner.o_stoarage.set_bit(0, 10, 0, cb_SMS_Feature.Checked)
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles b_DatumZeit.Click
+    Private Sub b_DatumZeit_Click(sender As Object, e As EventArgs) Handles b_DatumZeit.Click
         Dim mydata As String
         Dim tsinfo As UInt64
 

@@ -2,7 +2,7 @@ Public Class Form_Fortschritt
 
 
     'abbrechen wurde angeklickt
-    Private Sub abbrechen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_abbrechen.Click
+    Private Sub b_abbrechen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_abbrechen.Click
         ' This flag is checked once per block in the load loops.
         b_continue = False
         form_main.werkszustand_laden = False

@@ -359,7 +359,7 @@ Partial Public Class form_main
 #End Region
 
 
-    Private Sub NotrufTestenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlarmierungMenuItem.Click
+    Private Sub AlarmierungMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlarmierungMenuItem.Click
         dialog_notruf_test.ShowDialog(Me)
     End Sub
 
@@ -536,7 +536,7 @@ Partial Public Class form_main
 
     End Sub
 
-    Private Sub l_com_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComPortLabel.Click
+    Private Sub ComPortLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComPortLabel.Click
         ' Clicking the label toggles between offline and online by the port state.
         If SP_Bus.IsOpen Then
 

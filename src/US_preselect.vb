@@ -25,7 +25,7 @@ Public Class US_preselect
         Me.CheckBox1.Checked = myowner.o_stoarage.get_bit(0, cb_byte, cb_index)
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_einstellen.Click
+    Private Sub b_einstellen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_einstellen.Click
         If form_main.SP_Bus.IsOpen Then
             dialog_preset.index = index
             dialog_preset.myowner = myowner

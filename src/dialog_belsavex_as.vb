@@ -80,7 +80,7 @@ Public Class dialog_belsavex_as
             stationslaenge = 1
         End If
         init_cbox_belsavex_name()
-        ' A match fires cbox_belsavex_as_SelectedIndexChanged, which repaints the keys and rewrites
+        ' A match fires cbox_belsavex_name_SelectedIndexChanged, which repaints the keys and rewrites
         ' s_name as the item plus ":". With no match nothing fires, so the keys are painted here.
         ' If DeviceType is neither 1 nor 2 the list is empty and this path is taken.
         cbox_belsavex_name.SelectedItem = myowner.s_name.Split(":"c)(0)
@@ -141,7 +141,7 @@ Public Class dialog_belsavex_as
         cb_tdauer.Items.Add(set_string(373, "15 Sec."))
     End Sub
 
-    Private Sub cbox_belsavex_as_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_belsavex_name.SelectedIndexChanged
+    Private Sub cbox_belsavex_name_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_belsavex_name.SelectedIndexChanged
         myowner.s_name = cbox_belsavex_name.SelectedItem & ":"
         form_main.UpdateTree(False)
         ' Models whose name contains 114 get four slots, all others eight.

@@ -292,7 +292,7 @@ Public Class dialog_bre
 
     End Sub
 
-    Private Sub TabPage5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tab_SN1.Click
+    Private Sub Tab_SN1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tab_SN1.Click
 
     End Sub
 
@@ -322,7 +322,7 @@ Public Class dialog_bre
         myowner.o_stoarage.set_bit(0, 16, 1, cb_beioeffnen_melder.Checked)
     End Sub
 
-    Private Sub cb_schliesstrelais_melder_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_schliesst_sensor1.CheckedChanged
+    Private Sub cb_schliesst_sensor1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_schliesst_sensor1.CheckedChanged
         myowner.o_stoarage.set_bit(0, 16, 4, cb_schliesst_sensor1.Checked)
     End Sub
 
@@ -625,7 +625,7 @@ Public Class dialog_bre
     ''' Writes mode bit 6 in both directions. After loading, rb_not_toggle changes state on every
     ''' mode switch, so rb_toggle's handler does not write the bit.
     ''' </summary>
-    Private Sub rb_not_toggle_CheckedChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb_not_toggle.CheckedChanged
+    Private Sub rb_not_toggle_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rb_not_toggle.CheckedChanged
         myowner.o_stoarage.set_bit(0, 16, 6, rb_toggle.Checked)
         If rb_not_toggle.Checked Then
             cb_schliesst_sensor1.Enabled = True

@@ -498,7 +498,7 @@ Partial Public Class dialog_cai2000
     End Sub
 
 
-    Private Sub b_fvm1000_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fvm1000Button.Click
+    Private Sub Fvm1000Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fvm1000Button.Click
         ' Only one key dialog can be open at a time. The flag is set before showing, and a second
         ' click while it is set does nothing.
         If form_main.tastendialog = False Then

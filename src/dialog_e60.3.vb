@@ -384,7 +384,7 @@ Partial Public Class dialog_e60
         myowner.o_stoarage.set_byte(0, 20, CByte(TrackBar_rufton.Value), True)
     End Sub
 
-    Private Sub cb_grenzvas_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_grenz_vas.SelectedIndexChanged
+    Private Sub cbox_grenz_vas_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbox_grenz_vas.SelectedIndexChanged
         myowner.o_stoarage.set_bits(0, 2, 7, Dec2Bin(CLng(cbox_grenz_vas.Text)), 8)
     End Sub
 

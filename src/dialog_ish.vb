@@ -186,7 +186,7 @@ Public Class dialog_ish
         End If
     End Sub
 
-    Private Sub Panel2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lautspr2.Click
+    Private Sub lautspr2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lautspr2.Click
         cbox_as2ruf.play()
     End Sub
 

@@ -217,7 +217,7 @@ Public Class dialog_send_sms
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_schliessen.Click
+    Private Sub b_schliessen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_schliessen.Click
         Me.Close()
     End Sub
 

@@ -507,7 +507,7 @@ Partial Public Class dialog_sky
         Me.myowner.o_stoarage.set_bits(0, &H35, 3, Dec2Bin(IrCountBox.SelectedIndex), 4)
     End Sub
 
-    Private Sub b_fvm1000_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fvm1000Button.Click
+    Private Sub Fvm1000Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fvm1000Button.Click
         ' The shared flag allows only one key dialog at a time and blocks another until it is
         ' cleared.
         If form_main.tastendialog = False Then

@@ -108,7 +108,7 @@ Public Class dialog_skyline
     ''' Written to storage at once, without an OK step. When the own serial number is used, the
     ''' serial number field is hidden.
     ''' </summary>
-    Private Sub cb_LED_eSN_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LedOwnSerialCheckBox.CheckedChanged
+    Private Sub LedOwnSerialCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LedOwnSerialCheckBox.CheckedChanged
         myowner.o_stoarage.set_bit(0, 50, 7, LedOwnSerialCheckBox.Checked)
         LedSerialNumberLabel.Visible = Not LedOwnSerialCheckBox.Checked
         LedSerialNumber.Visible = Not LedOwnSerialCheckBox.Checked

@@ -563,7 +563,7 @@ Public Class dialog_tLeser_M
         myowner.o_stoarage.set_bit(0, "6", 5, cb_sabotagealarm.Checked)
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_kopieren_za.Click
+    Private Sub b_kopieren_za_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_kopieren_za.Click
         Dim clipText As String = ""
         Dim c As tkey_m
 

@@ -152,7 +152,7 @@ Public Class dialog_tc20l
         myowner.o_stoarage.set_bits(0, 3, 7, Dec2Bin(cbox_asruf.SelectedIndex), 4)
     End Sub
 
-    Private Sub sn_parallel_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sn_parallel_1.Leave
+    Private Sub sn_parallel_1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sn_parallel_1.Leave
         ' An empty box is stored as 0. Text that is no number of the 20-bit field (0 to 1048575)
         ' is not stored.
         If sn_parallel_1.Text = "" Then sn_parallel_1.Text = "0"

@@ -96,7 +96,7 @@ Public Class dialog_tkasi
         'Comboboxes der Stationsart initialisieren.
         init_cbox_belsavex_name()
         ' s_name holds the type followed by a colon, and only the part before the colon is matched
-        ' here. Selecting the item fires cbox_belsavex_as_SelectedIndexChanged, which rewrites s_name
+        ' here. Selecting the item fires cbox_belsavex_name_SelectedIndexChanged, which rewrites s_name
         ' as the type plus ":". Any text after the colon is therefore dropped.
         cbox_belsavex_name.SelectedItem = myowner.s_name.Split(":"c)(0)
         ' "000" and "001" both show Grundzustand, and choosing it writes "000". Any other pattern
@@ -162,7 +162,7 @@ Public Class dialog_tkasi
         cb_tdauer.Items.Add(set_string(373, "15 Sec."))
     End Sub
 
-    Private Sub cbox_belsavex_as_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbox_belsavex_name.SelectedIndexChanged
+    Private Sub cbox_belsavex_name_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbox_belsavex_name.SelectedIndexChanged
         ' The colon is required: Load splits s_name on it to reselect the type.
         myowner.s_name = cbox_belsavex_name.SelectedItem & ":"
         form_main.UpdateTree(False)

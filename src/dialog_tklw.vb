@@ -201,7 +201,7 @@ Public Class dialog_tklw
         myowner.o_stoarage.set_bit(0, 13, 0, cb_sync.Checked)
     End Sub
 
-    Private Sub cbox_belsavex_name_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cbox_tklw_name.SelectedIndexChanged
+    Private Sub cbox_tklw_name_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cbox_tklw_name.SelectedIndexChanged
         ' The colon is appended back so s_name keeps the "type:" form that the load step splits.
         myowner.s_name = cbox_tklw_name.SelectedItem & ":"
         form_main.UpdateTree(False)

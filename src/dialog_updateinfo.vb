@@ -15,7 +15,7 @@ Public Class dialog_updateinfo
     ''' <summary>
     ''' Update now returns OK, later returns Cancel.
     ''' </summary>
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles b_update.Click
+    Private Sub b_update_Click(sender As System.Object, e As System.EventArgs) Handles b_update.Click
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub

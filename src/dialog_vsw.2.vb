@@ -3,7 +3,7 @@ Partial Public Class dialog_vsw
 
     Public WithEvents cb_as1 As as_combobox
 
-    Private Sub cb_typ_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles TypeComboBox.SelectedIndexChanged
+    Private Sub TypeComboBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles TypeComboBox.SelectedIndexChanged
         ' Variant is always the list index plus one, so no selection (index -1) gives 0.
         myowner.[Variant] = CShort(TypeComboBox.SelectedIndex + 1)
         ' Storage is written only once loaded is set, so setting the selection while filling the

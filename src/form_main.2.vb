@@ -312,7 +312,7 @@ Partial Public Class form_main
         End If
     End Sub
 
-    Private Sub MenuAusgewähltesGerätSpeichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AktualisierenToolStripMenuItem.Click
+    Private Sub AktualisierenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AktualisierenToolStripMenuItem.Click
         If TreeView1.SelectedNode.Level = 3 Then
             Dim geraet As obdavio_device = CType(TreeView1.SelectedNode.Tag, obdavio_device)
             If geraet.o_stoarage.selected Then
