@@ -282,7 +282,7 @@ Partial Public Class dialog_e60
     ''' This handles TextChanged, so the label is stored and the tree is refreshed on every
     ''' keystroke.
     ''' </summary>
-    Private Sub tb_bezeichnung_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bezeichnung.TextChanged
+    Private Sub tb_bezeichnung_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bezeichnung.TextChanged
         myowner.bezeichung = tb_bezeichnung.Text
         form_main.UpdateTree()
     End Sub

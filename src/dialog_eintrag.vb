@@ -117,7 +117,7 @@ Public Class dialog_eintrag
     ''' SN1 = 1048575 and SN2 = 74565. An empty field gives 1048575 for both. A non-hex character
     ''' makes CInt throw.
     ''' </summary>
-    Private Sub tb_TelNr_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_TelNr.Leave
+    Private Sub tb_TelNr_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_TelNr.Leave
         Dim mytel As String = "FFFFFFFFFF" & tb_TelNr.Text
 
         mytel = Modul_OBDAVIO.Right(mytel, 10)

@@ -170,7 +170,7 @@ Public Class dialog_fil
     ''' Bound to Leave, so the owner and the tree update once the box loses focus, not on every
     ''' keystroke.
     ''' </summary>
-    Private Sub tb_bezeichnung_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_bezeichnung.Leave
+    Private Sub tb_bezeichnung_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tb_bezeichnung.Leave
         myowner.bezeichung = tb_bezeichnung.Text
         form_main.UpdateTree(False)
     End Sub

@@ -158,7 +158,7 @@ Public Class dialog_tLeser_M
 
         tb_mastertransponder.load_my_address(0, 27, myowner, 4)
         ' The master code is bytes 24 to 26, which give six hex digits. Setting the text writes
-        ' the same bytes back through tb_mastercode_Leave.
+        ' the same bytes back through tb_mastercode_TextChanged.
         tb_mastercode.Text = myowner.o_stoarage.get_byte_hex(0, 24) & myowner.o_stoarage.get_byte_hex(0, 25) & myowner.o_stoarage.get_byte_hex(0, 26)
         ' Flag layout: byte 5 holds bits 0 (programming lock), 5 (door relay), 6 (programming
         ' mode), 7 (acoustic signal). Byte 6 holds bits 4 (without bus), 5 (sabotage alarm), 7
@@ -206,9 +206,9 @@ Public Class dialog_tLeser_M
     End Sub
 
     ''' <summary>
-    ''' Despite the name, this runs on Leave, so the note is stored only when focus leaves the box.
+    ''' This runs on Leave, so the note is stored only when focus leaves the box.
     ''' </summary>
-    Private Sub tb_bemerkung_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bemerkung.Leave
+    Private Sub tb_bemerkung_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bemerkung.Leave
         myowner.bemerkung = tb_bemerkung.Text
     End Sub
 
@@ -440,7 +440,7 @@ Public Class dialog_tLeser_M
     ''' example, "A1B2" sets byte 8 = &amp;HA1 and byte 9 = &amp;HB2 and clears bit 1 of byte 5.
     ''' Eight digits fill bytes 8 to 11 and set that bit. x is always even, so x / 2 is exact.
     ''' </summary>
-    Private Sub tb_freiesprotokoll_1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_freiesprotokoll_1.TextChanged
+    Private Sub tb_freiesprotokoll_1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_freiesprotokoll_1.TextChanged
         If tb_freiesprotokoll_1.Text.Length <> 4 And tb_freiesprotokoll_1.Text.Length <> 8 Then Exit Sub
         Dim x As Integer
 
@@ -450,7 +450,7 @@ Public Class dialog_tLeser_M
         myowner.o_stoarage.set_bit(0, "5", 1, tb_freiesprotokoll_1.Text.Length > 4)
     End Sub
 
-    Private Sub tb_freiesprotokoll_2_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_freiesprotokoll_2.TextChanged
+    Private Sub tb_freiesprotokoll_2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_freiesprotokoll_2.TextChanged
         If tb_freiesprotokoll_2.Text.Length <> 4 And tb_freiesprotokoll_2.Text.Length <> 8 Then Exit Sub
         Dim x As Integer
 
@@ -460,7 +460,7 @@ Public Class dialog_tLeser_M
         myowner.o_stoarage.set_bit(0, "5", 2, tb_freiesprotokoll_2.Text.Length > 4)
     End Sub
 
-    Private Sub tb_freiesprotokoll_3_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_freiesprotokoll_3.TextChanged
+    Private Sub tb_freiesprotokoll_3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_freiesprotokoll_3.TextChanged
         If tb_freiesprotokoll_3.Text.Length <> 4 And tb_freiesprotokoll_3.Text.Length <> 8 Then Exit Sub
         Dim x As Integer
         For x = 0 To tb_freiesprotokoll_3.Text.Length - 1 Step 2
@@ -468,7 +468,7 @@ Public Class dialog_tLeser_M
         Next
         myowner.o_stoarage.set_bit(0, "5", 3, tb_freiesprotokoll_3.Text.Length > 4)
     End Sub
-    Private Sub tb_freiesprotokoll_4_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_freiesprotokoll_4.TextChanged
+    Private Sub tb_freiesprotokoll_4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_freiesprotokoll_4.TextChanged
         If tb_freiesprotokoll_4.Text.Length <> 4 And tb_freiesprotokoll_4.Text.Length <> 8 Then Exit Sub
         Dim x As Integer
         For x = 0 To tb_freiesprotokoll_4.Text.Length - 1 Step 2
@@ -544,7 +544,7 @@ Public Class dialog_tLeser_M
     ''' Right, e.g. "1A2" gives "0001A2", so byte 24 = &amp;H00, byte 25 = &amp;H01 and byte 26 =
     ''' &amp;HA2.
     ''' </summary>
-    Private Sub tb_mastercode_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_mastercode.TextChanged
+    Private Sub tb_mastercode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_mastercode.TextChanged
         Dim tmp As String
 
         tmp = Modul_OBDAVIO.Right("000000" & tb_mastercode.Text, 6)

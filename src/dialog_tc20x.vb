@@ -384,7 +384,7 @@ Public Class dialog_tc20x
     ''' Wired to Leave only, so the name and tree change when focus leaves the box, not on each
     ''' keystroke.
     ''' </summary>
-    Private Sub tb_bezeichnung_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bezeichnung.Leave
+    Private Sub tb_bezeichnung_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tb_bezeichnung.Leave
         myowner.bezeichung = tb_bezeichnung.Text
         form_main.UpdateTree(False) 'Update Treemenü
     End Sub

@@ -117,7 +117,7 @@ Public Class dialog_tklw
     ''' This handles Leave, so the name and tree update only when focus leaves the box, not on each
     ''' keystroke.
     ''' </summary>
-    Private Sub tb_bezeichnung_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles tb_bezeichnung.Leave
+    Private Sub tb_bezeichnung_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles tb_bezeichnung.Leave
         myowner.bezeichung = tb_bezeichnung.Text
         form_main.UpdateTree(False)
     End Sub
