@@ -224,7 +224,7 @@ Public Class dialog_belsavex_as
     ''' Panel1 is drawn through CreateGraphics, which does not persist, so it is drawn again on
     ''' every Paint.
     ''' </summary>
-    Private Sub dialog_belsavex_as_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         If stationslaenge >= 0 Then
             draw_belsavex_as()
         End If

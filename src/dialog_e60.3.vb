@@ -226,7 +226,7 @@ Partial Public Class dialog_e60
         End If
     End Sub
 
-    Private Sub dialog_e60_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         draw_is()
     End Sub
 

@@ -149,7 +149,7 @@ Public Class dialog_ish
         myg.DrawArc(mypen, ratio * 5, ratio * 170, ratio * 44, ratio * 30, 0, 180)
     End Sub
 
-    Private Sub dialog_ish_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         draw_ish()
     End Sub
 

@@ -144,7 +144,7 @@ Public Class dialog_pak
         Next
     End Sub
 
-    Private Sub dialog_pak_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         draw_pak()
     End Sub
 

@@ -196,7 +196,7 @@ Public MustInherit Class dialog_pes_basis
         g.DrawRectangle(mypen, 0, f * i, f * 132, f * 5)
     End Sub
 
-    Private Sub dialog_pes_basis_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         draw_pes()
     End Sub
 

@@ -226,7 +226,7 @@ Public Class dialog_pet
     End Sub
 
     
-    Private Sub dialog_pet_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         draw_pet()
     End Sub
 

@@ -389,7 +389,7 @@ Public Class dialog_puk
         g.Dispose()
     End Sub
 
-    Private Sub dialog_puk_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         ' Before a count is chosen, the panel stays undrawn.
         If Me.cbox_puk.SelectedIndex >= 0 Then
             Me.draw_puk()

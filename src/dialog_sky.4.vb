@@ -299,7 +299,7 @@ Partial Public Class dialog_sky
     End Sub
 
 
-    Private Sub dialog_sky_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         Me.draw_sky()
     End Sub
 

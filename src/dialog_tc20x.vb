@@ -323,7 +323,7 @@ Public Class dialog_tc20x
     ''' <summary>
     ''' Panel1 is drawn onto a CreateGraphics surface, so it has to be redrawn on every Paint.
     ''' </summary>
-    Private Sub dialog_tc20x_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         draw_tc20x()
     End Sub
 

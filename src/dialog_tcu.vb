@@ -251,7 +251,7 @@ Public Class dialog_tcu
     Protected Overridable Function neue_klingeltaste(ByVal l_x As Short, ByVal l_y As Short, ByVal l_i As Short, ByVal l_j As Short, ByVal l_i_byte As Short, ByVal thename As String) As klingeltaste
         Return New klingeltaste_tcu(l_x, l_y, l_i_byte, thename, Me)
     End Function
-    Private Sub dialog_tcu_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         draw_tcu()
 
     End Sub

@@ -152,7 +152,7 @@ Public MustInherit Class dialog_vmx_basis
         g.Dispose()
     End Sub
 
-    Private Sub dialog_vmx_basis_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         draw_tasten()
     End Sub
 

@@ -41,7 +41,7 @@ Partial Public Class form_main
         SP_Bus.Write(Chr(1) & " " & protokoll & Chr(4))
     End Sub
 
-    Public Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Public Sub form_main_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         If Not demo Then
             online(False)
         Else

@@ -71,7 +71,7 @@ Public Class LanguageTests
     Public Sub Hilfe_Produktinformation_und_Ruftoene_liegen_beim_Programm()
         UI.Run(Sub()
                    Dim fehlt As New List(Of String)
-                   ' The help pages form_main.Form1_Shown navigates to and the sheets dialog_register_info opens.
+                   ' The help pages form_main.form_main_Shown navigates to and the sheets dialog_register_info opens.
                    For Each name As String In {"\Hilfe\Hilfe_de.htm", "\Hilfe\IBS\Hilfe_IBS_de.htm", "\Hilfe\IBS\Hilfe_IBS_en.htm", "\Hilfe\PI_TK-IBS-TOOL.pdf", "\Hilfe\PI_FBI1200.pdf"}
                        If Not IO.File.Exists(Datei(System.Windows.Forms.Application.StartupPath & name)) Then fehlt.Add(name)
                    Next
