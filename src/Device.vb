@@ -19,19 +19,19 @@ Public Class Device
     End Sub
 
     Public Overrides Function show_me() As Boolean
-        Dim daskanns As New dialog_tc20x
-        daskanns.myowner = Me
-        set_mdi_client(daskanns)
+        Dim dialog As New dialog_tc20x
+        dialog.myowner = Me
+        set_mdi_client(dialog)
         ' Storage is read from the device only when nothing is selected yet. If that read fails,
         ' the dialog is never shown and False is returned.
         If o_stoarage.selected = False Then
             If o_stoarage.load_from_device() = False Then
-                daskanns.Dispose()
+                dialog.Dispose()
                 Return False
             End If
         End If
-        daskanns.Show()
-        Me.myfenster = daskanns
+        dialog.Show()
+        Me.myfenster = dialog
         Return True
     End Function
     Overrides Sub standard()

@@ -37,9 +37,9 @@ Public Class ami_station
                     Dim amimod As ami_modul = dev
                     If amimod.as_address = Me.as_address Then
                         If amimod.y_position <> 0 And amimod.y_position <> 255 And amimod.x_position <> 0 And amimod.x_position <> 255 Then
-                            Dim dym As New dialog_ami_station.amimodulicon("Modul " & amimod.serialnumber, amimod.x_position, amimod.y_position, 40, myfensterneu)
-                            dym.myamimodul = amimod
-                            mymodule.Add(dym, dym.GridColumn & "x" & dym.GridRow)
+                            Dim modulsymbol As New dialog_ami_station.amimodulicon("Modul " & amimod.serialnumber, amimod.x_position, amimod.y_position, 40, myfensterneu)
+                            modulsymbol.myamimodul = amimod
+                            mymodule.Add(modulsymbol, modulsymbol.GridColumn & "x" & modulsymbol.GridRow)
                         End If
                     End If
                 End If

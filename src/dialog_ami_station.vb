@@ -52,12 +52,12 @@ Public Class dialog_ami_station
     End Sub
 
     Private Sub cbox_frontplatte_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cbox_frontplatte.SelectedIndexChanged
-        Dim bla As String
+        Dim auswahl As String
         Dim teile() As String
 
         ' Items have the form "ixj", so splitting on "x" gives columns, then rows.
-        bla = cbox_frontplatte.SelectedItem.ToString
-        teile = bla.Split("x"c)
+        auswahl = cbox_frontplatte.SelectedItem.ToString
+        teile = auswahl.Split("x"c)
 
         myowner.spalten = CInt(teile(0))
         myowner.zeilen = CInt(teile(1))
@@ -133,12 +133,12 @@ Public Class dialog_ami_station
         If loaded Then
             myowner.as_address = CByte(cbox_as.SelectedIndex)
 
-            Dim bum As amimodulicon
+            Dim modulsymbol As amimodulicon
             ' Every module placed on this station takes over the station address.
-            For Each bum In myowner.mymodule
-                If (bum.myamimodul IsNot Nothing) Then
-                    If Not bum.myamimodul.as_address = cbox_as.SelectedIndex Then
-                        bum.myamimodul.as_address = CByte(cbox_as.SelectedIndex)
+            For Each modulsymbol In myowner.mymodule
+                If (modulsymbol.myamimodul IsNot Nothing) Then
+                    If Not modulsymbol.myamimodul.as_address = cbox_as.SelectedIndex Then
+                        modulsymbol.myamimodul.as_address = CByte(cbox_as.SelectedIndex)
                     End If
                 End If
             Next
@@ -255,30 +255,30 @@ Public Class dialog_ami_station
         Private Sub me_DragDrop(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles Me.DragDrop
 
             ' Feststellen, welches Device ich gerade als OBDAVIO_device vorliegen habe
-            Dim bla As obdavio_device
+            Dim geraet As obdavio_device
 
             ' A tree node carries the dragged device in its Tag.
             If e.Data.GetDataPresent(GetType(TreeNode)) Then
-                Dim yyy As TreeNode
-                yyy = e.Data.GetData("System.Windows.Forms.TreeNode")
-                bla = yyy.Tag
+                Dim knoten As TreeNode
+                knoten = e.Data.GetData("System.Windows.Forms.TreeNode")
+                geraet = knoten.Tag
 
             ElseIf e.Data.GetDataPresent(GetType(ami11400)) Then
-                bla = CType(e.Data.GetData("CymeLin.ami11400"), ami11400)
+                geraet = CType(e.Data.GetData("CymeLin.ami11400"), ami11400)
 
             ElseIf e.Data.GetDataPresent(GetType(AmiDevice)) Then
-                bla = CType(e.Data.GetData("CymeLin.AmiDevice"), AmiDevice)
+                geraet = CType(e.Data.GetData("CymeLin.AmiDevice"), AmiDevice)
 
             Else
-                bla = CType(e.Data.GetData("CymeLin.Ami1090xModule"), Ami1090xModule)
+                geraet = CType(e.Data.GetData("CymeLin.Ami1090xModule"), Ami1090xModule)
 
             End If
 
 
             ' Only ami_modul devices are placed. Anything else leaves the slot unchanged.
-            If TypeOf (bla) Is ami_modul Then
-                If myamimodul IsNot Nothing AndAlso myamimodul IsNot bla Then free()
-                myamimodul = bla
+            If TypeOf (geraet) Is ami_modul Then
+                If myamimodul IsNot Nothing AndAlso myamimodul IsNot geraet Then free()
+                myamimodul = geraet
                 addtooltip()
                 ' The delete entry exists only while the slot holds a module. free removes it
                 ' again.

@@ -68,12 +68,12 @@ Public Class dialog_skyline
         'Telephone
         gr.FillEllipse(System.Drawing.Brushes.LightGray, Scale * (20), Scale * (149), Scale * (40), Scale * (40))
 
-        Dim pipi = New System.Drawing.Pen(Color.Gray, 1)
-        pipi.Width = Scale * (3)
+        Dim stift = New System.Drawing.Pen(Color.Gray, 1)
+        stift.Width = Scale * (3)
 
-        gr.DrawLine(pipi, Scale * (20), Scale * (149), Scale * (60), Scale * (189))
-        gr.DrawLine(pipi, Scale * (20), Scale * 189, Scale * (60), Scale * 149)
-        pipi.Dispose()
+        gr.DrawLine(stift, Scale * (20), Scale * (149), Scale * (60), Scale * (189))
+        gr.DrawLine(stift, Scale * (20), Scale * 189, Scale * (60), Scale * 149)
+        stift.Dispose()
 
         gr.FillEllipse(System.Drawing.Brushes.Gray, Scale * (20 + 5), Scale * (149 + 5), Scale * (30), Scale * (30))
 

@@ -238,8 +238,8 @@ Public Class dialog_tcu
                     Dim my_x As Short = 24 + x * 5
                     Dim my_y As Short = 21 + i_y * 4
                     Dim my_i As Short = speicherklingel(i_y + 1, x + 5)
-                    Dim dummy As klingeltaste = neue_klingeltaste(my_x, my_y, i_y, x, my_i, set_string(403, "Taste <") & i_y + 1 & ";" & x + 5 & ">")
-                    klingeltasten.Add(dummy)
+                    Dim taste As klingeltaste = neue_klingeltaste(my_x, my_y, i_y, x, my_i, set_string(403, "Taste <") & i_y + 1 & ";" & x + 5 & ">")
+                    klingeltasten.Add(taste)
 
                 End If
             Next

@@ -1078,7 +1078,7 @@ Imports System.IO
                 For h As Int16 = 0 To 6
                     ' An attempt counts as written only if s_QBuf reads "%1" after each pair that
                     ' was sent.
-                    Dim hackedread As Boolean = True
+                    Dim quittiert As Boolean = True
                     form_main.s_QBuf = ""
                     If h > 0 Then
                         SerialPort_senden(" 580" & Me.o_owner.s_class)
@@ -1094,7 +1094,7 @@ Imports System.IO
                         cs_std.AddValue(1, erg1.value)
                         System.Threading.Thread.Sleep(250)
                         If form_main.s_QBuf <> "%1" Then
-                            hackedread = False
+                            quittiert = False
 
                         End If
                     End If
@@ -1104,11 +1104,11 @@ Imports System.IO
                         cs_std.AddValue(3, erg3.value)
                         System.Threading.Thread.Sleep(250)
                         If form_main.s_QBuf <> "%1" Then
-                            hackedread = False
+                            quittiert = False
                         End If
                     End If
 
-                    If Not hackedread Then
+                    If Not quittiert Then
                         If h = 6 Then
                             Form_Fortschritt.Close()
                             Console.WriteLine(form_main.s_QBuf)

@@ -13,7 +13,7 @@ Partial Public Class form_main
                 Exit Sub
             End If
 
-            Dim b_test As Boolean
+            Dim b_videokonfiguration As Boolean
             Dim myproject As obdavio_project
             Dim device As obdavio_device
 
@@ -38,16 +38,16 @@ Partial Public Class form_main
             End If
 
 
-            ' b_test is set when any BelsavexDevice in the list has a video configuration.
+            ' b_videokonfiguration is set when any BelsavexDevice in the list has a video configuration.
             If My.Settings.erwtkisv = True Then
-                b_test = False
+                b_videokonfiguration = False
                 For Each device In myproject.geraeteliste
                     If device.ToString.Contains("BelsavexDevice") Then
                         Dim isv As BelsavexDevice = device
-                        If isv.videokonfiguration Then b_test = True
+                        If isv.videokonfiguration Then b_videokonfiguration = True
                     End If
                 Next
-                If b_test Then
+                If b_videokonfiguration Then
                     If dialog_werkszustand.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                         Exit Sub
                     End If
