@@ -22,8 +22,8 @@ Public Class dialog_fbi6110
         Label1.Text = set_string(704, "Bezeichnung:")
         Label6.Text = set_string(695, "Bemerkung:")
 
-        tb_bezeichnung.Text = CStr(myowner.bezeichung)
-        tb_bemerkung.Text = CStr(myowner.bemerkung)
+        tb_bezeichnung.Text = myowner.bezeichung
+        tb_bemerkung.Text = myowner.bemerkung
 
 
         gb_version.Text = set_string(4, "Version")

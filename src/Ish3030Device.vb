@@ -12,7 +12,7 @@ Public Class Ish3030Device
         ' Name, class and memory size are set after copyfields, so they replace whatever it wrote
         ' to those fields.
         olddevice.copyfields(Me)
-        s_version = CStr(olddevice.version)
+        s_version = olddevice.version
         ' A model outside 0 to 7 leaves name, class and memory size as they were.
         If modell = 0 Then
             s_name = "ISH3030:"

@@ -43,9 +43,7 @@ Public Class PakDevice
     End Function
 
     Public Overrides Sub standard()
-        Dim s_path As String = Application.StartupPath
-
-        Me.o_stoarage.load_standard(s_path + "\OBDAVIO Geraete\PAK\pak.eep", "leer", "leer", "leer", "leer", "leer", "leer", "leer", "leer", "leer")
+        Me.o_stoarage.load_standard(Application.StartupPath + "\OBDAVIO Geraete\PAK\pak.eep", "leer", "leer", "leer", "leer", "leer", "leer", "leer", "leer", "leer")
     End Sub
 #End Region
 

@@ -9,7 +9,7 @@
 
         s_label = olddevice.s_label
         olddevice.copyfields(Me)
-        s_version = CStr(olddevice.version)
+        s_version = olddevice.version
         s_name = "PDS:"
         i_treenode = 1
         icon = 2

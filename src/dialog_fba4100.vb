@@ -125,8 +125,8 @@ Public Class dialog_fba4100
         myowner.o_stoarage.Status = temp
         form_main.UpdateTree(False)
 
-        tb_bezeichnung.Text = CStr(myowner.bezeichung)
-        tb_bemerkung.Text = CStr(myowner.bemerkung)
+        tb_bezeichnung.Text = myowner.bezeichung
+        tb_bemerkung.Text = myowner.bemerkung
 
         gb_version.Text = set_string(4, "Version")
         If String.IsNullOrEmpty(myowner.sw_version) Then

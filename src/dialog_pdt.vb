@@ -46,8 +46,8 @@ Public Class dialog_pdt
         Me.myowner.o_stoarage.resistent = False
 
 
-        Me.tb_bemerkung.Text = CStr(Me.myowner.bemerkung)
-        Me.tb_bezeichnung.Text = CStr(Me.myowner.bezeichung)
+        Me.tb_bemerkung.Text = Me.myowner.bemerkung
+        Me.tb_bezeichnung.Text = Me.myowner.bezeichung
 
 
         ' Setting the index raises SelectedIndexChanged, which builds the buttons. The index must

@@ -231,8 +231,8 @@ Partial Public Class dialog_sky
 
         myowner.o_stoarage.Status = save_status
 
-        Me.tb_bezeichnung.Text = CStr(Me.myowner.bezeichung)
-        Me.tb_bemerkung.Text = CStr(Me.myowner.bemerkung)
+        Me.tb_bezeichnung.Text = Me.myowner.bezeichung
+        Me.tb_bemerkung.Text = Me.myowner.bemerkung
 
         Me.gb_version.Text = MODULE_MULTILANGUAGE.set_string(4, "Version")
         If String.IsNullOrEmpty(Me.myowner.sw_version) Then

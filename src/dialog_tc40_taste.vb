@@ -29,11 +29,11 @@ Public Class dialog_tc40_taste
             ' The list position is stored as the value: two bits hold codes 0 to 3. The 20-bit
             ' target serial reaches 1048575, above the 999999 that six digits allow.
             Case 4
-                myowner.myowner.o_stoarage.set_bits(0, &HD, 5, Dec2Bin(CInt(ComboBox1.SelectedIndex)), 2)
+                myowner.myowner.o_stoarage.set_bits(0, &HD, 5, Dec2Bin(ComboBox1.SelectedIndex), 2)
                 myowner.myowner.o_stoarage.set_bits(0, &H3, 3, Dec2Bin(If(Seriennummer1.Text = "", 0, CInt(Seriennummer1.Text))), 20)
             ' Only one bit here, so this button offers exactly two items.
             Case 3
-                myowner.myowner.o_stoarage.set_bits(0, &HD, 2, Dec2Bin(CInt(ComboBox1.SelectedIndex)), 1)
+                myowner.myowner.o_stoarage.set_bits(0, &HD, 2, Dec2Bin(ComboBox1.SelectedIndex), 1)
                 myowner.myowner.o_stoarage.set_bits(0, &H6, 3, Dec2Bin(If(Seriennummer1.Text = "", 0, CInt(Seriennummer1.Text))), 20)
 
         End Select

@@ -127,8 +127,8 @@ Public Class dialog_tkasi
         myowner.o_stoarage.resistent = False
         form_main.UpdateTree(False)
 
-        tb_bezeichnung.Text = CStr(myowner.bezeichung)
-        tb_bemerkung.Text = CStr(myowner.bemerkung)
+        tb_bezeichnung.Text = myowner.bezeichung
+        tb_bemerkung.Text = myowner.bemerkung
 
         gb_version.Text = set_string(4, "Version")
         ' Without a read-out software version, the hardware line stays blank.

@@ -343,9 +343,9 @@ Partial Public Class form_main
         If dialog.ShowDialog() = DialogResult.OK Then
             Dim formatter As BinaryFormatter
             Dim stream As FileStream
-            Dim datei As Object = dialog.FileName
+            Dim datei As String = dialog.FileName
             formatter = New BinaryFormatter()
-            stream = New FileStream(CStr(datei), FileMode.Open)
+            stream = New FileStream(datei, FileMode.Open)
             Dim projekt As obdavio_project = Nothing
             Try
                 projekt = CType(formatter.Deserialize(stream), obdavio_project)
@@ -367,7 +367,7 @@ Partial Public Class form_main
             End If
             o_projektliste.Add(projekt, projekt.s_name)
             UpdateTree(False)
-            projekt.datei = CStr(datei)
+            projekt.datei = datei
         End If
     End Sub
 

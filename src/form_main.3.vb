@@ -58,7 +58,7 @@ Partial Public Class form_main
         End If
 
 
-        If CType(p, obdavio_project).datei = "" Then
+        If p.datei = "" Then
             Dim mysave As New SaveFileDialog
 
             mysave.FileName = p.s_name
@@ -279,9 +279,8 @@ Partial Public Class form_main
         If Not e.Data.GetDataPresent("System.Windows.Forms.TreeNode", True) Then Exit Sub
 
         Dim drpTree As TreeView = CType(sender, TreeView)
-        Dim drgTree As TreeView = CType(sender, TreeView)
         Dim ptd As New Point(e.X, e.Y)
-        Dim pt As Point = drgTree.PointToClient(ptd)
+        Dim pt As Point = drpTree.PointToClient(ptd)
 
         Dim targetnode As TreeNode = drpTree.GetNodeAt(pt)
         If targetnode Is Nothing Then
