@@ -79,7 +79,7 @@ Public Class Ami1090xModule
 
         tasten = l_tasten
         i_treenode = 1
-        icon = 2
+        icon = display_symbol.farben.rot
         ' Covers bytes 32 to 36 used above.
         o_stoarage.lenght1 = 40
     End Sub

@@ -66,7 +66,7 @@ Public Class AmiDevice
         i_treenode = 4
         o_stoarage.lenght1 = 200
         o_stoarage.sides = 0
-        hersteller = 3
+        hersteller = E_hersteller.goldnet
         icon = 0
         icon = 14
         mybild = My.Resources.AMI11200

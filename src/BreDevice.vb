@@ -16,10 +16,10 @@
         ' Only the icon depends on the TK prefix; the manufacturer is 3 either way.
         If s_name.StartsWith("TK") Then
             icon = 16
-            hersteller = 3
+            hersteller = E_hersteller.goldnet
         Else
             icon = 4
-            hersteller = 3
+            hersteller = E_hersteller.goldnet
         End If
 
     End Sub

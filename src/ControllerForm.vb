@@ -21,7 +21,7 @@ Public Class ControllerForm
         s_name = _FVU1401_Master & ":"
         i_treenode = 2
         icon = 4
-        hersteller = 3
+        hersteller = E_hersteller.goldnet
         o_stoarage.sides = 0
         ' Units 0 to 3 use bytes 0 to 15, units 4 to 7 bytes 32 to 47.
         o_stoarage.lenght1 = 48

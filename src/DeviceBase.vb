@@ -6,7 +6,7 @@ Public Class DeviceBase
 
     Public Sub New(ByVal olddevice As obdavio_device)
         s_class = "1"
-        hersteller = 3
+        hersteller = E_hersteller.goldnet
         Me.s_label = olddevice.s_label
         olddevice.copyfields(Me)
 

@@ -17,7 +17,7 @@ Public Class DoorbellDevice
 
         s_name = "DCS263111" & ":"
         i_treenode = 1
-        icon = 2
+        icon = display_symbol.farben.rot
 
         mymodule(0) = 0
         mymodule(1) = 0

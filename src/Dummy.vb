@@ -35,7 +35,7 @@ Public Class dummy
         End Select
 
 
-        hersteller = 3 'Device.hersteller übersteuern
+        hersteller = E_hersteller.goldnet 'Device.hersteller übersteuern
 
 
         s_name = name

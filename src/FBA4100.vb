@@ -14,10 +14,10 @@ Public Class fba4100
         o_stoarage.lenght1 = 128
         If s_name.StartsWith("TK") = True Then
             icon = 16
-            hersteller = 3
+            hersteller = E_hersteller.goldnet
         Else
             icon = 4
-            hersteller = 3
+            hersteller = E_hersteller.goldnet
         End If
     End Sub
 

@@ -11,7 +11,7 @@ Public Class fbi4500
         Me.o_stoarage.sides = 0
         Me.o_stoarage.lenght1 = 32
         Me.icon = 4
-        Me.hersteller = 3
+        Me.hersteller = E_hersteller.goldnet
     End Sub
     Public Overrides Function show_me() As Boolean
         Dim dialog As New dialog_fbi4500

@@ -13,7 +13,7 @@ Public Class Fbc2000Device
         ' This module's image is only 8 long.
         o_stoarage.lenght1 = 8
         icon = 4
-        hersteller = 3
+        hersteller = E_hersteller.goldnet
     End Sub
 
     Public Overrides Function show_me() As Boolean

@@ -12,7 +12,7 @@ Public Class Fbi6110Device
         o_stoarage.sides = 0
         o_stoarage.lenght1 = 8
         icon = 4
-        hersteller = 3
+        hersteller = E_hersteller.goldnet
     End Sub
     Public Overrides Function show_me() As Boolean
         Dim dialog As New dialog_fbi6110

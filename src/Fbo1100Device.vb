@@ -89,7 +89,7 @@
                 icon = 16
         End Select
 
-        hersteller = 3
+        hersteller = E_hersteller.goldnet
 
         ' This runs last so the sides set by FboType replaces the 0 assigned above.
         FboType = typ

@@ -129,7 +129,7 @@ Public Class PesDevice
         childs = olddevice.childs
         s_name = "PES:"
         Me.i_treenode = 1
-        Me.icon = 2
+        Me.icon = display_symbol.farben.rot
     End Sub
     Sub New(ByVal oldpds As PdsDevice)
         MyBase.New()
@@ -140,7 +140,7 @@ Public Class PesDevice
         childs = oldpds.childs
         s_name = "PES:"
         Me.i_treenode = 1
-        Me.icon = 2
+        Me.icon = display_symbol.farben.rot
         Me.o_stoarage = oldpds.o_stoarage
 
         Me.myprojekt = oldpds.myprojekt

@@ -22,7 +22,7 @@ Imports System.Xml.Serialization
         o_stoarage.lenght1 = 8
 
         icon = 4
-        hersteller = 3
+        hersteller = E_hersteller.goldnet
     End Sub
 
     Public Overrides Function show_me() As Boolean

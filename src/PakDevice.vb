@@ -18,7 +18,7 @@ Public Class PakDevice
         olddevice.copyfields(Me)
         Me.s_name = "PAK:"
         Me.i_treenode = 1
-        Me.icon = 2
+        Me.icon = display_symbol.farben.rot
         Me.pakversion = l_version
     End Sub
 

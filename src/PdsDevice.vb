@@ -12,7 +12,7 @@
         s_version = olddevice.version
         s_name = "PDS:"
         i_treenode = 1
-        icon = 2
+        icon = display_symbol.farben.rot
     End Sub
 
 

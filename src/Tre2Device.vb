@@ -15,10 +15,10 @@
         ' Only the icon depends on the TK prefix; hersteller is 3 either way.
         If MyClass.s_name.StartsWith("TK") Then
             MyClass.icon = 16
-            MyClass.hersteller = 3
+            MyClass.hersteller = E_hersteller.goldnet
         Else
             MyClass.icon = 4
-            MyClass.hersteller = 3
+            MyClass.hersteller = E_hersteller.goldnet
         End If
     End Sub
 

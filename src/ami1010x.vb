@@ -15,7 +15,7 @@ Public Class ami1010x
         s_name = "AMI1010x:"
         econ = l_econ
         i_treenode = 1
-        icon = 2
+        icon = display_symbol.farben.rot
         hersteller = 1
         o_stoarage.sides = 0
         o_stoarage.lenght1 = 8

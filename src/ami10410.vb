@@ -15,7 +15,7 @@ Public Class ami10410
         Me.o_stoarage.sides = 0
         MyBase.o_stoarage.lenght1 = 40
         icon = 4
-        hersteller = 3
+        hersteller = E_hersteller.goldnet
 
         mybild = My.Resources.AMI10410
 

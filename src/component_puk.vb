@@ -21,7 +21,7 @@ Imports System.Xml.Serialization
         s_name = "PUK:"
 
         i_treenode = 1
-        icon = 2
+        icon = display_symbol.farben.rot
 
     End Sub
 

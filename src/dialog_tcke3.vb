@@ -266,10 +266,10 @@ Public Class TcuDevice2 : Inherits CymeLin.ami_modul
                 Me.s_name = "ASI11000:"
             End If
 
-            icon = 2
+            icon = display_symbol.farben.rot
         End If
 
-        Me.hersteller = 3
+        Me.hersteller = E_hersteller.goldnet
         Me.i_treenode = 1
         'standard-länge = 128
         o_stoarage.lenght1 = 128

@@ -19,7 +19,7 @@ Imports MjpegProcessor
 				s_name = "tLeser-M:"
 			Case 3 ' TKAMITP
 				s_name = "TKAMITP:"
-				Me.hersteller = 3
+				Me.hersteller = E_hersteller.goldnet
 				Me.icon = 14
 		End Select
 

@@ -39,7 +39,7 @@ Public Class TcuDevice
         s_version = olddevice.version
         s_name = "TCU2:"
         i_treenode = 1
-        icon = 2
+        icon = display_symbol.farben.rot
 
     End Sub
 
