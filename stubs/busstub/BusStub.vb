@@ -1,7 +1,7 @@
 ' busstub: a stand-in for the serial bus interface (PC1-I/FBI12x0) and the bus devices behind it,
 ' so CymeLin can go online, search, identify, read and write devices without the hardware.
-' Written from what the program sends and expects (Modul_SP.vb, form_main.2.vb SP_Bus_DataReceived,
-' form_main.3.vb geraetkennung_ermitteln, Form_Fortschritt.vb, eeprom.vb restore2bus*).
+' Written from what the program sends and expects (Modul_SP.vb, form_main.Bus.vb SP_Bus_DataReceived,
+' form_main.Projects.vb geraetkennung_ermitteln, Form_Fortschritt.vb, eeprom.vb restore2bus*).
 '
 ' Usage (Linux, Mono):
 '   build:   cd stubs/busstub && dotnet build busstub.vbproj -c Release      (gives bin/Release/net48/busstub.exe)
