@@ -25,15 +25,7 @@ Public Class TKISV_data_field
             ' Past 77 pixels the last character moves to the next box and takes the focus, so
             ' typing flows onto the next line.
             If MeasureString(TextBox1.Text, TextBox1.Font.Name, TextBox1.Font.Size).Width > 77 And einzeilig = False Then
-                Dim movedchar As String = TextBox1.Text.Substring(TextBox1.Text.Length - 1)
-                Dim rest As String = TextBox1.Text.Substring(0, TextBox1.Text.Length - 1)
-                ' Everything that still overflows moves too, in one go, so the moved text keeps its order.
-                Do While rest.Length > 0 AndAlso MeasureString(rest, TextBox1.Font.Name, TextBox1.Font.Size).Width > 77
-                    movedchar = rest.Substring(rest.Length - 1) & movedchar
-                    rest = rest.Substring(0, rest.Length - 1)
-                Loop
-                TextBox1.Text = rest
-                TextBox2.Text = movedchar & TextBox2.Text
+                ueberlauf_verschieben(TextBox1, TextBox2)
                 TextBox2.Focus()
                 TextBox2.SelectionStart = 1
                 ' Tells load_text to send the following bytes to TextBox2.
@@ -52,19 +44,26 @@ Public Class TKISV_data_field
         Else
             textbox2full = False
             If MeasureString(TextBox2.Text, TextBox2.Font.Name, TextBox2.Font.Size).Width > 77 And einzeilig = False Then
-                Dim movedchar As String = TextBox2.Text.Substring(TextBox2.Text.Length - 1)
-                Dim rest As String = TextBox2.Text.Substring(0, TextBox2.Text.Length - 1)
-                Do While rest.Length > 0 AndAlso MeasureString(rest, TextBox2.Font.Name, TextBox2.Font.Size).Width > 77
-                    movedchar = rest.Substring(rest.Length - 1) & movedchar
-                    rest = rest.Substring(0, rest.Length - 1)
-                Loop
-                TextBox2.Text = rest
-                TextBox3.Text = movedchar & TextBox3.Text
+                ueberlauf_verschieben(TextBox2, TextBox3)
                 TextBox3.Focus()
                 TextBox3.SelectionStart = 1
                 textbox2full = True
             End If
         End If
+    End Sub
+    ''' <summary>
+    ''' Moves the end of von that is wider than 77 pixels to the front of nach, in one go, so the
+    ''' moved text keeps its order and von's change handler sees a line that fits.
+    ''' </summary>
+    Private Sub ueberlauf_verschieben(ByVal von As TextBox, ByVal nach As TextBox)
+        Dim movedchar As String = von.Text.Substring(von.Text.Length - 1)
+        Dim rest As String = von.Text.Substring(0, von.Text.Length - 1)
+        Do While rest.Length > 0 AndAlso MeasureString(rest, von.Font.Name, von.Font.Size).Width > 77
+            movedchar = rest.Substring(rest.Length - 1) & movedchar
+            rest = rest.Substring(0, rest.Length - 1)
+        Loop
+        von.Text = rest
+        nach.Text = movedchar & nach.Text
     End Sub
     Private Sub TextBox3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
         If full() Then
