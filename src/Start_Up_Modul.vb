@@ -20,6 +20,7 @@ Module Start_Up_Modul
                 Else
 
                     Dim Datei_Read As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                    Datei_Read.Binder = New projekt_binder
                     Dim projekt As obdavio_project
 
                     Using stream_read As New System.IO.FileStream(bspDateipfad, System.IO.FileMode.Open)

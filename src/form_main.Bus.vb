@@ -345,6 +345,7 @@ Partial Public Class form_main
             Dim stream As FileStream
             Dim datei As String = dialog.FileName
             formatter = New BinaryFormatter()
+            formatter.Binder = New projekt_binder
             stream = New FileStream(datei, FileMode.Open)
             Dim projekt As obdavio_project = Nothing
             Try

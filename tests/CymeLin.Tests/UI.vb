@@ -103,7 +103,9 @@ Public Module UI
         p.datei = IO.Path.GetTempFileName()
         CymeLin.My.MyProject.Forms.form_main.MenuProjekteSpeichern.PerformClick()
         Using datei As New IO.FileStream(p.datei, IO.FileMode.Open)
-            Return CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(datei), obdavio_project)
+            Dim formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+            formatter.Binder = New projekt_binder
+            Return CType(formatter.Deserialize(datei), obdavio_project)
         End Using
     End Function
 End Module
