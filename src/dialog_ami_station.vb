@@ -40,8 +40,8 @@ Public Class dialog_ami_station
         ' Selecting the plate size raises SelectedIndexChanged, which builds the grid. Only sizes
         ' from 1x1 to 6x9 match an entry.
         cbox_frontplatte.SelectedItem = CStr(myowner.spalten) & "x" & CStr(myowner.zeilen)
-        ' The address list starts at 0 in steps of one, so index and address are equal for 0 to
-        ' 63.
+        ' The address list holds 0 to 63 once, so index and address are equal.
+        cbox_as.InitializeItems(0, 63, "", -1, False)
         cbox_as.SelectedIndex = myowner.as_address
         tb_bezeichnung.Text = myowner.bezeichung
         tb_bemerkung.Text = myowner.bemerkung

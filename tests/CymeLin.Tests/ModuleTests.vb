@@ -210,6 +210,11 @@ Public Class ModuleTests
                    Dim station As ami11400 = Geraet(p, "11109", "6", "D06")
                    station.display(p)
                    Assert.Same(modul, CType(station.mymodule("1x1"), dialog_ami_station.amimodulicon).myamimodul)
+                   ' The last address in the list is 63, for the station and its module.
+                   Dim d As dialog_ami_station = station.myfenster
+                   d.cbox_as.SelectedIndex = d.cbox_as.Items.Count - 1
+                   Assert.Equal(63, CInt(station.as_address))
+                   Assert.Equal(63, CInt(modul.as_address))
                End Sub)
     End Sub
 
