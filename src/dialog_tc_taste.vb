@@ -27,9 +27,9 @@ Public Class dialog_tc_taste
             Case set_string(323, "1. Taste links") 'Tastenkonfiguration Item 1 - in der Liste - also die erste Taste
                 ' The list index goes into a 2-bit field, so the four entries map to 0 to 3.
                 Me.myowner.myowner.o_stoarage.set_bits(0, 13, 5, Dec2Bin(ComboBox1.SelectedIndex), 2)
-                ' The serial is written for every function, even while its field is hidden. The
-                ' text must convert to Integer, so empty text throws.
-                Me.myowner.myowner.o_stoarage.set_bits(0, 3, 3, Dec2Bin(CType(Seriennummer1.Text, Integer)), 20)
+                ' The serial is written for every function, even while its field is hidden. An empty
+                ' field is stored as 0.
+                Me.myowner.myowner.o_stoarage.set_bits(0, 3, 3, Dec2Bin(If(Seriennummer1.Text = "", 0, CType(Seriennummer1.Text, Integer))), 20)
                 ' A second 2-bit field encodes the function separately: index 1 writes "01", index
                 ' 2 writes "10", and 0 and 3 write "00".
                 Select Case ComboBox1.SelectedIndex
@@ -43,10 +43,10 @@ Public Class dialog_tc_taste
             Case set_string(395, "2. Taste links") 'also die zweite Taste
                 ' With two entries, a 1-bit field holds the index.
                 Me.myowner.myowner.o_stoarage.set_bits(0, 13, 2, Dec2Bin(ComboBox1.SelectedIndex), 1)
-                Me.myowner.myowner.o_stoarage.set_bits(0, 6, 3, Dec2Bin(CType(Seriennummer1.Text, Integer)), 20)
+                Me.myowner.myowner.o_stoarage.set_bits(0, 6, 3, Dec2Bin(If(Seriennummer1.Text = "", 0, CType(Seriennummer1.Text, Integer))), 20)
             Case set_string(396, "3. Taste links") 'also die dritte Taste
                 Me.myowner.myowner.o_stoarage.set_bits(0, 13, 3, Dec2Bin(ComboBox1.SelectedIndex), 1)
-                Me.myowner.myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(CType(Seriennummer1.Text, Integer)), 20)
+                Me.myowner.myowner.o_stoarage.set_bits(0, 9, 3, Dec2Bin(If(Seriennummer1.Text = "", 0, CType(Seriennummer1.Text, Integer))), 20)
                 ' Only the third key refreshes the owner dialog here.
                 Me.myowner.anpassen()
         End Select

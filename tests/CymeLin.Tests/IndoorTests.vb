@@ -189,6 +189,11 @@ Public Class IndoorTests
                    t.OK_Button.PerformClick()
                    Assert.Equal("10", tp.o_stoarage.get_bits(0, 13, 5, 2))
                    Assert.Equal(3333, Bin2Dec(tp.o_stoarage.get_bits(0, 3, 3, 20)))
+                   ' An emptied serial is stored as 0.
+                   t = Taste(Of dialog_tc_taste)(CType(Tasten(dp, "tctasten")(1), Control))
+                   t.Seriennummer1.Text = ""
+                   t.OK_Button.PerformClick()
+                   Assert.Equal(0, Bin2Dec(tp.o_stoarage.get_bits(0, 3, 3, 20)))
                End Sub)
     End Sub
 
