@@ -121,6 +121,7 @@ Partial Class dialog_pukerw
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(740, 495)
         Me.Controls.Add(Me.l_pes)
         Me.Controls.Add(Me.b_progmod)

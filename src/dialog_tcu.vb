@@ -309,7 +309,6 @@ Public Class dialog_tcu
     End Sub
     Private Sub cb_geraetepar5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_geraetepar5.CheckedChanged
         myowner.o_stoarage.set_bit(0, 4, 4, cb_geraetepar5.Checked)
-        myowner.o_stoarage.set_bit(0, 4, 3, cb_geraetepar5.Checked)
     End Sub
     Private Sub cb_geraetepar6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_geraetepar6.CheckedChanged
         myowner.o_stoarage.set_bit(0, 4, 5, cb_geraetepar6.Checked)

@@ -333,6 +333,11 @@ Public Class OutdoorTests
                    Assert.Equal(0, d.cbox_sprechzeit.SelectedIndex)
                    d.cbox_sprechzeit.SelectedIndex = 7
                    Assert.Equal("0111", g.o_stoarage.get_bits(0, "2", 3, 4))
+                   ' Bit 3 of byte 4 belongs to the hidden cb_geraetepar4 and stays as stored.
+                   g.o_stoarage.set_bit(0, 4, 3, True)
+                   d.cb_geraetepar5.Checked = True
+                   d.cb_geraetepar5.Checked = False
+                   Assert.True(g.o_stoarage.get_bit(0, 4, 3))
                End Sub)
     End Sub
 
@@ -428,6 +433,25 @@ Public Class OutdoorTests
                    d.sn_parallel.Text = "2000000"
                    IndoorTests.Verlassen(d.sn_parallel)
                    Assert.Equal(54321, Bin2Dec(g.o_stoarage.get_bits(0, 9, 3, 20)))
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A PUK-ERW with ten keys: the window scrolls to its last key.
+    ''' </summary>
+    <Fact>
+    Public Sub PUK_ERW_mit_zehn_Tasten_zeigt_die_letzte()
+        UI.Run(Sub()
+                   Dim g As obdavio_device = Gewaehlt(Leeres_Projekt("Aussen"), Function(r) New PukDevice(r))
+                   Dim puk As New pukerw(g)
+                   g.childs.Add(puk)
+                   puk.show_me()
+                   Dim d As dialog_pukerw = puk.myfenster
+                   d.cbox_pukerw.SelectedIndex = 6
+                   Dim letzte As Control = d.Panel1.Controls.Cast(Of Control).OrderBy(Function(c) c.Bottom).Last()
+                   ' Scrolled down as far as the window goes.
+                   d.AutoScrollPosition = New Drawing.Point(0, d.DisplayRectangle.Height)
+                   Assert.True(d.ClientRectangle.Contains(d.RectangleToClient(letzte.RectangleToScreen(letzte.ClientRectangle))))
                End Sub)
     End Sub
 End Class
