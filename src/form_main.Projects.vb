@@ -225,7 +225,7 @@ Partial Public Class form_main
                 Next key
             End If
 
-            If qd.GetType.ToString = "CymeLin.tLeser-M" Then
+            If qd.GetType.ToString = "CymeLin.tLeser_M" Then
                 For Each key As tkey_m In qd.myprojekt.AC_M_Keylist
                     If Not p.AC_M_Keylist.Contains(key.Key) Then
                         p.AC_M_Keylist.Add(key, key.Key)

@@ -207,6 +207,14 @@ Public Class ProjectTests
                    Assert.NotSame(bvs.o_stoarage, kopie.o_stoarage)
                    Assert.True(quelle.geraeteliste.Contains(bvs.serialnumber))
                    Assert.StartsWith("BVS30:", Haupt.TreeView1.Nodes(0).Nodes(1).Nodes(3).Nodes(0).Text)
+                   ' A tLeser-M takes the keys of its project along.
+                   Dim leser As New tLeser_M(New obdavio_device("4711", "B", "A02"), 2)
+                   quelle.geraeteliste.Add(leser, leser.serialnumber)
+                   quelle.AC_M_Keylist.Add(New tkey_m("0A0B0C", "Haustür"), "0A0B0C")
+                   Haupt.UpdateTree(False)
+                   Haupt.TreeView1.SelectedNode = Haupt.TreeView1.Nodes(0).Nodes(1)
+                   ablegen.Invoke(Haupt, New Object() {Haupt.TreeView1, New DragEventArgs(New DataObject(Haupt.TreeView1.Nodes(0).Nodes(0).Nodes(4).Nodes(0)), 0, 0, 0, DragDropEffects.Move, DragDropEffects.Move)})
+                   Assert.True(ziel.AC_M_Keylist.Contains("0A0B0C"))
                End Sub)
     End Sub
 
