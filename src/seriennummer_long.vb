@@ -116,7 +116,8 @@ Public Class seriennummer_long
     End Sub
 
     Public Function get_hex() As String
-        Return (Modul_OBDAVIO.Right("00000" & Hex(Text), 5))
+        ' An empty field stands for FFFFFFFF, as TextChanged stores it.
+        Return (Modul_OBDAVIO.Right("00000" & Hex(If(Text = "", "4294967295", Text)), 5))
     End Function
 
 End Class
